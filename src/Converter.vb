@@ -13,7 +13,7 @@ Public Class converter
 
     Private Sub converter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Me.MdiParent = main
+        Me.MdiParent = MainForm
 
         ' 0 selects Portuguese and any other value selects English.
         If idioma = 0 Then

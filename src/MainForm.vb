@@ -134,7 +134,7 @@ Public Class MainForm
     End Sub
 
     Private Sub SobreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SobreToolStripMenuItem.Click
-        cred.Show()
+        AboutBox.Show()
     End Sub
 
     Private Sub ChangelogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangelogToolStripMenuItem.Click
@@ -173,7 +173,7 @@ Public Class MainForm
                 InvComeço.NotifyIcon1.ShowBalloonTip(2000, "QuaveNix", "QuaveNix is still Open, to close it, right click on this Icon", ToolTipIcon.Warning)
         End Select
         tips2.Close()
-        mobi.Close()
+        MobDatabaseForm.Close()
         Me.Close()
     End Sub
 
@@ -405,11 +405,11 @@ Public Class MainForm
             Case 0
                 Try
                     ' The file name and path are set before the editor is shown, and the text is
-                    ' loaded only after Show and sch.
+                    ' loaded only after Show and ApplyColorSchema.
                     eventn.SaveFileDialog1.FileName = huge(0)
                     eventn.caminho = huge(0)
                     eventn.Show()
-                    eventn.sch()
+                    eventn.ApplyColorSchema()
                     eventn.TextBox1.Text = My.Computer.FileSystem.ReadAllText(huge(0), System.Text.Encoding.Default)
                 Catch ex As Exception
                     MsgBox(ex.Message)

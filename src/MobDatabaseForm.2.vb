@@ -21,7 +21,7 @@ Partial Public Class MobDatabaseForm
         End If
         Me.ToolTip2.SetToolTip(Me.TextBox47, msgx)
         Me.ToolTip2.SetToolTip(Me.TextBox78, msgy)
-        Me.MdiParent = main
+        Me.MdiParent = MainForm
         ' Only idioma 0 or 1 adds the three size entries. The load indexes ComboBox1.Items(0) to
         ' Items(2), so those entries must exist before an entry is shown.
         If idioma = 0 Then

@@ -25,7 +25,7 @@ Public Class QueryBuilderForm
     Dim mCX, mCY As Integer
     Private Sub sql_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Makes the dialog a child window of main.
-        Me.MdiParent = main
+        Me.MdiParent = MainForm
     End Sub
     Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         mWin = True

@@ -49,7 +49,7 @@ Public Class InvComeço
   
         Hide()
         NotifyIcon1.Visible = True
-        main.Show()
+        MainForm.Show()
 
     End Sub
 
@@ -61,14 +61,14 @@ Public Class InvComeço
     End Sub
 
     Private Sub AbrirOWelvavoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AbrirOWelvavoToolStripMenuItem.Click
-        main.Show()
+        MainForm.Show()
     End Sub
 
     Private Sub SobreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SobreToolStripMenuItem.Click
-        cred.Show()
+        AboutBox.Show()
     End Sub
 
     Private Sub NotifyIcon1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick
-        main.Show()
+        MainForm.Show()
     End Sub
 End Class

@@ -50,10 +50,10 @@ Public Class cadastrando
         ' main.
         If My.Settings.Cadastrado = 0 Then
             cadastrando2.Show()
-            InvComeço.sp1 = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\lang.txt", System.Text.Encoding.Default), Chr(13) & Chr(10))
+            InvComeço.Lines = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\lang.txt", System.Text.Encoding.Default), Chr(13) & Chr(10))
         Else
-            main.Show()
-            InvComeço.sp1 = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\lang.txt", System.Text.Encoding.Default), Chr(13) & Chr(10))
+            MainForm.Show()
+            InvComeço.Lines = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\lang.txt", System.Text.Encoding.Default), Chr(13) & Chr(10))
         End If
         ' Hidden rather than closed, because closing runs Application.Exit.
         Me.Hide()

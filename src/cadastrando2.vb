@@ -64,16 +64,16 @@ Public Class cadastrando2
             ComboBox2.Items.Add("Advanced")
             Button1.Text = "Continue"
         End If
-        InvComeço.sp1 = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\lang.txt", System.Text.Encoding.Default), Chr(13) & Chr(10))
+        InvComeço.Lines = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\lang.txt", System.Text.Encoding.Default), Chr(13) & Chr(10))
         ' Fewer than two lines means no emulator names after the language line; the file is then
         ' rewritten with the default list.
-        If InvComeço.sp1.Length < 2 Then
+        If InvComeço.Lines.Length < 2 Then
             Dim arquivo As New IO.StreamWriter(Application.StartupPath & "\lang.txt")
             arquivo.Write((My.Settings.Idioma & Chr(13) & Chr(10) & "Aegis" & Chr(13) & Chr(10) & "Amazon" & Chr(13) & Chr(10) & "Chaos" & Chr(13) & Chr(10) & "Cronus" & Chr(13) & Chr(10) & "eAthena" & Chr(13) & Chr(10) & "Prometheus" & Chr(13) & Chr(10) & "Venus"))
             arquivo.Close()
         End If
-        For i = 1 To InvComeço.sp1.Length - 1
-            ComboBox1.Items.Add(InvComeço.sp1(i))
+        For i = 1 To InvComeço.Lines.Length - 1
+            ComboBox1.Items.Add(InvComeço.Lines(i))
         Next
     End Sub
 
@@ -87,7 +87,7 @@ Public Class cadastrando2
         My.Settings.Emulador = ComboBox1.Text
         My.Settings.Nivel = ComboBox2.Text
         My.Settings.Nick = TextBox2.Text
-        main.Show()
+        MainForm.Show()
         ' Setting Cadastrado to 1 and saving makes cadastrando open main directly on the next run.
         My.Settings.Cadastrado = 1
         My.Settings.Save()

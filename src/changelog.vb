@@ -11,7 +11,7 @@ Public Class Changelog
     End Sub
 
     Private Sub Changelog_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Me.MdiParent = main
+        Me.MdiParent = MainForm
 
         ' Only 0 (Portuguese) and 1 (English) set captions; any other value keeps the designer
         ' text.

@@ -36,7 +36,7 @@ Public Class eventn
 
     ''' <summary>
     ''' Asks only when save = 1. On Yes, a known path is written directly, which adds no work-log
-    ''' entry, unlike save1. A Cancel answer returns before sql.Close.
+    ''' entry, unlike save1. A Cancel answer returns before QueryBuilderForm.Close.
     ''' </summary>
     Private Sub Form1_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
         If save = 1 Then
@@ -57,11 +57,11 @@ Public Class eventn
             End If
             If resposta = MsgBoxResult.Cancel Then Exit Sub
         End If
-        sql.Close()
+        QueryBuilderForm.Close()
     End Sub
     '//////////////////////////////////////////////////////////////////////////////////////////////////////////////////
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
-        MdiParent = main
+        MdiParent = MainForm
         ApplyColorSchema()
         ' bkaeble = 1 turns on timed backups. bkevent replaces the designer's 60000 and is in
         ' milliseconds. Timer.Interval rejects values below 1.
@@ -430,13 +430,13 @@ Public Class eventn
     End Sub
 
     ''' <summary>
-    ''' Closing first means Show brings up a fresh default instance of sql.
+    ''' Closing first means Show brings up a fresh default instance of QueryBuilderForm.
     ''' </summary>
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
-        sql.Close()
+        QueryBuilderForm.Close()
         WindowState = FormWindowState.Normal
 
-        sql.Show()
+        QueryBuilderForm.Show()
     End Sub
     ''' <summary>
     ''' Every change counts, including loading a file, the header and colour codes.

@@ -19,7 +19,7 @@ Public Class itemdb
     Private lala As String
     Private Sub itemdb_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The form opens inside the main MDI window.
-        MdiParent = main
+        MdiParent = MainForm
         If idioma = 0 Then
             ToolStripButton1.Text = "Salvar"
             ToolStripButton2.Text = "Criar Item"

@@ -6,7 +6,7 @@ Public Class listadb
     Dim script As String
 
     Private Sub listadb_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        MdiParent = main
+        MdiParent = MainForm
         ' Zero selects Portuguese captions and the db1 file. Any other value selects English and
         ' db2.
         If idioma = 0 Then

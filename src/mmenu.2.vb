@@ -4,7 +4,7 @@ Partial Public Class mmenu
     ''' <summary>
     ''' Chooses the label language: 0 for Portuguese, anything else for English.
     ''' </summary>
-    Private idioma As Integer
+    Private idioma As Integer = My.Settings.Idioma
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents Label56 As System.Windows.Forms.Label
     Friend WithEvents Button9 As System.Windows.Forms.Button

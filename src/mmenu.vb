@@ -17,9 +17,20 @@ Partial Public Class mmenu
     Friend WithEvents Label59 As System.Windows.Forms.Label
     Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Dim tem As Integer
+    ''' <summary>
+    ''' The new NPC's fields, read by the event and shop editors' headers.
+    ''' </summary>
+    Public nome, mapa, x, y, pos, sprite, autor, desc, versao, coments As String
+    ''' <summary>
+    ''' edits = 1 makes shopeditor reopen file2 through the shop reader.
+    ''' </summary>
+    Public file2 As String
+    Public edits As Integer
+    Public shop As StreamReader
 
     Private Sub mmenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.MdiParent = main
+        Me.MdiParent = MainForm
         If idioma = 0 Then
             Me.Text = "Menu principal"
             ' At hour 12 both this test and the next one hold; the afternoon text is assigned
@@ -63,15 +74,15 @@ Partial Public Class mmenu
         TrackBar1.Minimum = 0 : TrackBar1.Maximum = 910
     End Sub
     Private Sub TabPage3_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage3.Enter
-        InvComeço.sp1 = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\lang.txt", System.Text.Encoding.Default), vbNewLine)
+        InvComeço.Lines = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\lang.txt", System.Text.Encoding.Default), vbNewLine)
         PictureBox1.Image = Image.FromFile(Application.StartupPath & "\imgs\Coelho-1.gif")
         ' The lists are cleared first because this runs each time the tab is entered; otherwise
         ' the items would be added again.
         ComboBox1.Items.Clear() : ComboBox2.Items.Clear() : ComboBox3.Items.Clear()
         ' Index 0 of lang.txt holds the language code written on save, so the emulator list starts
         ' at index 1.
-        For contar As Integer = 1 To InvComeço.sp1.Length - 1
-            ComboBox1.Items.Add(InvComeço.sp1(contar))
+        For contar As Integer = 1 To InvComeço.Lines.Length - 1
+            ComboBox1.Items.Add(InvComeço.Lines(contar))
         Next
         If idioma = 0 Then
             ComboBox2.Items.Add("Baixo")
@@ -176,8 +187,8 @@ Partial Public Class mmenu
                     Dim cee As New StreamWriter(Application.StartupPath & "\lang.txt")
                     cee.Write(My.Settings.Idioma & vbNewLine & "Aegis" & vbNewLine & "Amazon" & vbNewLine & "Chaos" & vbNewLine & "Cronus" & vbNewLine & "Prometheus")
                     cee.Close()
-                    main.Close()
-                    main.Show() : Me.Close()
+                    MainForm.Close()
+                    MainForm.Show() : Me.Close()
                 End If
                 My.Settings.Save()
             End If
@@ -209,8 +220,8 @@ Partial Public Class mmenu
                     Dim cf As New StreamWriter(Application.StartupPath & "\lang.txt")
                     cf.Write(My.Settings.Idioma & vbNewLine & "Aegis" & vbNewLine & "Amazon" & vbNewLine & "Chaos" & vbNewLine & "Cronus" & vbNewLine & "Prometheus")
                     cf.Close()
-                    main.Close()
-                    main.Show() : Me.Close()
+                    MainForm.Close()
+                    MainForm.Show() : Me.Close()
                 End If
                 My.Settings.Save()
             End If
@@ -393,4 +404,14 @@ Partial Public Class mmenu
         TextBox8.Text = "4"
         Label11.Text = "\"
     End Sub
+
+    ''' <summary>
+    ''' Returns the chosen file, or the box's text when the dialog is cancelled.
+    ''' </summary>
+    Function ChooseFile(ByVal box As TextBox) As String
+        Dim dialog As New OpenFileDialog
+        dialog.FileName = box.Text
+        If dialog.ShowDialog() = DialogResult.OK Then Return dialog.FileName
+        Return box.Text
+    End Function
 End Class

@@ -2,6 +2,6 @@ Public Class radio
 
     Private Sub radio_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' main must have IsMdiContainer set, or this assignment throws.
-        MdiParent = main
+        MdiParent = MainForm
     End Sub
 End Class

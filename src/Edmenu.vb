@@ -1,0 +1,4 @@
+'SKELETON
+Public Class Edmenu
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,4 @@
+'SKELETON
+Public Class backimage
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,4 @@
+'SKELETON
+Public Class iteminfo
+    Inherits System.Windows.Forms.Form
+End Class

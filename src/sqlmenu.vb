@@ -1,0 +1,4 @@
+'SKELETON
+Public Class sqlmenu
+    Inherits System.Windows.Forms.Form
+End Class
