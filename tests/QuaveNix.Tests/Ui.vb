@@ -1,0 +1,104 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs test code on one UI thread with a message loop (the program's default form instances
+''' belong to the thread that made them), and answers and records the message boxes it shows.
+''' </summary>
+Friend Module Ui
+    ''' <summary>The program's default form instances (of the UI thread) and its settings.</summary>
+    Friend ReadOnly Property Forms As Global.QuaveNix.My.MyProject.MyForms
+        Get
+            Return Global.QuaveNix.My.MyProject.Forms
+        End Get
+    End Property
+
+    Friend ReadOnly Property Settings As Global.QuaveNix.My.MySettings
+        Get
+            Return Global.QuaveNix.My.MySettings.Default
+        End Get
+    End Property
+
+    ''' <summary>Texts of the message boxes answered, oldest first.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>Answers for the next message boxes; an empty queue answers Yes (OK for an OK box).</summary>
+    Public ReadOnly Answers As New Queue(Of DialogResult)
+    ''' <summary>The answer given to any other modal dialog, such as a file dialog.</summary>
+    Public DialogAnswer As DialogResult = DialogResult.Cancel
+
+    Private ReadOnly host As Control = StartHost()
+    Private ReadOnly textField As FieldInfo = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic).GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+    Private ReadOnly answered As New HashSet(Of Form)
+
+    Private Function StartHost() As Control
+        Dim ready As New ManualResetEvent(False)
+        Dim made As Control = Nothing
+        Dim thread As New Thread(Sub()
+                                     made = New Control()
+                                     made.CreateControl()
+                                     Dim handle = made.Handle
+                                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 40}
+                                     AddHandler timer.Tick, Sub() AnswerDialogs()
+                                     timer.Start()
+                                     ready.Set()
+                                     Application.Run()
+                                 End Sub)
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.IsBackground = True
+        thread.Start()
+        ready.WaitOne()
+        Return made
+    End Function
+
+    Private Sub AnswerDialogs()
+        For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not open.Modal OrElse answered.Contains(open) Then Continue For
+            answered.Add(open)
+            Dim answer = DialogAnswer
+            If textField.DeclaringType.IsInstanceOfType(open) Then
+                SyncLock Messages
+                    Messages.Add(CStr(textField.GetValue(open)))
+                    answer = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Yes)
+                End SyncLock
+            End If
+            open.BeginInvoke(Sub() open.DialogResult = answer)
+        Next
+    End Sub
+
+    ''' <summary>Runs the action on the UI thread and rethrows what it throws.</summary>
+    Public Sub Run(ByVal action As Action)
+        Dim failure As Exception = Nothing
+        host.Invoke(Sub()
+                        Try
+                            action()
+                        Catch ex As Exception
+                            failure = ex
+                        End Try
+                    End Sub)
+        If failure IsNot Nothing Then Throw New TargetInvocationException(failure.Message, failure)
+    End Sub
+
+    Public Function Run(Of T)(ByVal func As Func(Of T)) As T
+        Dim result As T
+        Run(Sub() result = func())
+        Return result
+    End Function
+
+    ''' <summary>Lets the UI thread handle what is queued for the given time.</summary>
+    Public Sub Pump(Optional ByVal milliseconds As Integer = 200)
+        Dim until = Date.Now.AddMilliseconds(milliseconds)
+        Do
+            Run(Sub() Application.DoEvents())
+            Thread.Sleep(20)
+        Loop While Date.Now < until
+    End Sub
+
+    ''' <summary>Forgets the recorded messages and queued answers.</summary>
+    Public Sub Reset()
+        SyncLock Messages
+            Messages.Clear()
+            Answers.Clear()
+        End SyncLock
+        DialogAnswer = DialogResult.Cancel
+    End Sub
+End Module
