@@ -1,11 +1,94 @@
 Imports QuaveNix
 
+''' <summary>First and later start, settings that survive a save, and the main window.</summary>
 Public Class StartTests
+    Private ReadOnly langFile As String = Ui.Run(Function() Application.StartupPath) & "/lang.txt"
+
     <Fact>
-    Public Sub StartupPathHoldsTheData()
-        Dim path = Ui.Run(Function() Application.StartupPath)
-        Assert.True(File.Exists(path & "/changelog.txt"), path)
-        Ui.Run(Sub() Forms.Changelog.Show())
-        Assert.Contains("ChangeLog", Ui.Run(Function() Forms.Changelog.ch.Text))
+    Public Sub FirstStartPicksLanguageThenProfileAndLandsInMainWindow()
+        Ui.Reset()
+        File.Delete(langFile)
+        Ui.Run(Sub()
+                   Settings.Cadastrado = 0
+                   Settings.Idioma = ""
+                   Forms.InvComeço = Nothing
+                   Forms.InvComeço.Show()
+               End Sub)
+        Assert.True(Ui.Run(Function() Forms.cadastrando.Visible))
+        Ui.Run(Sub()
+                   Forms.cadastrando.ComboBox1.SelectedItem = "English"
+                   Forms.cadastrando.Button1.PerformClick()
+               End Sub)
+        Assert.Equal("1", Settings.Idioma)
+        Assert.StartsWith("1" & vbCrLf & "Aegis", File.ReadAllText(langFile))
+
+        Dim profile = Forms.cadastrando2
+        Ui.Run(Sub()
+                   profile.TextBox1.Text = "Ana"
+                   profile.ComboBox1.SelectedIndex = 0
+                   profile.ComboBox2.SelectedIndex = 1
+               End Sub)
+        Assert.False(Ui.Run(Function() profile.Button1.Enabled))
+        Ui.Run(Sub() profile.TextBox2.Text = "ana")
+        Assert.True(Ui.Run(Function() profile.Button1.Enabled))
+        Ui.Run(Sub() profile.Button1.PerformClick())
+        Assert.Equal(1, Settings.Cadastrado)
+        Assert.Equal("Medium", Settings.Nivel)
+        Assert.EndsWith("bfiles\dbs\item_db1-1.txt", Settings.db1)
+        Assert.True(Ui.Run(Function() Forms.MainForm.Visible))
+        Ui.Run(Sub() Forms.MainForm.Hide())
+    End Sub
+
+    <Theory>
+    <InlineData("1", "1")>
+    <InlineData("x", "0")>
+    Public Sub LaterStartReadsLangFile(ByVal firstLine As String, ByVal idioma As String)
+        Ui.Reset()
+        File.WriteAllText(langFile, firstLine & vbCrLf & "Aegis")
+        Ui.Run(Sub()
+                   Settings.Cadastrado = 1
+                   Forms.InvComeço = Nothing
+                   Forms.InvComeço.Show()
+               End Sub)
+        Assert.Equal(idioma, Settings.Idioma)
+        Assert.True(Ui.Run(Function() Forms.MainForm.Visible And Forms.InvComeço.NotifyIcon1.Visible))
+        Ui.Run(Sub() Forms.MainForm.Hide())
+    End Sub
+
+    <Fact>
+    Public Sub SettingNotAssignedInThisRunSurvivesSave()
+        Dim first As New QuaveNix.My.MySettings()
+        first.bgi = "kept.jpg"
+        first.Save()
+        Dim second As New QuaveNix.My.MySettings()
+        second.Nome = "Ana"
+        second.Save()
+        Assert.Equal("kept.jpg", New QuaveNix.My.MySettings().bgi)
+        first.bgi = "stars-By Jordan.jpg"
+        first.Save()
+    End Sub
+
+    <Fact>
+    Public Sub MainWindowShowsBackgroundAndTranslatedMenusAndOnlyHidesOnClose()
+        Ui.Reset()
+        Ui.Run(Sub()
+                   Settings.Idioma = "1"
+                   Settings.bgi = "stars-By Jordan.jpg"
+                   Forms.MainForm = Nothing
+                   Forms.MainForm.Show()
+               End Sub)
+        Dim main = Forms.MainForm
+        Assert.NotNull(Ui.Run(Function() main.BackgroundImage))
+        Assert.Equal("File", Ui.Run(Function() main.ArquivoToolStripMenuItem.Text))
+        Assert.Equal("Tools", Ui.Run(Function() main.FerramentasToolStripMenuItem.Text))
+        Ui.Run(Sub() main.Close())
+        Assert.False(Ui.Run(Function() main.Visible Or main.IsDisposed))
+    End Sub
+
+    <Fact>
+    Public Sub ChangelogShowsChangelogFile()
+        Ui.Run(Sub() Forms.MainForm.ChangelogToolStripMenuItem.PerformClick())
+        Assert.StartsWith("QuaveNix - ChangeLog", Ui.Run(Function() Forms.Changelog.ch.Text))
+        Ui.Run(Sub() Forms.Changelog.Close())
     End Sub
 End Class

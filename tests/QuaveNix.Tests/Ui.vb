@@ -41,7 +41,11 @@ Friend Module Ui
                                      AddHandler timer.Tick, Sub() AnswerDialogs()
                                      timer.Start()
                                      ready.Set()
-                                     Application.Run()
+                                     ' The program's forms call Application.Exit when they close;
+                                     ' the loop starts again so the tests can go on.
+                                     Do
+                                         Application.Run()
+                                     Loop
                                  End Sub)
         thread.SetApartmentState(ApartmentState.STA)
         thread.IsBackground = True
