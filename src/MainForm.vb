@@ -147,7 +147,12 @@ Public Class MainForm
     ''' </summary>
     Public Function OpenDocument(ByVal DocName As String)
         Try
-            System.Diagnostics.Process.Start(DocName)
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                ' Mono's shell start of a document or folder never runs the desktop opener; ask it by name.
+                System.Diagnostics.Process.Start("xdg-open", """" & DocName & """")
+            Else
+                System.Diagnostics.Process.Start(DocName)
+            End If
             Return True
         Catch
             Return False
@@ -440,11 +445,11 @@ Public Class MainForm
     ''' Starting a folder path opens it in the shell's file browser.
     ''' </summary>
     Private Sub EventBackupsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EventBackupsToolStripMenuItem.Click
-        Process.Start(Application.StartupPath + "/backups/event")
+        OpenDocument(Application.StartupPath + "/backups/event")
     End Sub
 
     Private Sub ShopBackupsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShopBackupsToolStripMenuItem.Click
-        Process.Start(Application.StartupPath + "/backups/shop")
+        OpenDocument(Application.StartupPath + "/backups/shop")
     End Sub
 
     ''' <summary>
