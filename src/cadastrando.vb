@@ -4,7 +4,9 @@
 Public Class cadastrando
 
     Private Sub cadastrando_unLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.FormClosing
-        Application.Exit()
+        ' Closing while the program itself exits must not start another exit (Mono's Exit closes
+        ' every open form and has no guard against that).
+        If CType(e, FormClosingEventArgs).CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub cadastrando_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -11,7 +11,9 @@ Public Class cadastrando2
     Dim idioma = My.Settings.Idioma
 
     Private Sub cadastrando_unLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.FormClosing
-        Application.Exit()
+        ' Closing while the program itself exits must not start another exit (Mono's Exit closes
+        ' every open form and has no guard against that); a finished profile goes on to the main window.
+        If My.Settings.Cadastrado = 0 And CType(e, FormClosingEventArgs).CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub cadastrando2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
