@@ -75,7 +75,7 @@ Partial Public Class mmenu
     End Sub
     Private Sub TabPage3_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage3.Enter
         InvComeço.Lines = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\lang.txt", System.Text.Encoding.Default), vbNewLine)
-        PictureBox1.Image = Image.FromFile(Application.StartupPath & "\imgs\Coelho-1.gif")
+        PictureBox1.Image = Image.FromFile(Application.StartupPath & "/imgs/Coelho-1.gif")
         ' The lists are cleared first because this runs each time the tab is entered; otherwise
         ' the items would be added again.
         ComboBox1.Items.Clear() : ComboBox2.Items.Clear() : ComboBox3.Items.Clear()
@@ -234,7 +234,7 @@ Partial Public Class mmenu
         ' Setting the Text raises TextChanged, which loads the preview for sprite 46.
         TextBox7.Text = 46
         TrackBar1.Value = 46
-        PictureBox2.Image = Image.FromFile(Application.StartupPath & "\npc\46.gif")
+        PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/46.gif")
         RadioButton7.Checked = True
         If idioma = 0 Then
             Label6.Text = "Nome:"
@@ -295,7 +295,7 @@ Partial Public Class mmenu
         ' Sprites 104 and 111 always show the No-IMG preview, even if a file with that number
         ' exists.
         If TrackBar1.Value = 104 Or TrackBar1.Value = 111 Then
-            PictureBox2.Image = Image.FromFile(Application.StartupPath & "\npc\No-IMG.gif")
+            PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/No-IMG.gif")
         Else
             ' Values 126 to 399 jump to 700 and 401 to 699 jump back to 125, so the slider skips
             ' that whole span in either direction: dragging up past 125 lands on 700, dragging
@@ -310,12 +310,12 @@ Partial Public Class mmenu
             End If
             ' If no GIF exists for the number, the preview falls back to No-IMG, and the exit
             ' skips the load below.
-            If File.Exists(Application.StartupPath & "\npc\" & TrackBar1.Value & ".gif") = True Or File.Exists(Application.StartupPath & "\npc\" & TextBox7.Text & ".gif") = True Then
+            If File.Exists(Application.StartupPath & "/npc/" & TrackBar1.Value & ".gif") = True Or File.Exists(Application.StartupPath & "/npc/" & TextBox7.Text & ".gif") = True Then
             Else
-                PictureBox2.Image = Image.FromFile(Application.StartupPath & "\npc\No-IMG.gif")
+                PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/No-IMG.gif")
                 Exit Sub
             End If
-            PictureBox2.Image = Image.FromFile(Application.StartupPath & "\npc\" & TrackBar1.Value & ".gif")
+            PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/" & TrackBar1.Value & ".gif")
         End If
     End Sub
 
@@ -333,12 +333,12 @@ Partial Public Class mmenu
                 MsgBox("Apenas números")
                 TrackBar1.Value = 46
                 TextBox7.Text = 46
-                PictureBox2.Image = Image.FromFile(Application.StartupPath & "\npc\46.gif")
+                PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/46.gif")
             Else
                 MsgBox("Only Numbers")
                 TrackBar1.Value = 46
                 TextBox7.Text = 46
-                PictureBox2.Image = Image.FromFile(Application.StartupPath & "\npc\46.gif")
+                PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/46.gif")
             End If
         End If
         ' The same gap jumps as in the slider handler, applied to typed numbers. Each assignment
@@ -346,17 +346,17 @@ Partial Public Class mmenu
         If TextBox7.Text > 125 And TextBox7.Text < 400 Then
             TrackBar1.Value = 700
             TextBox7.Text = TrackBar1.Value
-            PictureBox2.Image = Image.FromFile(Application.StartupPath & "\npc\" & TrackBar1.Value & ".gif")
+            PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/" & TrackBar1.Value & ".gif")
         End If
         If TextBox7.Text > 400 And TextBox7.Text < 700 Then
             TrackBar1.Value = 125
             TextBox7.Text = TrackBar1.Value
-            PictureBox2.Image = Image.FromFile(Application.StartupPath & "\npc\" & TrackBar1.Value & ".gif")
+            PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/" & TrackBar1.Value & ".gif")
         End If
 
         ' While tem is 1 the preview stays on No-IMG, whatever number is typed.
         If tem = 1 Then
-            PictureBox2.Image = Image.FromFile(Application.StartupPath & "\npc\No-IMG.gif")
+            PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/No-IMG.gif")
             Exit Sub
         End If
         ' Anything typed above 906 is clamped to 910, the slider's maximum, so 907, 908 and 909
@@ -364,18 +364,18 @@ Partial Public Class mmenu
         If TrackBar1.Value > 910 Or TextBox7.Text > 906 Then
             TrackBar1.Value = 910
             TextBox7.Text = 910
-            PictureBox2.Image = Image.FromFile(Application.StartupPath & "\npc\" & TrackBar1.Value & ".gif")
+            PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/" & TrackBar1.Value & ".gif")
         Else
             ' TrackBar rejects a value outside 0 to 910 with ArgumentOutOfRangeException, so a
             ' negative number typed here raises that exception.
             TrackBar1.Value = TextBox7.Text
             If TrackBar1.Value = 104 Or TrackBar1.Value = 111 Then
-                PictureBox2.Image = Image.FromFile(Application.StartupPath & "\npc\No-IMG.gif")
+                PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/No-IMG.gif")
             Else
-                If File.Exists(Application.StartupPath & "\npc\" & TrackBar1.Value & ".gif") = True Or File.Exists(Application.StartupPath & "\npc\" & TextBox7.Text & ".gif") = True Then
-                    PictureBox2.Image = Image.FromFile(Application.StartupPath & "\npc\" & TrackBar1.Value & ".gif")
+                If File.Exists(Application.StartupPath & "/npc/" & TrackBar1.Value & ".gif") = True Or File.Exists(Application.StartupPath & "/npc/" & TextBox7.Text & ".gif") = True Then
+                    PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/" & TrackBar1.Value & ".gif")
                 Else
-                    PictureBox2.Image = Image.FromFile(Application.StartupPath & "\npc\No-IMG.gif")
+                    PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/No-IMG.gif")
                     Exit Sub
                 End If
 
@@ -388,11 +388,11 @@ Partial Public Class mmenu
         ' sprite 46.
         If tem = 0 Then
             tem = 1 : TrackBar1.Enabled = False
-            PictureBox2.Image = Image.FromFile(Application.StartupPath & "\npc\No-IMG.gif")
+            PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/No-IMG.gif")
         Else
             tem = 0 : TrackBar1.Enabled = True
             TrackBar1.Value = 46 : TextBox7.Text = 46
-            PictureBox2.Image = Image.FromFile(Application.StartupPath & "\npc\46.gif")
+            PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/46.gif")
         End If
     End Sub
 
