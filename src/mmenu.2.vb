@@ -77,7 +77,7 @@ Partial Public Class mmenu
             Label31.Text = "Skill Tree"
             Label28.Text = "Mob DB"
             Label68.Text = "Mob DB 2"
-            Label28.Text = "Pet DB"
+            Label70.Text = "Pet DB"
         Else
             Label63.Text = "Portuguese"
             Label61.Text = "Portuguese"
@@ -115,6 +115,37 @@ Partial Public Class mmenu
         TextBox12.Text = My.Settings.sdesc2
         TextBox19.Text = My.Settings.petdb1
         TextBox18.Text = My.Settings.petdb2
+    End Sub
+
+    ''' <summary>
+    ''' Writes the twenty path boxes back to the settings TabPage6_Enter reads them from.
+    ''' </summary>
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        My.Settings.desc1 = TextBox59.Text
+        My.Settings.desc2 = TextBox58.Text
+        My.Settings.name1 = TextBox57.Text
+        My.Settings.name2 = TextBox56.Text
+        My.Settings.db1 = TextBox55.Text
+        My.Settings.db2 = TextBox54.Text
+
+        My.Settings.db21 = TextBox53.Text
+        My.Settings.db22 = TextBox52.Text
+
+        My.Settings.mob1 = TextBox15.Text
+        My.Settings.mob2 = TextBox14.Text
+        My.Settings.mob21 = TextBox17.Text
+        My.Settings.mob22 = TextBox16.Text
+
+        My.Settings.skill1 = TextBox51.Text
+        My.Settings.skill2 = TextBox50.Text
+        My.Settings.stree1 = TextBox49.Text
+        My.Settings.stree2 = TextBox48.Text
+
+        My.Settings.sdesc1 = TextBox13.Text
+        My.Settings.sdesc2 = TextBox12.Text
+        My.Settings.petdb1 = TextBox19.Text
+        My.Settings.petdb2 = TextBox18.Text
+        My.Settings.Save()
     End Sub
 
     ''' <summary>

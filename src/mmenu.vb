@@ -29,6 +29,16 @@ Partial Public Class mmenu
     Public edits As Integer
     Public shop As StreamReader
 
+    ''' <summary>
+    ''' The MDI parent is set before the handle exists, so the same assignment in Load changes
+    ''' nothing. Set first in Load, Mono recreates the handle, runs Load twice and leaves the first
+    ''' window behind, whose next repaint fails once the menu is closed.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        Me.MdiParent = MainForm
+    End Sub
+
     Private Sub mmenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = MainForm
         If idioma = 0 Then
@@ -403,6 +413,40 @@ Partial Public Class mmenu
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         TextBox8.Text = "4"
         Label11.Text = "\"
+    End Sub
+
+    ''' <summary>
+    ''' The other NPC boxes keep Button2 to the same rule as the sprite box: it is enabled only
+    ''' while all seven fields are non-empty.
+    ''' </summary>
+    Private Sub NpcBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged, TextBox3.TextChanged, TextBox4.TextChanged, TextBox5.TextChanged, TextBox6.TextChanged, TextBox8.TextChanged
+        Button2.Enabled = ComboBox4.Text <> "" And TextBox3.Text <> "" And TextBox4.Text <> "" And TextBox5.Text <> "" And TextBox6.Text <> "" And TextBox7.Text <> "" And TextBox8.Text <> ""
+    End Sub
+
+    ''' <summary>
+    ''' Copies the boxes into the fields the editors read, then opens the editor of the chosen
+    ''' type: item 0 the event editor with a new header, item 1 a new shop.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        nome = TextBox3.Text : mapa = TextBox4.Text : x = TextBox5.Text : y = TextBox6.Text
+        sprite = TextBox7.Text : pos = TextBox8.Text
+        autor = TextBox9.Text : versao = TextBox10.Text : desc = TextBox11.Text : coments = TextBox20.Text
+        If ComboBox4.SelectedIndex = 0 Then
+            eventn.editando = 0
+            eventn.Show()
+        ElseIf ComboBox4.SelectedIndex = 1 Then
+            edits = 0
+            shopeditor.Show()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Clears the name, location and author boxes. The sprite and facing keep their values, as an
+    ''' empty sprite box would be answered with the "only numbers" message.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        TextBox3.Text = "" : TextBox4.Text = "" : TextBox5.Text = "" : TextBox6.Text = ""
+        TextBox9.Text = "" : TextBox10.Text = "" : TextBox11.Text = "" : TextBox20.Text = ""
     End Sub
 
     ''' <summary>
