@@ -215,6 +215,8 @@ Partial Public Class MobDatabaseForm
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' Before the window exists, as in MdiChildren.vb.
+        Me.MdiParent = MainForm
     End Sub
 
     'Form overrides dispose to clean up the component list.

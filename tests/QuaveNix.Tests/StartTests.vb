@@ -14,15 +14,17 @@ Public Class StartTests
                    Forms.InvComeço = Nothing
                    Forms.InvComeço.Show()
                End Sub)
+        Ui.Pump()
         Assert.True(Ui.Run(Function() Forms.cadastrando.Visible))
         Ui.Run(Sub()
                    Forms.cadastrando.ComboBox1.SelectedItem = "English"
                    Forms.cadastrando.Button1.PerformClick()
                End Sub)
+        Ui.Pump()
         Assert.Equal("1", Settings.Idioma)
         Assert.StartsWith("1" & vbCrLf & "Aegis", File.ReadAllText(langFile))
 
-        Dim profile = Forms.cadastrando2
+        Dim profile = Ui.Run(Function() Forms.cadastrando2)
         Ui.Run(Sub()
                    profile.TextBox1.Text = "Ana"
                    profile.ComboBox1.SelectedIndex = 0
@@ -32,6 +34,7 @@ Public Class StartTests
         Ui.Run(Sub() profile.TextBox2.Text = "ana")
         Assert.True(Ui.Run(Function() profile.Button1.Enabled))
         Ui.Run(Sub() profile.Button1.PerformClick())
+        Ui.Pump()
         Assert.Equal(1, Settings.Cadastrado)
         Assert.Equal("Medium", Settings.Nivel)
         Assert.EndsWith("bfiles\dbs\item_db1-1.txt", Settings.db1)
@@ -50,6 +53,7 @@ Public Class StartTests
                    Forms.InvComeço = Nothing
                    Forms.InvComeço.Show()
                End Sub)
+        Ui.Pump()
         Assert.Equal(idioma, Settings.Idioma)
         Assert.True(Ui.Run(Function() Forms.MainForm.Visible And Forms.InvComeço.NotifyIcon1.Visible))
         Ui.Run(Sub() Forms.MainForm.Hide())
@@ -77,7 +81,8 @@ Public Class StartTests
                    Forms.MainForm = Nothing
                    Forms.MainForm.Show()
                End Sub)
-        Dim main = Forms.MainForm
+        Ui.Pump()
+        Dim main = Ui.Run(Function() Forms.MainForm)
         Assert.NotNull(Ui.Run(Function() main.BackgroundImage))
         Assert.Equal("File", Ui.Run(Function() main.ArquivoToolStripMenuItem.Text))
         Assert.Equal("Tools", Ui.Run(Function() main.FerramentasToolStripMenuItem.Text))
@@ -87,7 +92,11 @@ Public Class StartTests
 
     <Fact>
     Public Sub ChangelogShowsChangelogFile()
-        Ui.Run(Sub() Forms.MainForm.ChangelogToolStripMenuItem.PerformClick())
+        Ui.Run(Sub()
+                   Forms.MainForm.Show()
+                   Forms.MainForm.ChangelogToolStripMenuItem.PerformClick()
+               End Sub)
+        Ui.Pump()
         Assert.StartsWith("QuaveNix - ChangeLog", Ui.Run(Function() Forms.Changelog.ch.Text))
         Ui.Run(Sub() Forms.Changelog.Close())
     End Sub

@@ -6,7 +6,8 @@ Imports System.Threading
 ''' belong to the thread that made them), and answers and records the message boxes it shows.
 ''' </summary>
 Friend Module Ui
-    ''' <summary>The program's default form instances (of the UI thread) and its settings.</summary>
+    ''' <summary>The program's default form instances and its settings; the instances belong to the
+    ''' thread that reads them, so read them inside Run.</summary>
     Friend ReadOnly Property Forms As Global.QuaveNix.My.MyProject.MyForms
         Get
             Return Global.QuaveNix.My.MyProject.Forms
