@@ -50,3 +50,10 @@ Partial Class radio
         Me.MdiParent = MainForm
     End Sub
 End Class
+
+Partial Class sqlmenu
+    Public Sub New()
+        InitializeComponent()
+        Me.MdiParent = MainForm
+    End Sub
+End Class

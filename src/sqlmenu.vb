@@ -8,9 +8,6 @@ Public Class sqlmenu
     Dim idioma As Integer = My.Settings.Idioma
 
     Private Sub sqlmenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
-        Me.MdiParent = MainForm
-
         ' 0 selects Portuguese and any other value selects English.
         If idioma = 0 Then
             Me.Text = "QuaveNix - Acesso DB MySql"
