@@ -26,8 +26,8 @@ Public Class shopeditor
 
     Private Sub shopeditor_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         MdiParent = MainForm
-        ' Mono raises Load a second time for this MDI child; the header and a reopened file are
-        ' taken only once.
+        ' Under Mono, becoming an MDI child here raises Load a second time; the header and a
+        ' reopened file are taken only once.
         If cab <> "" Then Exit Sub
         ' bksable = 1 turns on timed backups every bkshop milliseconds.
         If My.Settings.bksable = 1 Then
@@ -157,7 +157,8 @@ Public Class shopeditor
             If SaveFileDialog1.ShowDialog() <> DialogResult.OK Or SaveFileDialog1.FileName = "" Then Return Nothing
             caminho = SaveFileDialog1.FileName
         End If
-        File.WriteAllText(caminho, ShopText(), System.Text.Encoding.Default)
+        ' GetBytes writes no byte-order mark (Mono's Encoding.Default is UTF-8 with one).
+        File.WriteAllBytes(caminho, System.Text.Encoding.Default.GetBytes(ShopText()))
         logWriter.myworks(1, caminho)
         Return Nothing
     End Function
@@ -190,6 +191,6 @@ Public Class shopeditor
     ''' Named as eventn names its backups, in backups/shop, which must already exist.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
-        count += 1 : File.WriteAllText(Application.StartupPath & "/backups/shop/autoBackup0" & count & " - " & DateString & " - [" & Hour(Now) & " " & Minute(Now) & " " & Second(Now) & "].txt", ShopText(), System.Text.Encoding.Default)
+        count += 1 : File.WriteAllBytes(Application.StartupPath & "/backups/shop/autoBackup0" & count & " - " & DateString & " - [" & Hour(Now) & " " & Minute(Now) & " " & Second(Now) & "].txt", System.Text.Encoding.Default.GetBytes(ShopText()))
     End Sub
 End Class
