@@ -6,7 +6,8 @@ Imports System.Threading
 ''' belong to the thread that made them), and answers and records the message boxes it shows.
 ''' </summary>
 Friend Module Ui
-    ''' <summary>The program's default form instances (of the UI thread) and its settings.</summary>
+    ''' <summary>The program's default form instances and its settings; the instances belong to the
+    ''' thread that reads them, so read them inside Run.</summary>
     Friend ReadOnly Property Forms As Global.QuaveNix.My.MyProject.MyForms
         Get
             Return Global.QuaveNix.My.MyProject.Forms
@@ -41,7 +42,11 @@ Friend Module Ui
                                      AddHandler timer.Tick, Sub() AnswerDialogs()
                                      timer.Start()
                                      ready.Set()
-                                     Application.Run()
+                                     ' The program's forms call Application.Exit when they close;
+                                     ' the loop starts again so the tests can go on.
+                                     Do
+                                         Application.Run()
+                                     Loop
                                  End Sub)
         thread.SetApartmentState(ApartmentState.STA)
         thread.IsBackground = True
