@@ -24,11 +24,17 @@ Public Class shopeditor
     ''' </summary>
     Dim count = 0
 
+    ''' <summary>
+    ''' The MDI parent is set before the window exists, as for the other MDI children (see
+    ''' MdiChildren.vb): MainForm.OpenWorkItem shows this form without setting it.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        Me.MdiParent = MainForm
+    End Sub
+
     Private Sub shopeditor_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         MdiParent = MainForm
-        ' Under Mono, becoming an MDI child here raises Load a second time; the header and a
-        ' reopened file are taken only once.
-        If cab <> "" Then Exit Sub
         ' bksable = 1 turns on timed backups every bkshop milliseconds.
         If My.Settings.bksable = 1 Then
             Timer1.Enabled = True
