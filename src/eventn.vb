@@ -61,6 +61,8 @@ Public Class eventn
     End Sub
     '//////////////////////////////////////////////////////////////////////////////////////////////////////////////////
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        ' Mono raises Load again when MdiParent is set; the second pass would add every list twice.
+        If MdiParent IsNot Nothing Then Exit Sub
         MdiParent = MainForm
         ApplyColorSchema()
         ' bkaeble = 1 turns on timed backups. bkevent replaces the designer's 60000 and is in
