@@ -41,6 +41,8 @@ Friend Module Ui
                                      AddHandler timer.Tick, Sub() AnswerDialogs()
                                      timer.Start()
                                      ready.Set()
+                                     ' Without a handler Mono's default dialog ends this loop (e.g. on painting a disposed MDI child).
+                                     AddHandler Application.ThreadException, Sub(sender, e) Console.Error.WriteLine(e.Exception)
                                      Application.Run()
                                  End Sub)
         thread.SetApartmentState(ApartmentState.STA)
