@@ -1,0 +1,153 @@
+Imports System.Reflection
+Imports System.Linq
+Imports QuaveNix
+
+''' <summary>Event NPC editor (eventn) with its colouring control and the query builder.</summary>
+Public Class EventTests
+    Private Const NpcLine = "prontera,150,150,4" & vbTab & "script" & vbTab & "Guide" & vbTab & "100,{"
+
+    ''' <summary>Opens a new event NPC as the main menu's Create does, in English.</summary>
+    Private Shared Function OpenEditor() As eventn
+        Ui.Reset()
+        Return Ui.Run(Function()
+                          Ui.Settings.Idioma = 1
+                          Ui.Settings.bkaeble = 0
+                          Ui.Settings.Emulador = "Cronus"
+                          Dim m = Forms.mmenu
+                          m.nome = "Guide" : m.mapa = "prontera" : m.x = "150" : m.y = "150" : m.pos = "4"
+                          m.sprite = "100" : m.autor = "Ann" : m.desc = "Greets" : m.versao = "1.0" : m.coments = "none"
+                          Forms.eventn.editando = 0
+                          Forms.eventn.Show()
+                          Return Forms.eventn
+                      End Function)
+    End Function
+
+    Private Shared Sub CloseEditor(ByVal ev As eventn)
+        Ui.Answers.Enqueue(DialogResult.No)
+        Ui.Run(Sub() If Not ev.IsDisposed Then ev.Close())
+        Ui.Reset()
+    End Sub
+
+    Private Shared Function ColorAt(ByVal ev As eventn, ByVal text As String) As Integer
+        Return Ui.Run(Function()
+                          ev.TextBox1.Select(ev.TextBox1.Text.LastIndexOf(text), text.Length)
+                          Return ev.TextBox1.SelectionColor.ToArgb()
+                      End Function)
+    End Function
+
+    Private Shared Sub Raise(ByVal target As Control, ByVal name As String)
+        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub NewEventNpcHasHeaderAndColours()
+        Dim ev = OpenEditor()
+        Try
+            Dim text = Ui.Run(Function() ev.TextBox1.Text).Replace(vbCr, "")
+            Assert.Contains("// QuaveNix Script created by: Ann", text)
+            Assert.Contains("// Script compatibility: Cronus", text)
+            Assert.Contains("// Description: Greets", text)
+            Assert.Contains("// Version: 1.0", text)
+            Assert.Contains("// Comments: none", text)
+            Assert.EndsWith(NpcLine & vbLf & vbLf & vbLf & vbLf & "}", text)
+            Assert.Equal(Color.Blue.ToArgb(), ColorAt(ev, "script"))
+            Assert.Equal(Color.LimeGreen.ToArgb(), ColorAt(ev, "// Version: 1.0"))
+            Assert.Equal(Color.Black.ToArgb(), ColorAt(ev, "prontera,150"))
+            ' Text typed later is coloured too, and the caret stays after it.
+            Dim caret = Ui.Run(Function()
+                                   ev.TextBox1.Select(ev.TextBox1.Text.LastIndexOf("}"), 0)
+                                   ev.TextBox1.SelectedText = "mes ""Hi close""; // greet" & vbLf
+                                   Return ev.TextBox1.SelectionStart - ev.TextBox1.Text.LastIndexOf("}")
+                               End Function)
+            Assert.Equal(0, caret)
+            Assert.Equal(Color.Blue.ToArgb(), ColorAt(ev, "mes"))
+            Assert.Equal(Color.IndianRed.ToArgb(), ColorAt(ev, """Hi close"""))
+            Assert.Equal(Color.LimeGreen.ToArgb(), ColorAt(ev, "// greet"))
+            Assert.Equal(Color.Black.ToArgb(), ColorAt(ev, "}"))
+        Finally
+            CloseEditor(ev)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ColourCodeAndListInsertAtTheCaret()
+        Dim ev = OpenEditor()
+        Try
+            Dim text = Ui.Run(Function()
+                                  ev.TextBox1.Text = "mes ""Hello"";"
+                                  ev.TextBox1.Select(5, 5)
+                                  ev.ToolStripComboBox1.SelectedIndex = 1
+                                  Return ev.TextBox1.Text
+                              End Function)
+            Assert.Equal("mes "" ^FF0000Hello^000000 "";", text)
+            ' Each command is listed once (Mono raises Load twice for an MDI child).
+            Dim commands = Ui.Run(Function() File.ReadAllLines(Application.StartupPath & "/bfiles/event/commands.dll"))
+            Assert.Equal(commands.Length, Ui.Run(Function() ev.ListBox1.Items.Count))
+            text = Ui.Run(Function()
+                              ev.TextBox1.Text = "{}"
+                              ev.TextBox1.Select(1, 0)
+                              ev.ListBox1.SelectedItem = "close;"
+                              Raise(ev.ListBox1, "OnDoubleClick")
+                              Return ev.TextBox1.Text
+                          End Function)
+            Assert.Equal("{close;}", text)
+        Finally
+            CloseEditor(ev)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheFileAndLogsItOnce()
+        Dim log = Ui.Run(Function() Application.StartupPath & "/bfiles/work-log.txt")
+        Dim before = File.ReadAllBytes(log)
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "event-save-" & Guid.NewGuid().ToString("N") & ".txt")
+        Dim other = path.Replace(".txt", "-2.txt")
+        File.WriteAllText(log, "")
+        Dim ev = OpenEditor()
+        Try
+            Ui.Run(Sub()
+                       ev.caminho = path
+                       ev.ToolStripMenuItem2.PerformClick()
+                       ev.ToolStripMenuItem2.PerformClick()
+                       ev.caminho = other
+                       ev.ToolStripMenuItem2.PerformClick()
+                   End Sub)
+            Assert.Contains(NpcLine, File.ReadAllText(path))
+            Assert.Equal({"1%" & other & "%0", "0%" & path & "%0"}, File.ReadAllLines(log).Where(Function(l) l <> ""))
+            ' Closing with changed text asks; Yes writes it to the known path.
+            Ui.Run(Sub() ev.TextBox1.SelectedText = "end;")
+            Ui.Run(Sub() ev.Close())
+            Assert.Equal({"Do you want to save the current project ?"}, Ui.Messages)
+            Assert.Contains("end;", File.ReadAllText(other))
+        Finally
+            CloseEditor(ev)
+            File.WriteAllBytes(log, before)
+            File.Delete(path) : File.Delete(other)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub QueryBuilderSelectGoesIntoTheEditor()
+        Dim ev = OpenEditor()
+        Try
+            Dim text = Ui.Run(Function()
+                                  ev.TextBox1.Text = ""
+                                  ev.ToolStripButton3.PerformClick()
+                                  Dim q = Forms.QueryBuilderForm
+                                  q.ComboBox1.SelectedIndex = 0
+                                  q.TextBox1.Text = "char"
+                                  Raise(q.AddColumnLabel, "OnClick")
+                                  q.ListView1.Items(0).Text = "name"
+                                  Raise(q.AddConditionLabel, "OnClick")
+                                  q.ListView2.Items(0).Text = "char_id = 1"
+                                  Raise(q.AddVarLabel, "OnClick")
+                                  q.ListView3.Items(0).Text = ".@name$"
+                                  Raise(q.Button1, "OnClick") ' PerformClick needs a visible main window
+                                  Return ev.TextBox1.Text
+                              End Function)
+            Assert.Equal("query_sql ""SELECT `name` FROM `char` WHERE char_id = 1"",.@name$;", text)
+        Finally
+            CloseEditor(ev)
+        End Try
+    End Sub
+End Class
