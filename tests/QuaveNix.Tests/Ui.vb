@@ -42,6 +42,8 @@ Friend Module Ui
                                      AddHandler timer.Tick, Sub() AnswerDialogs()
                                      timer.Start()
                                      ready.Set()
+                                     ' Without a handler Mono's default dialog ends the loop (e.g. on painting a disposed MDI child).
+                                     AddHandler Application.ThreadException, Sub(sender, e) Console.Error.WriteLine(e.Exception)
                                      ' The program's forms call Application.Exit when they close;
                                      ' the loop starts again so the tests can go on.
                                      Do
