@@ -30,22 +30,15 @@ Public Class Edmenu
         End If
     End Sub
 
-    ''' <summary>
-    ''' Each editor gets its MDI parent before Show, so the same assignment in its Load changes
-    ''' nothing and Mono does not recreate its window (see New).
-    ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        itemdb.MdiParent = MainForm
         itemdb.Show()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        MobDatabaseForm.MdiParent = MainForm
         MobDatabaseForm.Show()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        converter.MdiParent = MainForm
         converter.Show()
     End Sub
 End Class

@@ -19,7 +19,6 @@ Public Class iteminfo
     ''' lines and a closing line "#".
     ''' </summary>
     Private Sub iteminfo_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        MdiParent = MainForm
         Dim arquivo As String = My.Settings.desc1
         If idioma = 0 Then
             Me.Text = "Informações do item"

@@ -425,8 +425,7 @@ Partial Public Class mmenu
 
     ''' <summary>
     ''' Copies the boxes into the fields the editors read, then opens the editor of the chosen
-    ''' type: item 0 the event editor with a new header, item 1 a new shop. The editor gets its MDI
-    ''' parent before Show, so the same assignment in its Load changes nothing (see New).
+    ''' type: item 0 the event editor with a new header, item 1 a new shop.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         nome = TextBox3.Text : mapa = TextBox4.Text : x = TextBox5.Text : y = TextBox6.Text
@@ -434,11 +433,9 @@ Partial Public Class mmenu
         autor = TextBox9.Text : versao = TextBox10.Text : desc = TextBox11.Text : coments = TextBox20.Text
         If ComboBox4.SelectedIndex = 0 Then
             eventn.editando = 0
-            eventn.MdiParent = MainForm
             eventn.Show()
         ElseIf ComboBox4.SelectedIndex = 1 Then
             edits = 0
-            shopeditor.MdiParent = MainForm
             shopeditor.Show()
         End If
     End Sub

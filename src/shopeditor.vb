@@ -34,7 +34,6 @@ Public Class shopeditor
     End Sub
 
     Private Sub shopeditor_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
-        MdiParent = MainForm
         ' bksable = 1 turns on timed backups every bkshop milliseconds.
         If My.Settings.bksable = 1 Then
             Timer1.Enabled = True

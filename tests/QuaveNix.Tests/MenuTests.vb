@@ -26,13 +26,6 @@ Public Class MenuTests
 
     <Fact>
     Public Sub CreateEventOpensTheEditorWithTheTypedHeader()
-        ' The event editor's word lists belong to its own job; blank ones stand in when missing.
-        Dim made As New List(Of String)
-        Dim madeDir = Not Directory.Exists(StartDir & "/bfiles/event")
-        Directory.CreateDirectory(StartDir & "/bfiles/event")
-        For Each name In {"scheme.zinfo", "commands.dll", "maps.dll", "atcommands.dll", "charcommands.dll"}
-            If Not File.Exists(StartDir & "/bfiles/event/" & name) Then File.WriteAllText(StartDir & "/bfiles/event/" & name, "mes") : made.Add(name)
-        Next
         Dim m = OpenMenu(0)
         Dim text = Ui.Run(Function()
                               m.TextBox3.Text = "Guarda" : m.TextBox4.Text = "prontera"
@@ -42,10 +35,6 @@ Public Class MenuTests
                           End Function)
         Ui.Answers.Enqueue(DialogResult.No)
         Ui.Run(Sub() Forms.eventn.Close())
-        For Each name In made
-            File.Delete(StartDir & "/bfiles/event/" & name)
-        Next
-        If madeDir Then Directory.Delete(StartDir & "/bfiles/event")
         Assert.Contains("prontera,150,180,4" & vbTab & "script" & vbTab & "Guarda" & vbTab & "46,{", text)
         Assert.Contains(": Ana" & vbLf, text)
     End Sub
