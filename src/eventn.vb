@@ -85,27 +85,7 @@ Public Class eventn
                 ToolStripComboBox1.Items.Add("Branco")
                 ToolStripComboBox1.Items.Add("Preto")
 
-                cab = "///////////////////////////////////////////////////" & vbCrLf &
-                "//   ___  ___   __   ___    ___  ___  __  ____ " & vbCrLf &
-                "//  (  ,)(  ,) /  \ / __)  (  _)(   \(  )(_  _)" & vbCrLf &
-                "//   ) ,\ )  \( () )\__ \   ) _) ) ) ))(   )(  " & vbCrLf &
-                "//  (___/(_)\_)\__/ (___/  (___)(___/(__) (__) " & vbCrLf &
-                "//" & vbCrLf &
-                "// ------------------------------------------------" & vbCrLf &
-                "// QuaveNix Script criado por : " & mmenu.autor & vbCrLf &
-                "// ------------------------------------------------" & vbCrLf &
-                "// Script compátivel com o emulador: " & My.Settings.Emulador & vbCrLf &
-                "// ------------------------------------------------" & vbCrLf &
-                "// Descrição: " & mmenu.desc & vbCrLf &
-                "// ------------------------------------------------" & vbCrLf &
-                "// Versão: " & mmenu.versao & vbCrLf &
-                "// ------------------------------------------------" & vbCrLf &
-                "// Comentários: " & mmenu.coments & vbCrLf &
-                "// ------------------------------------------------" & vbCrLf &
-                "///////////////////////////////////////////////////" & vbCrLf &
-                "// >> Pedimos a gentileza de manter o crédito << //" & vbCrLf &
-                "///////////////////////////////////////////////////" & vbCrLf &
-                mmenu.mapa & "," & mmenu.x & "," & mmenu.y & "," & mmenu.pos & vbTab & "script" & vbTab & mmenu.nome & vbTab & mmenu.sprite & ",{" & vbCrLf & vbCrLf
+                cab = Credits(0) & mmenu.mapa & "," & mmenu.x & "," & mmenu.y & "," & mmenu.pos & vbTab & "script" & vbTab & mmenu.nome & vbTab & mmenu.sprite & ",{" & vbCrLf & vbCrLf
                 Exit Select
 
             Case 1 'Idioma para o Inglês
@@ -131,27 +111,7 @@ Public Class eventn
                 RefazerToolStripMenuItem.Text = "Redo"
                 ApagarTudoToolStripMenuItem.Text = "Erase All"
 
-                cab = "///////////////////////////////////////////////////" & vbCrLf &
-                "//   ___  ___   __   ___    ___  ___  __  ____ " & vbCrLf &
-                "//  (  ,)(  ,) /  \ / __)  (  _)(   \(  )(_  _)" & vbCrLf &
-                "//   ) ,\ )  \( () )\__ \   ) _) ) ) ))(   )(  " & vbCrLf &
-                "//  (___/(_)\_)\__/ (___/  (___)(___/(__) (__) " & vbCrLf &
-                "//" & vbCrLf &
-                "// ------------------------------------------------" & vbCrLf &
-                "// QuaveNix Script created by: " & mmenu.autor & vbCrLf &
-                "// ------------------------------------------------" & vbCrLf &
-                "// Script compatibility: " & My.Settings.Emulador & vbCrLf &
-                "// ------------------------------------------------" & vbCrLf &
-                "// Description: " & mmenu.desc & vbCrLf &
-                "// ------------------------------------------------" & vbCrLf &
-               "// Version: " & mmenu.versao & vbCrLf &
-                "// ------------------------------------------------" & vbCrLf &
-                "// Comments: " & mmenu.coments & vbCrLf &
-                "// ------------------------------------------------" & vbCrLf &
-                "///////////////////////////////////////////////////" & vbCrLf &
-                "// >> Please keep these credits << //" & vbCrLf &
-                "///////////////////////////////////////////////////" & vbCrLf &
-                mmenu.mapa & "," & mmenu.x & "," & mmenu.y & "," & mmenu.pos & vbTab & "script" & vbTab & mmenu.nome & vbTab & mmenu.sprite & ",{" & vbCrLf & vbCrLf
+                cab = Credits(1) & mmenu.mapa & "," & mmenu.x & "," & mmenu.y & "," & mmenu.pos & vbTab & "script" & vbTab & mmenu.nome & vbTab & mmenu.sprite & ",{" & vbCrLf & vbCrLf
                 Exit Select
         End Select
 
@@ -194,6 +154,55 @@ Public Class eventn
         TextBox1.Text = ""
         TextBox1.Text = escrita
     End Sub
+    ''' <summary>
+    ''' The credit header that starts every new script: Portuguese for idioma 0, English otherwise.
+    ''' The shop editor writes it too.
+    ''' </summary>
+    Public Shared Function Credits(ByVal idioma As Integer) As String
+        If idioma = 0 Then
+            Return "///////////////////////////////////////////////////" & vbCrLf &
+            "//   ___  ___   __   ___    ___  ___  __  ____ " & vbCrLf &
+            "//  (  ,)(  ,) /  \ / __)  (  _)(   \(  )(_  _)" & vbCrLf &
+            "//   ) ,\ )  \( () )\__ \   ) _) ) ) ))(   )(  " & vbCrLf &
+            "//  (___/(_)\_)\__/ (___/  (___)(___/(__) (__) " & vbCrLf &
+            "//" & vbCrLf &
+            "// ------------------------------------------------" & vbCrLf &
+            "// QuaveNix Script criado por : " & mmenu.autor & vbCrLf &
+            "// ------------------------------------------------" & vbCrLf &
+            "// Script compátivel com o emulador: " & My.Settings.Emulador & vbCrLf &
+            "// ------------------------------------------------" & vbCrLf &
+            "// Descrição: " & mmenu.desc & vbCrLf &
+            "// ------------------------------------------------" & vbCrLf &
+            "// Versão: " & mmenu.versao & vbCrLf &
+            "// ------------------------------------------------" & vbCrLf &
+            "// Comentários: " & mmenu.coments & vbCrLf &
+            "// ------------------------------------------------" & vbCrLf &
+            "///////////////////////////////////////////////////" & vbCrLf &
+            "// >> Pedimos a gentileza de manter o crédito << //" & vbCrLf &
+            "///////////////////////////////////////////////////" & vbCrLf
+        End If
+        Return "///////////////////////////////////////////////////" & vbCrLf &
+            "//   ___  ___   __   ___    ___  ___  __  ____ " & vbCrLf &
+            "//  (  ,)(  ,) /  \ / __)  (  _)(   \(  )(_  _)" & vbCrLf &
+            "//   ) ,\ )  \( () )\__ \   ) _) ) ) ))(   )(  " & vbCrLf &
+            "//  (___/(_)\_)\__/ (___/  (___)(___/(__) (__) " & vbCrLf &
+            "//" & vbCrLf &
+            "// ------------------------------------------------" & vbCrLf &
+            "// QuaveNix Script created by: " & mmenu.autor & vbCrLf &
+            "// ------------------------------------------------" & vbCrLf &
+            "// Script compatibility: " & My.Settings.Emulador & vbCrLf &
+            "// ------------------------------------------------" & vbCrLf &
+            "// Description: " & mmenu.desc & vbCrLf &
+            "// ------------------------------------------------" & vbCrLf &
+            "// Version: " & mmenu.versao & vbCrLf &
+            "// ------------------------------------------------" & vbCrLf &
+            "// Comments: " & mmenu.coments & vbCrLf &
+            "// ------------------------------------------------" & vbCrLf &
+            "///////////////////////////////////////////////////" & vbCrLf &
+            "// >> Please keep these credits << //" & vbCrLf &
+            "///////////////////////////////////////////////////" & vbCrLf
+    End Function
+
     ''' <summary>
     ''' Builds a new colouring wrapper around TextBox1 on every call; the callers run it before each
     ''' insert or colour change. Always returns Nothing.

@@ -42,26 +42,6 @@ Public Class shopeditor
         End If
         If idioma = 0 Then
             Me.Text = "QuaveNix - Editor de Npcs de Shop"
-            cab = "///////////////////////////////////////////////////" & vbCrLf &
-            "//   ___  ___   __   ___    ___  ___  __  ____ " & vbCrLf &
-            "//  (  ,)(  ,) /  \ / __)  (  _)(   \(  )(_  _)" & vbCrLf &
-            "//   ) ,\ )  \( () )\__ \   ) _) ) ) ))(   )(  " & vbCrLf &
-            "//  (___/(_)\_)\__/ (___/  (___)(___/(__) (__) " & vbCrLf &
-            "//" & vbCrLf &
-            "// ------------------------------------------------" & vbCrLf &
-            "// QuaveNix Script criado por : " & mmenu.autor & vbCrLf &
-            "// ------------------------------------------------" & vbCrLf &
-            "// Script compátivel com o emulador: " & My.Settings.Emulador & vbCrLf &
-            "// ------------------------------------------------" & vbCrLf &
-            "// Descrição: " & mmenu.desc & vbCrLf &
-            "// ------------------------------------------------" & vbCrLf &
-            "// Versão: " & mmenu.versao & vbCrLf &
-            "// ------------------------------------------------" & vbCrLf &
-            "// Comentários: " & mmenu.coments & vbCrLf &
-            "// ------------------------------------------------" & vbCrLf &
-            "///////////////////////////////////////////////////" & vbCrLf &
-            "// >> Pedimos a gentileza de manter o crédito << //" & vbCrLf &
-            "///////////////////////////////////////////////////" & vbCrLf
         Else
             Me.Text = "QuaveNix - Shop Npc Editor"
             ToolStripButton1.Text = "Add items"
@@ -69,28 +49,8 @@ Public Class shopeditor
             ToolStripButton3.Text = "Save"
             ColumnHeader2.Text = "Name"
             ColumnHeader3.Text = "Price"
-            cab = "///////////////////////////////////////////////////" & vbCrLf &
-            "//   ___  ___   __   ___    ___  ___  __  ____ " & vbCrLf &
-            "//  (  ,)(  ,) /  \ / __)  (  _)(   \(  )(_  _)" & vbCrLf &
-            "//   ) ,\ )  \( () )\__ \   ) _) ) ) ))(   )(  " & vbCrLf &
-            "//  (___/(_)\_)\__/ (___/  (___)(___/(__) (__) " & vbCrLf &
-            "//" & vbCrLf &
-            "// ------------------------------------------------" & vbCrLf &
-            "// QuaveNix Script created by: " & mmenu.autor & vbCrLf &
-            "// ------------------------------------------------" & vbCrLf &
-            "// Script compatibility: " & My.Settings.Emulador & vbCrLf &
-            "// ------------------------------------------------" & vbCrLf &
-            "// Description: " & mmenu.desc & vbCrLf &
-            "// ------------------------------------------------" & vbCrLf &
-            "// Version: " & mmenu.versao & vbCrLf &
-            "// ------------------------------------------------" & vbCrLf &
-            "// Comments: " & mmenu.coments & vbCrLf &
-            "// ------------------------------------------------" & vbCrLf &
-            "///////////////////////////////////////////////////" & vbCrLf &
-            "// >> Please keep these credits << //" & vbCrLf &
-            "///////////////////////////////////////////////////" & vbCrLf
         End If
-        cab &= mmenu.mapa & "," & mmenu.x & "," & mmenu.y & "," & mmenu.pos & vbTab & "shop" & vbTab & mmenu.nome & vbTab & mmenu.sprite
+        cab = eventn.Credits(idioma) & mmenu.mapa & "," & mmenu.x & "," & mmenu.y & "," & mmenu.pos & vbTab & "shop" & vbTab & mmenu.nome & vbTab & mmenu.sprite
 
         If mmenu.edits = 1 Then OpenShop()
     End Sub
