@@ -1,5 +1,14 @@
-'SKELETON
+''' <summary>
+''' The monster's picture window. MobDatabaseForm sets its BackgroundImage and Size to the picture
+''' and places PictureBox1 9 px from the right edge; clicking PictureBox1 closes the window.
+''' </summary>
 Public Class MonsterInfoForm
-    Inherits System.Windows.Forms.Form
-    Friend WithEvents PictureBox1 As New System.Windows.Forms.PictureBox
+
+    Private Sub MonsterInfoForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.MdiParent = MainForm
+    End Sub
+
+    Private Sub PictureBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        Me.Close()
+    End Sub
 End Class
