@@ -94,17 +94,17 @@ Partial Public Class MobDatabaseForm
         Me.ToolStripSplitButton1.ShowDropDown()
     End Sub
 
-    Private Sub ItemDBToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemDBToolStripMenuItem.Click
+    Private Sub ItemDBToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemDBToolStripMenuItem.Click, ItemDB2ToolStripMenuItem.Click
         ' Picking the already checked database does nothing. A reload would read the file into
         ' Linha again and drop the edits held there.
-        If Me.ItemDBToolStripMenuItem.Checked = True Then Exit Sub
-        Me.ItemDBToolStripMenuItem.Checked = True
-        Me.ItemDB2ToolStripMenuItem.Checked = False
+        If sender.Checked = True Then Exit Sub
+        Me.ItemDBToolStripMenuItem.Checked = sender Is Me.ItemDBToolStripMenuItem
+        Me.ItemDB2ToolStripMenuItem.Checked = sender Is Me.ItemDB2ToolStripMenuItem
         Me.ListView1.Items.Clear()
         If idioma = 0 Then
-            DatabaseName = My.Settings.mob1
+            DatabaseName = If(sender Is Me.ItemDB2ToolStripMenuItem, My.Settings.mob21, My.Settings.mob1)
         Else
-            DatabaseName = My.Settings.mob2
+            DatabaseName = If(sender Is Me.ItemDB2ToolStripMenuItem, My.Settings.mob22, My.Settings.mob2)
         End If
         ' Lines are split on CR LF only. A file that uses bare LF endings comes back as a single
         ' line.
@@ -238,9 +238,9 @@ Skip2:
                 ' The picture is looked up by the id in column 0. If no gif exists, the
                 ' placeholder image is used.
                 If Dir(Application.StartupPath + "\mobs\" + q(0) + ".gif") = "" Then
-                    MonsterInfoForm.BackgroundImage = Bitmap.FromFile(Application.StartupPath + "\npc\No-IMG.gif")
+                    MonsterInfoForm.BackgroundImage = Bitmap.FromFile(Application.StartupPath + "/npc/No-IMG.gif")
                 Else
-                    MonsterInfoForm.BackgroundImage = Bitmap.FromFile(Application.StartupPath + "\mobs\" + TextBox1.Text + ".gif")
+                    MonsterInfoForm.BackgroundImage = Bitmap.FromFile(Application.StartupPath + "/mobs/" + TextBox1.Text + ".gif")
                 End If
                 ' The preview window takes the image size, and PictureBox1 is placed 9 px left of
                 ' the right edge. For example, a 200 px wide image gives x = 191.
@@ -271,9 +271,9 @@ skip3:
         ' line and the typed value would be lost.
         ListView1.FocusedItem.SubItems(0).Text = Me.TextBox1.Text
         If Dir(Application.StartupPath + "\mobs\" + TextBox1.Text + ".gif") = "" Then
-            MonsterInfoForm.BackgroundImage = Bitmap.FromFile(Application.StartupPath + "\npc\No-IMG.gif")
+            MonsterInfoForm.BackgroundImage = Bitmap.FromFile(Application.StartupPath + "/npc/No-IMG.gif")
         Else
-            MonsterInfoForm.BackgroundImage = Bitmap.FromFile(Application.StartupPath + "\mobs\" + TextBox1.Text + ".gif")
+            MonsterInfoForm.BackgroundImage = Bitmap.FromFile(Application.StartupPath + "/mobs/" + TextBox1.Text + ".gif")
         End If
         MonsterInfoForm.Size = New Size(MonsterInfoForm.BackgroundImage.Size.Width, MonsterInfoForm.BackgroundImage.Size.Height)
         MonsterInfoForm.PictureBox1.Location = New Point(MonsterInfoForm.Size.Width - 9, 0)
@@ -463,5 +463,40 @@ skip7:
 
     Private Sub TextBox35_keyup(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox35.KeyUp
         Me.UpdateMonsterLine(Me.TextBox35)
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        ' Linha goes back, line for line, to the file it was read from.
+        My.Computer.FileSystem.WriteAllText(DatabaseName, Join(Linha, vbCrLf), False, System.Text.Encoding.Default)
+    End Sub
+
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        ' Only shows or hides the ID and name boxes; the monster is added when they are left.
+        Dim mostra As Boolean = Not Textbox15.Available
+        Textbox15.Visible = mostra : ToolStripTextBox1.Visible = mostra
+        ToolStripLabel1.Visible = mostra : ToolStripLabel2.Visible = mostra : ToolStripSeparator2.Visible = mostra
+    End Sub
+
+    Private Sub Textbox15_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Textbox15.Leave, ToolStripTextBox1.Leave
+        ' Whichever box is left second, with both filled, adds the monster unless a line starts
+        ' with the same ID.
+        If Textbox15.Text = "" Or ToolStripTextBox1.Text = "" Then Exit Sub
+        For i As Integer = 0 To Linha.Length - 1
+            If Split(Linha(i), ",")(0) = Textbox15.Text Then
+                If idioma = 0 Then MsgBox("Ja existe um monstro com este ID") Else MsgBox("A monster exists with this ID")
+                Exit Sub
+            End If
+        Next
+        Dim meuItem As New ListViewItem(Textbox15.Text, 0)
+        meuItem.SubItems.Add(ToolStripTextBox1.Text)
+        ListView1.Items.Add(meuItem)
+        ReDim Preserve Linha(UBound(Linha) + 1)
+        ' ID, sprite name, the name twice, then "0" in fields 4 to 57, so selecting it loads.
+        Linha(UBound(Linha)) = Textbox15.Text & "," & ToolStripTextBox1.Text.ToUpper.Replace(" ", "_") & "," & ToolStripTextBox1.Text & "," & ToolStripTextBox1.Text & Replace(Space(54), " ", ",0")
+        ToolStripButton2_Click(sender, e)
+        ' Emptied boxes keep the other box's Leave from adding it again.
+        Textbox15.Text = "" : ToolStripTextBox1.Text = ""
+        ListView1.Enabled = True
+        If ListView1.Items(0).SubItems(0).Text = "Null" Then ListView1.Items(0).Remove()
     End Sub
 End Class
