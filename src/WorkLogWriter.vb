@@ -16,6 +16,8 @@ Public Class WorkLogWriter
             If str2.Length - 1 < 2 Then
                 str1(0) = "0" & "%" & local & "%" & type2 & vbNewLine & str1(0)
                 fluxoTexto = New StreamWriter(Application.StartupPath & "/bfiles/work-log.txt", False, System.Text.Encoding.Default)
+                ' The log is split on vbNewLine when read; Mono's default line end is LF.
+                fluxoTexto.NewLine = vbNewLine
                 For i As Integer = 0 To str1.Length - 1
                     fluxoTexto.WriteLine(Trim(str1(i)))
                 Next
@@ -38,6 +40,7 @@ Public Class WorkLogWriter
             lastnum = CType(str2(0), Integer) + 1
             str1(0) = lastnum & "%" & local & "%" & type2 & vbNewLine & str1(0)
             fluxoTexto = New StreamWriter(Application.StartupPath & "/bfiles/work-log.txt", False, System.Text.Encoding.Default)
+            fluxoTexto.NewLine = vbNewLine
             For i As Integer = 0 To str1.Length - 1
                 ' Blank lines are dropped when rewriting.
                 If str1(i) = "" Or str1(i) = Nothing Then Continue For

@@ -712,6 +712,8 @@ Public Class itemdb
         ' The file is overwritten in the encoding it was read with (Encoding.Default), so
         ' non-ASCII names keep the same bytes.
         Dim sw As StreamWriter = New System.IO.StreamWriter(db, False, Encoding.Default)
+        ' CR LF as the loader splits on it (Mono's default line end is LF).
+        sw.NewLine = vbCrLf
         ' This header is written only when the first line is not already this exact text, so
         ' saving a saved file does not add it again.
         If Linha(0) <> "//QuaveNix - Bizarre Telvelin Official Script Editor" Then sw.WriteLine("//QuaveNix - Bizarre Telvelin Official Script Editor")
