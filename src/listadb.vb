@@ -41,6 +41,8 @@ Public Class listadb
         ' bare LF line endings loads as a single line.
         Dim linhas() As String = Split(My.Computer.FileSystem.ReadAllText(names, System.Text.Encoding.Default), vbNewLine)
         Dim i As Integer
+        ' Mono runs Load again when MdiParent is set in it; the list is filled once.
+        ListView1.Items.Clear()
         For i = 0 To linhas.Length - 1
             ' Blank lines and lines starting with "//" are treated as comments and get no row.
             If linhas(i) = "" Or linhas(i).StartsWith("//") Then _
