@@ -138,11 +138,11 @@ Public Class converter
         If ToolStripComboBox1.Text = "Venus -> eAthena" Then
             RichTextBox1.Text = RichTextBox1.Text.Replace("dialog ", "mes ")
             RichTextBox1.Text = RichTextBox1.Text.Replace("input ", "digit ")
-            RichTextBox1.Text = RichTextBox1.Text.Replace("next;", "wait;")
-            RichTextBox1.Text = RichTextBox1.Text.Replace("getitem", "dropitem")
+            RichTextBox1.Text = RichTextBox1.Text.Replace("wait;", "next;")
+            RichTextBox1.Text = RichTextBox1.Text.Replace("dropitem", "getitem")
             RichTextBox1.Text = RichTextBox1.Text.Replace("changebase", "setbase")
             RichTextBox1.Text = RichTextBox1.Text.Replace("jobchange", "setjob")
-            RichTextBox1.Text = RichTextBox1.Text.Replace("getitem2", "additem2")
+            RichTextBox1.Text = RichTextBox1.Text.Replace("dropitem2", "getitem2")
             If idioma = 0 Then
                 MsgBox("Script Convertido !", MsgBoxStyle.Exclamation)
             Else
