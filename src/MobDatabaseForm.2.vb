@@ -24,6 +24,8 @@ Partial Public Class MobDatabaseForm
         Me.MdiParent = MainForm
         ' Only idioma 0 or 1 adds the three size entries. The load indexes ComboBox1.Items(0) to
         ' Items(2), so those entries must exist before an entry is shown.
+        ' Mono runs Load again when MdiParent is set in it; the entries are added once.
+        ComboBox1.Items.Clear()
         If idioma = 0 Then
             Me.Text = "QuaveNix - Editor de Monstro"
             TabControl1.TabPages(0).Text = "Informaçoes Basicas"

@@ -63,6 +63,7 @@ Public Class MobTests
             Ui.Run(Sub()
                        Assert.Equal("Green Slime", f.TextBox2.Text)
                        Assert.Equal("GREEN_SLIME", f.TextBox4.Text)
+                       Assert.Equal({"0 Small", "1 Medium", "2 Huge"}, f.ComboBox1.Items.Cast(Of String))
                        Assert.Equal("0 Small", f.ComboBox1.Text)
                        Assert.Equal({"7", "11", "110"}, {f.Label49.Text, f.Label50.Text, f.Label51.Text})
                        Dim pic = Forms.MonsterInfoForm
