@@ -5,6 +5,7 @@ Public Class ConverterTests
     Private Shared Function Open() As converter
         Ui.Reset()
         Return Ui.Run(Function()
+                          Forms.MainForm.Show()
                           Settings.Idioma = 1
                           Dim f = Forms.converter
                           f.Show()

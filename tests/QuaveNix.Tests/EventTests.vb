@@ -10,6 +10,7 @@ Public Class EventTests
     Private Shared Function OpenEditor() As eventn
         Ui.Reset()
         Return Ui.Run(Function()
+                          Ui.Forms.MainForm.Show()
                           Ui.Settings.Idioma = 1
                           Ui.Settings.bkaeble = 0
                           Ui.Settings.Emulador = "Cronus"

@@ -9,6 +9,7 @@ Public Class MobTests
     Private Shared Function Open(ByVal idioma As Integer, Optional ByVal db2 As Boolean = False) As MobDatabaseForm
         Ui.Reset()
         Return Ui.Run(Function()
+                          Forms.MainForm.Show()
                           Settings.Idioma = idioma
                           Settings.mob1 = dbs & "mob_db-1.txt" : Settings.mob2 = dbs & "mob_db-2.txt"
                           Settings.mob21 = dbs & "mob_db2-1.txt" : Settings.mob22 = dbs & "mob_db2-2.txt"
