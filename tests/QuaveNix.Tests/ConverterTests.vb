@@ -13,13 +13,6 @@ Public Class ConverterTests
                       End Function)
     End Function
 
-    ''' <summary>Closes the form after queued work has run (Mono stops the loop on a paint queued for a closed MDI child).</summary>
-    Private Shared Sub Close()
-        Ui.Pump(300)
-        Ui.Run(Sub() Forms.converter.Close())
-        Ui.Pump(300)
-    End Sub
-
     <Fact>
     Public Sub OpensConvertsAndSavesAScript()
         Dim file = Path.Combine(Path.GetTempPath(), "quavenix-converter-test.txt")
@@ -35,7 +28,7 @@ Public Class ConverterTests
             Ui.Run(Sub() f.SalvarToolStripMenuItem.PerformClick())
             Assert.Equal("mes ""Hello"";" & vbLf & "getitem 501,1;", IO.File.ReadAllText(file).TrimEnd())
         Finally
-            Close()
+            Ui.Close(Function() Forms.converter)
             IO.File.Delete(file)
         End Try
     End Sub
@@ -56,7 +49,7 @@ Public Class ConverterTests
                    End Sub)
             Assert.Equal(converted, Ui.Run(Function() f.RichTextBox1.Text))
         Finally
-            Close()
+            Ui.Close(Function() Forms.converter)
         End Try
     End Sub
 
@@ -70,7 +63,7 @@ Public Class ConverterTests
             Ui.Run(Sub() f.CheckBox1.Checked = True)
             Assert.True(Ui.Run(Function() f.RichTextBox1.ReadOnly))
         Finally
-            Close()
+            Ui.Close(Function() Forms.converter)
         End Try
     End Sub
 End Class

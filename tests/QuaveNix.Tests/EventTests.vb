@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Linq
 Imports QuaveNix
 
@@ -35,10 +34,6 @@ Public Class EventTests
                           Return ev.TextBox1.SelectionColor.ToArgb()
                       End Function)
     End Function
-
-    Private Shared Sub Raise(ByVal target As Control, ByVal name As String)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
-    End Sub
 
     <Fact>
     Public Sub NewEventNpcHasHeaderAndColours()
@@ -88,7 +83,7 @@ Public Class EventTests
                               ev.TextBox1.Text = "{}"
                               ev.TextBox1.Select(1, 0)
                               ev.ListBox1.SelectedItem = "close;"
-                              Raise(ev.ListBox1, "OnDoubleClick")
+                              Ui.Raise(ev.ListBox1, "OnDoubleClick")
                               Return ev.TextBox1.Text
                           End Function)
             Assert.Equal("{close;}", text)
@@ -137,13 +132,13 @@ Public Class EventTests
                                   Dim q = Forms.QueryBuilderForm
                                   q.ComboBox1.SelectedIndex = 0
                                   q.TextBox1.Text = "char"
-                                  Raise(q.AddColumnLabel, "OnClick")
+                                  Ui.Raise(q.AddColumnLabel, "OnClick")
                                   q.ListView1.Items(0).Text = "name"
-                                  Raise(q.AddConditionLabel, "OnClick")
+                                  Ui.Raise(q.AddConditionLabel, "OnClick")
                                   q.ListView2.Items(0).Text = "char_id = 1"
-                                  Raise(q.AddVarLabel, "OnClick")
+                                  Ui.Raise(q.AddVarLabel, "OnClick")
                                   q.ListView3.Items(0).Text = ".@name$"
-                                  Raise(q.Button1, "OnClick") ' PerformClick needs a visible main window
+                                  Ui.Raise(q.Button1, "OnClick") ' PerformClick needs a visible main window
                                   Return ev.TextBox1.Text
                               End Function)
             Assert.Equal("query_sql ""SELECT `name` FROM `char` WHERE char_id = 1"",.@name$;", text)

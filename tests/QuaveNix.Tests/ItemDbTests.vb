@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports QuaveNix
 
 ''' <summary>Item DB editor (itemdb) and items list (listadb), with their hand-over to shopeditor.</summary>
@@ -31,34 +30,12 @@ Public Class ItemDbTests
         Return Ui.Run(Function() list.Items.Cast(Of ListViewItem).Select(Function(r) String.Join("|", r.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))).ToArray())
     End Function
 
-    Private Shared Sub Pick(ByVal list As ListView, ByVal id As String)
-        Ui.Run(Sub()
-                   Dim row = list.Items.Cast(Of ListViewItem).First(Function(r) r.Text = id)
-                   list.SelectedItems.Clear()
-                   row.Focused = True
-                   row.Selected = True
-               End Sub)
-    End Sub
-
-    ''' <summary>Raises a protected On... event method, as the user's click or key would.</summary>
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, Optional ByVal args As EventArgs = Nothing)
-        args = If(args, EventArgs.Empty)
-        Ui.Run(Sub() target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args}))
-    End Sub
-
-    ''' <summary>Closes the form after queued work has run (Mono stops the loop on a paint queued for a closed MDI child).</summary>
-    Private Shared Sub Close(ByVal f As Form)
-        Ui.Pump(300)
-        Ui.Run(Sub() f.Close())
-        Ui.Pump(300)
-    End Sub
-
     Private Shared Sub Keep(ByVal file As String, ByVal test As Action)
         Dim saved = IO.File.ReadAllBytes(dbs & file)
         Try
             test()
         Finally
-            Close(Ui.Run(Function() Forms.itemdb))
+            Ui.Close(Function() Forms.itemdb)
             IO.File.WriteAllBytes(dbs & file, saved)
         End Try
     End Sub
@@ -68,7 +45,7 @@ Public Class ItemDbTests
         Keep("item_db1-2.txt", Sub()
             Dim f = OpenEditor(1)
             Dim before = IO.File.ReadAllLines(dbs & "item_db1-2.txt")
-            Pick(f.ListView1, "502")
+            Ui.Pick(f.ListView1, "502")
             Assert.Equal({"502", "Orange Potion", "10", "5", " itemheal rand(105,145),0; ", "", ""}, Ui.Run(Function() {f.TextBox1.Text, f.TextBox2.Text, f.TextBox3.Text, f.TextBox4.Text, f.TextBox9.Text, f.TextBox10.Text, f.TextBox11.Text}))
             Ui.Run(Sub() f.TextBox2.Text = "Big Orange Potion")
             Assert.StartsWith("502,Big_Orange_Potion,Big Orange Potion,0,10,", Ui.Run(Function() f.TextBox13.Text))
@@ -82,12 +59,12 @@ Public Class ItemDbTests
             Assert.Equal(1, after.Count(Function(l) l = Header))
             Assert.Equal(before.Where(Function(l) l <> "").Select(Function(l) l.Split(","c)(0)), after.Skip(1).Select(Function(l) l.Split(","c)(0)))
             Assert.StartsWith("502,Big_Orange_Potion,Big Orange Potion,", after(3))
-            Pick(f.ListView1, "1201")
-            Raise(f.ListView1, "OnDoubleClick")
+            Ui.Pick(f.ListView1, "1201")
+            Ui.Raise(f.ListView1, "OnDoubleClick")
             Assert.Equal({"1201", "Knife"}, Ui.Run(Function() {Forms.shopeditor.itemid, Forms.shopeditor.itemname}))
             Dim info = Ui.Run(Function() Application.OpenForms.OfType(Of iteminfo).SingleOrDefault())
             Assert.NotNull(info)
-            Close(info)
+            Ui.Close(Function() info)
         End Sub)
     End Sub
 
@@ -102,7 +79,7 @@ Public Class ItemDbTests
             Assert.Equal(count, Rows(f.ListView1).Length)
             Assert.Contains(row, Rows(f.ListView1))
         Finally
-            Close(Ui.Run(Function() Forms.itemdb))
+            Ui.Close(Function() Forms.itemdb)
         End Try
     End Sub
 
@@ -113,7 +90,7 @@ Public Class ItemDbTests
         Keep("item_db1-2.txt", Sub()
             Dim f = OpenEditor(1)
             Ui.Run(Sub() Settings.deletei = deletei)
-            Pick(f.ListView1, "501")
+            Ui.Pick(f.ListView1, "501")
             Ui.Run(Sub() f.DeleteToolStripMenuItem.PerformClick())
             Assert.DoesNotContain(Rows(f.ListView1), Function(r) r.StartsWith("501|"))
             Ui.Run(Sub() f.ToolStripButton1.PerformClick())
@@ -134,14 +111,14 @@ Public Class ItemDbTests
                        f.Textbox15.Text = "502"
                        f.ToolStripTextBox1.Text = "Other Potion"
                    End Sub)
-            Raise(f.ToolStripTextBox1, "OnLeave")
+            Ui.Raise(f.ToolStripTextBox1, "OnLeave")
             Assert.Equal({"An Item exists with this ID"}, Ui.Messages)
             Assert.Equal(4, Rows(f.ListView1).Length)
             Ui.Run(Sub() f.Textbox15.Text = "503")
-            Raise(f.Textbox15, "OnLeave")
+            Ui.Raise(f.Textbox15, "OnLeave")
             Assert.Contains("503|Other Potion", Rows(f.ListView1))
         Finally
-            Close(Ui.Run(Function() Forms.itemdb))
+            Ui.Close(Function() Forms.itemdb)
         End Try
     End Sub
 
@@ -158,16 +135,16 @@ Public Class ItemDbTests
                    End Sub)
             Assert.Equal({"501", "502", "1201", "2301"}, Rows(f.ListView1).Select(Function(r) r.Split("|"c)(0)))
             Assert.Contains("502|" & name & "|10", Rows(f.ListView1))
-            Pick(f.ListView1, "502")
-            Raise(f.ListView1, "OnClick")
+            Ui.Pick(f.ListView1, "502")
+            Ui.Raise(f.ListView1, "OnClick")
             Assert.Equal({label & name, " itemheal rand(105,145),0; "}, Ui.Run(Function() {f.Label2.Text, f.TextBox1.Text}))
-            Raise(f.ListView1, "OnDoubleClick")
-            Pick(f.ListView1, "501")
-            Raise(f.ListView1, "OnDoubleClick")
+            Ui.Raise(f.ListView1, "OnDoubleClick")
+            Ui.Pick(f.ListView1, "501")
+            Ui.Raise(f.ListView1, "OnDoubleClick")
             Assert.Equal({"502|" & name & "|10", "501|" & Rows(f.ListView1)(0).Split("|"c)(1) & "|-1"}, Rows(Ui.Run(Function() Forms.shopeditor.ListView1)))
             Assert.Equal({added, added}, Ui.Messages)
         Finally
-            Close(f)
+            Ui.Close(Function() f)
         End Try
     End Sub
 End Class

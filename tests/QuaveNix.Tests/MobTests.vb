@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports QuaveNix
 
 ''' <summary>Monster DB editor (MobDatabaseForm with its picture window MonsterInfoForm).</summary>
@@ -20,29 +19,9 @@ Public Class MobTests
                       End Function)
     End Function
 
-    Private Shared Sub Pick(ByVal f As MobDatabaseForm, ByVal id As String)
-        Ui.Run(Sub()
-                   Dim row = f.ListView1.Items.Cast(Of ListViewItem).First(Function(r) r.Text = id)
-                   f.ListView1.SelectedItems.Clear()
-                   row.Focused = True
-                   row.Selected = True
-               End Sub)
-    End Sub
-
-    ''' <summary>Raises a protected On... event method, as the user's key or click would.</summary>
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As EventArgs)
-        Ui.Run(Sub() target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args}))
-    End Sub
-
     Private Shared Sub Type(ByVal box As TextBox, ByVal text As String)
         Ui.Run(Sub() box.Text = text)
-        Raise(box, "OnKeyUp", New KeyEventArgs(Keys.A))
-    End Sub
-
-    Private Shared Sub Close()
-        Ui.Pump(300)
-        Ui.Run(Sub() Forms.MobDatabaseForm.Close())
-        Ui.Pump(300)
+        Ui.Raise(box, "OnKeyUp", New KeyEventArgs(Keys.A))
     End Sub
 
     Private Shared Sub Keep(ByVal file As String, ByVal test As Action)
@@ -50,7 +29,7 @@ Public Class MobTests
         Try
             test()
         Finally
-            Close()
+            Ui.Close(Function() Forms.MobDatabaseForm)
             IO.File.WriteAllBytes(dbs & file, saved)
         End Try
     End Sub
@@ -60,7 +39,7 @@ Public Class MobTests
         Keep("mob_db-2.txt", Sub()
             Dim f = Open(1)
             Assert.Equal({"1001", "1002", "1003"}, Ui.Run(Function() f.ListView1.Items.Cast(Of ListViewItem).Select(Function(r) r.Text).ToArray()))
-            Pick(f, "1001")
+            Ui.Pick(f.ListView1, "1001")
             Ui.Run(Sub()
                        Assert.Equal("Green Slime", f.TextBox2.Text)
                        Assert.Equal("GREEN_SLIME", f.TextBox4.Text)
@@ -78,13 +57,13 @@ Public Class MobTests
             Assert.StartsWith("1001,BLUE_SLIME,Blue Slime,Green Slime,3,", Ui.Run(Function() f.TextBox5.Text))
             Ui.Pump(300)
             Dim picture = Ui.Run(Function() Forms.MonsterInfoForm)
-            Raise(picture.PictureBox1, "OnClick", EventArgs.Empty)
+            Ui.Raise(picture.PictureBox1, "OnClick", EventArgs.Empty)
             Assert.True(Ui.Run(Function() picture.IsDisposed))
             Ui.Run(Sub() f.ToolStripButton1.PerformClick())
             Assert.Contains(vbCrLf & "1001,BLUE_SLIME,Blue Slime,Green Slime,3,60,", IO.File.ReadAllText(dbs & "mob_db-2.txt"))
-            Close()
+            Ui.Close(Function() Forms.MobDatabaseForm)
             f = Open(1)
-            Pick(f, "1001")
+            Ui.Pick(f.ListView1, "1001")
             Assert.Equal("Blue Slime", Ui.Run(Function() f.TextBox2.Text))
         End Sub)
     End Sub
@@ -97,10 +76,10 @@ Public Class MobTests
             Dim f = Open(idioma, db2:=True)
             Assert.Equal(2, Ui.Run(Function() f.ListView1.Items.Count))
             Assert.True(Ui.Run(Function() f.ItemDB2ToolStripMenuItem.Checked And Not f.ItemDBToolStripMenuItem.Checked))
-            Pick(f, id)
+            Ui.Pick(f.ListView1, id)
             Assert.Equal(name, Ui.Run(Function() f.TextBox2.Text))
         Finally
-            Close()
+            Ui.Close(Function() Forms.MobDatabaseForm)
         End Try
     End Sub
 
@@ -114,15 +93,15 @@ Public Class MobTests
                        f.Textbox15.Text = "1002"
                        f.ToolStripTextBox1.Text = "Rei Slime"
                    End Sub)
-            Raise(f.ToolStripTextBox1, "OnLeave", EventArgs.Empty)
+            Ui.Raise(f.ToolStripTextBox1, "OnLeave", EventArgs.Empty)
             Assert.Equal({"Ja existe um monstro com este ID"}, Ui.Messages)
             Assert.Equal(3, Ui.Run(Function() f.ListView1.Items.Count))
             Ui.Run(Sub() f.Textbox15.Text = "1010")
-            Raise(f.Textbox15, "OnLeave", EventArgs.Empty)
-            Raise(f.ToolStripTextBox1, "OnLeave", EventArgs.Empty)
+            Ui.Raise(f.Textbox15, "OnLeave", EventArgs.Empty)
+            Ui.Raise(f.ToolStripTextBox1, "OnLeave", EventArgs.Empty)
             Assert.Equal(4, Ui.Run(Function() f.ListView1.Items.Count))
             Assert.False(Ui.Run(Function() f.Textbox15.Available))
-            Pick(f, "1010")
+            Ui.Pick(f.ListView1, "1010")
             Assert.Equal({"REI_SLIME", "Rei Slime", "200"}, Ui.Run(Function() {f.TextBox4.Text, f.TextBox3.Text, f.Label51.Text}))
             Ui.Run(Sub() f.ToolStripButton1.PerformClick())
             Dim added = IO.File.ReadAllLines(dbs & "mob_db-1.txt").Single(Function(l) l.StartsWith("1010,"))

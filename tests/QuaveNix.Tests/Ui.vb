@@ -100,6 +100,29 @@ Friend Module Ui
         Loop While Date.Now < until
     End Sub
 
+    ''' <summary>Closes the form after queued work has run, and lets its closing run.</summary>
+    Public Sub Close(ByVal form As Func(Of Form))
+        Pump(300)
+        Run(Sub() form().Close())
+        Pump(300)
+    End Sub
+
+    ''' <summary>Raises a protected On... event method, as the user's click or key would.</summary>
+    Public Sub Raise(ByVal target As Object, ByVal method As String, Optional ByVal args As EventArgs = Nothing)
+        args = If(args, EventArgs.Empty)
+        Run(Sub() target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args}))
+    End Sub
+
+    ''' <summary>Selects and focuses the row with the given ID, as a click would.</summary>
+    Public Sub Pick(ByVal list As ListView, ByVal id As String)
+        Run(Sub()
+                Dim row = list.Items.Cast(Of ListViewItem).First(Function(r) r.Text = id)
+                list.SelectedItems.Clear()
+                row.Focused = True
+                row.Selected = True
+            End Sub)
+    End Sub
+
     ''' <summary>Forgets the recorded messages and queued answers.</summary>
     Public Sub Reset()
         SyncLock Messages
