@@ -61,15 +61,18 @@ Public Class StartTests
 
     <Fact>
     Public Sub SettingNotAssignedInThisRunSurvivesSave()
-        Dim first As New QuaveNix.My.MySettings()
-        first.bgi = "kept.jpg"
-        first.Save()
-        Dim second As New QuaveNix.My.MySettings()
-        second.Nome = "Ana"
-        second.Save()
-        Assert.Equal("kept.jpg", New QuaveNix.My.MySettings().bgi)
-        first.bgi = "stars-By Jordan.jpg"
-        first.Save()
+        ' The first save into a new settings file is where Mono wrote unassigned settings as empty.
+        ' Mono keeps the file under LocalApplicationData/<product>/<exe>_Url_<hash>/; the one just
+        ' saved is this run's.
+        Ui.Run(Sub() Settings.Save())
+        Dim userConfig = New DirectoryInfo(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)).
+            GetFiles("user.config", SearchOption.AllDirectories).OrderBy(Function(f) f.LastWriteTimeUtc).Last().FullName
+        File.Delete(userConfig)
+        Dim fresh As New QuaveNix.My.MySettings()
+        fresh.Nome = "Ana"
+        fresh.Save()
+        Assert.True(File.Exists(userConfig), userConfig)
+        Assert.Equal("stars-By Jordan.jpg", New QuaveNix.My.MySettings().bgi)
     End Sub
 
     <Fact>
