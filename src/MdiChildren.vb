@@ -1,5 +1,5 @@
-' The MDI children whose Load sets MdiParent: the parent is set here, before the window exists, so
-' the same assignment in Load changes nothing. Set first in Load, Mono recreates the window, runs
+' The MDI children: the parent is set here, before the window exists, so
+' an assignment in Load changes nothing. Set first in Load, Mono recreates the window, runs
 ' Load twice and leaves the first window behind, whose next repaint fails once the form is closed.
 
 Partial Class converter
@@ -52,6 +52,55 @@ Partial Class radio
 End Class
 
 Partial Class sqlmenu
+    Public Sub New()
+        InitializeComponent()
+        Me.MdiParent = MainForm
+    End Sub
+End Class
+
+Partial Class mmenu
+    Public Sub New()
+        InitializeComponent()
+        Me.MdiParent = MainForm
+    End Sub
+End Class
+
+Partial Class Edmenu
+    Public Sub New()
+        InitializeComponent()
+        Me.MdiParent = MainForm
+    End Sub
+End Class
+
+Partial Class tips2
+    Public Sub New()
+        InitializeComponent()
+        Me.MdiParent = MainForm
+    End Sub
+End Class
+
+Partial Class backimage
+    Public Sub New()
+        InitializeComponent()
+        Me.MdiParent = MainForm
+    End Sub
+End Class
+
+Partial Class bup
+    Public Sub New()
+        InitializeComponent()
+        Me.MdiParent = MainForm
+    End Sub
+End Class
+
+Partial Class shopeditor
+    Public Sub New()
+        InitializeComponent()
+        Me.MdiParent = MainForm
+    End Sub
+End Class
+
+Partial Class iteminfo
     Public Sub New()
         InitializeComponent()
         Me.MdiParent = MainForm

@@ -6,16 +6,6 @@ Imports System.IO
 Public Class backimage
     Dim idioma As Integer = My.Settings.Idioma
 
-    ''' <summary>
-    ''' The MDI parent is set before the handle exists. Set in Load, Mono recreates the handle, runs
-    ''' Load twice and leaves the first window behind, whose next repaint fails once the form is
-    ''' closed.
-    ''' </summary>
-    Public Sub New()
-        InitializeComponent()
-        Me.MdiParent = MainForm
-    End Sub
-
     Private Sub backimage_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' 0 selects Portuguese and any other value selects English.
         If idioma = 0 Then

@@ -6,15 +6,6 @@ Public Class iteminfo
     Dim idioma = My.Settings.Idioma
 
     ''' <summary>
-    ''' The MDI parent is set before the window exists, as for the other MDI children (see
-    ''' MdiChildren.vb); itemdb and shopeditor show this form without setting it.
-    ''' </summary>
-    Public Sub New()
-        InitializeComponent()
-        Me.MdiParent = MainForm
-    End Sub
-
-    ''' <summary>
     ''' desc1 (Portuguese) or desc2 (English) holds each description as a line "id#", the text
     ''' lines and a closing line "#".
     ''' </summary>

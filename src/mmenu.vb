@@ -29,16 +29,6 @@ Partial Public Class mmenu
     Public edits As Integer
     Public shop As StreamReader
 
-    ''' <summary>
-    ''' The MDI parent is set before the handle exists, so the same assignment in Load changes
-    ''' nothing. Set first in Load, Mono recreates the handle, runs Load twice and leaves the first
-    ''' window behind, whose next repaint fails once the menu is closed.
-    ''' </summary>
-    Public Sub New()
-        InitializeComponent()
-        Me.MdiParent = MainForm
-    End Sub
-
     Private Sub mmenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = MainForm
         If idioma = 0 Then

@@ -24,15 +24,6 @@ Public Class shopeditor
     ''' </summary>
     Dim count = 0
 
-    ''' <summary>
-    ''' The MDI parent is set before the window exists, as for the other MDI children (see
-    ''' MdiChildren.vb): MainForm.OpenWorkItem shows this form without setting it.
-    ''' </summary>
-    Public Sub New()
-        InitializeComponent()
-        Me.MdiParent = MainForm
-    End Sub
-
     Private Sub shopeditor_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         ' bksable = 1 turns on timed backups every bkshop milliseconds.
         If My.Settings.bksable = 1 Then

@@ -7,16 +7,6 @@ Public Class tips2
     Dim dicas() As String
     Dim atual As Integer
 
-    ''' <summary>
-    ''' The MDI parent is set before the handle exists. Set in Load, Mono recreates the handle, runs
-    ''' Load twice and leaves the first window behind, whose next repaint fails once the form is
-    ''' closed.
-    ''' </summary>
-    Public Sub New()
-        InitializeComponent()
-        Me.MdiParent = MainForm
-    End Sub
-
     Private Sub tips2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' 0 selects Portuguese and any other value selects English.
         If idioma = 0 Then
