@@ -27,11 +27,13 @@ Public Class MainForm
     Private Shared HWND_TOP As IntPtr = IntPtr.Zero
 
     ''' <summary>
-    ''' Closing is always cancelled, so this form is hidden rather than disposed and its menus and
+    ''' Closing is cancelled, so this form is hidden rather than disposed and its menus and
     ''' state survive. Every Me.Close in this class ends up here. Only idioma 0 and 1 get a balloon.
+    ''' Application.Exit (the tray's Close) is let through.
     ''' </summary>
     Public Sub FormClosing2(ByVal sender As Object, ByVal e As  _
-                          System.ComponentModel.CancelEventArgs) Handles Me.Closing
+                          System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
+        If CType(e, FormClosingEventArgs).CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
         e.Cancel = True
         Me.Hide()
 

@@ -94,6 +94,21 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub FileCloseOnlyHidesMainWhileTrayCloseEndsTheProgram()
+        Ui.Reset()
+        Dim main = Ui.Run(Function()
+                              Forms.MainForm.Show()
+                              Forms.MainForm.FecharToolStripMenuItem.PerformClick()
+                              Return Forms.MainForm
+                          End Function)
+        Ui.Pump()
+        Assert.False(Ui.Run(Function() main.Visible Or main.IsDisposed))
+        Ui.Run(Sub() Forms.InvComeço.FecharToolStripMenuItem.PerformClick())
+        Ui.Pump()
+        Assert.True(Ui.Run(Function() main.IsDisposed And Application.OpenForms.Count = 0))
+    End Sub
+
+    <Fact>
     Public Sub ChangelogShowsChangelogFile()
         Ui.Run(Sub()
                    Forms.MainForm.Show()
