@@ -20,7 +20,8 @@ Public Class tips2
             CheckBox1.Text = "Show at start"
             dicas = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "/bfiles/tips-en.txt", System.Text.Encoding.Default), vbCrLf)
         End If
-        ' The box starts checked, so this raises CheckedChanged only when start is 0.
+        ' The box starts unchecked, so this raises CheckedChanged only when start is not 0, which
+        ' writes the same value back.
         CheckBox1.Checked = My.Settings.start <> 0
         atual = 0
         Label1.Text = dicas(atual)

@@ -132,23 +132,29 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub TipsBoxWritesStartAndNextShowsAnotherTip()
+    Public Sub TipsBoxWritesStartOnlyWhenClickedAndNextShowsAnotherTip()
         OpenMenu(0)
         Dim old = Ui.Run(Function() Settings.start)
         Dim got = Ui.Run(Function()
+                             Settings.start = 0
+                             Forms.tips2.Close()
                              Forms.MainForm.DicasToolStripMenuItem.PerformClick()
                              Dim t = Forms.tips2
                              Dim first = t.Label1.Text
-                             t.CheckBox1.Checked = False
-                             Dim off = Settings.start
+                             Dim opened = Not t.CheckBox1.Checked And Settings.start = 0
+                             Forms.MainForm.FecharToolStripMenuItem.PerformClick()
+                             Forms.MainForm.Show()
+                             Forms.MainForm.DicasToolStripMenuItem.PerformClick()
+                             t = Forms.tips2
+                             Dim reopened = Not t.CheckBox1.Checked And Settings.start = 0
                              t.Button1.PerformClick()
                              t.CheckBox1.Checked = True
-                             Return {first <> "" And t.Label1.Text <> first, off = 0, Settings.start = 1}
+                             Return {first <> "" And t.Label1.Text <> first, opened, reopened, Settings.start = 1}
                          End Function)
         Ui.Run(Sub()
                    Forms.tips2.Close() : Settings.start = old : Settings.Save()
                End Sub)
-        Assert.Equal({True, True, True}, got)
+        Assert.Equal({True, True, True, True}, got)
     End Sub
 
     <Fact>
