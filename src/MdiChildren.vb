@@ -106,3 +106,10 @@ Partial Class iteminfo
         Me.MdiParent = MainForm
     End Sub
 End Class
+
+Partial Class MonsterInfoForm
+    Public Sub New()
+        InitializeComponent()
+        Me.MdiParent = MainForm
+    End Sub
+End Class

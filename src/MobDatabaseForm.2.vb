@@ -67,7 +67,7 @@ Partial Public Class MobDatabaseForm
             Label84.Text = "Element:"
             Label55.Text = "Of attack"
             Label54.Text = "Of Hunting"
-            Label53.Text = "Of Sight"
+            Label56.Text = "Of Sight"
             GroupBox6.Text = "Type"
             GroupBox7.Text = "Distance"
             Label58.Text = "Percent"
@@ -194,19 +194,6 @@ Skip2:
                 Me.TextBox45.Text = q(27)
                 Me.TextBox44.Text = q(28)
                 Me.TextBox43.Text = q(29)
-                If Not q(30) = "" And Not q(30) = "0" Then
-                    ' Setting Checked raises CheckedChanged, which puts "1" into TextBox18. The
-                    ' stored value must therefore be written after this line, not before.
-                    Me.CheckBox1.Checked = True
-                    Me.TextBox18.Text = q(30)
-                    Me.SplitContainer1.Panel2.Enabled = True
-                Else
-                    ' Unchecking raises CheckedChanged, which zeroes TextBox18 and TextBox71 to
-                    ' TextBox77. That is why those boxes are filled from q(31) to q(37) only after
-                    ' this block.
-                    Me.CheckBox1.Checked = False
-                    Me.SplitContainer1.Panel2.Enabled = False
-                End If
                 Me.TextBox71.Text = q(31)
                 Me.TextBox73.Text = q(32)
                 Me.TextBox72.Text = q(33)
@@ -234,6 +221,18 @@ Skip2:
                 Me.TextBox61.Text = q(55)
                 Me.TextBox70.Text = q(56)
                 Me.TextBox69.Text = q(57)
+                ' Setting Checked raises CheckedChanged, which puts "1" into TextBox18 and rewrites
+                ' the line through UpdateMonsterLine, so every box holds this monster before it.
+                If Not q(30) = "" And Not q(30) = "0" Then
+                    ' The stored value must therefore be written after this line, not before.
+                    Me.CheckBox1.Checked = True
+                    Me.TextBox18.Text = q(30)
+                    Me.SplitContainer1.Panel2.Enabled = True
+                Else
+                    ' Unchecking zeroes TextBox18 and TextBox71 to TextBox77.
+                    Me.CheckBox1.Checked = False
+                    Me.SplitContainer1.Panel2.Enabled = False
+                End If
                 Me.TextBox5.Text = Linha(conta)
                 ' The picture is looked up by the id in column 0. If no gif exists, the
                 ' placeholder image is used.
@@ -498,5 +497,17 @@ skip7:
         Textbox15.Text = "" : ToolStripTextBox1.Text = ""
         ListView1.Enabled = True
         If ListView1.Items(0).SubItems(0).Text = "Null" Then ListView1.Items(0).Remove()
+    End Sub
+
+    Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem.Click
+        ' As in itemdb: with deletem = 0 the line is kept as a comment, otherwise it is emptied.
+        For i As Integer = 0 To Linha.Length - 1
+            If Linha(i) = "" Or Linha(i).StartsWith("//") Then Continue For
+            If Split(Linha(i), ",")(0) = ListView1.FocusedItem.SubItems(0).Text Then
+                If My.Settings.deletem = 0 Then Linha(i) = "//" & Linha(i) Else Linha(i) = ""
+                ListView1.FocusedItem.Remove()
+                Exit For
+            End If
+        Next
     End Sub
 End Class

@@ -4,10 +4,6 @@
 ''' </summary>
 Public Class MonsterInfoForm
 
-    Private Sub MonsterInfoForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.MdiParent = MainForm
-    End Sub
-
     Private Sub PictureBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         Me.Close()
     End Sub

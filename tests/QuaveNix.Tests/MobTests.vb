@@ -50,6 +50,7 @@ Public Class MobTests
                        Assert.Contains(pic, Application.OpenForms.Cast(Of Form))
                        Assert.Equal(New Size(120, 100), pic.Size)
                        Assert.Equal(111, pic.PictureBox1.Left)
+                       Assert.Equal({"Race:", "Of Sight"}, {f.Label53.Text, f.Label56.Text})
                    End Sub)
             Type(f.TextBox2, "Blue Slime")
             Type(f.TextBox4, "blue slime")
@@ -65,6 +66,56 @@ Public Class MobTests
             f = Open(1)
             Ui.Pick(f.ListView1, "1001")
             Assert.Equal("Blue Slime", Ui.Run(Function() f.TextBox2.Text))
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SelectingMonstersLeavesTheirLinesAsTheyAre()
+        Keep("mob_db-2.txt", Sub()
+            Dim before = IO.File.ReadAllText(dbs & "mob_db-2.txt")
+            Dim f = Open(1)
+            For Each id In {"1001", "1003", "1002", "1003", "1001"}
+                Ui.Pick(f.ListView1, id)
+                Assert.Equal(IO.File.ReadAllLines(dbs & "mob_db-2.txt").Single(Function(l) l.StartsWith(id & ",")), Ui.Run(Function() f.TextBox5.Text))
+            Next
+            Ui.Run(Sub() f.ToolStripButton1.PerformClick())
+            Assert.Equal(before, IO.File.ReadAllText(dbs & "mob_db-2.txt"))
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PictureWindowLoadsOnceAndClosesWithoutLeavingAFormBehind()
+        Try
+            Dim f = Open(1)
+            For Each id In {"1001", "1002"}
+                Dim loads = 0
+                Dim pic = Ui.Run(Function() Forms.MonsterInfoForm)
+                Ui.Run(Sub() AddHandler pic.Load, Sub() loads += 1)
+                Ui.Pick(f.ListView1, id)
+                Ui.Pump()
+                Ui.Raise(pic.PictureBox1, "OnClick")
+                Ui.Pump()
+                Assert.Equal(1, loads)
+                Assert.DoesNotContain(Ui.Run(Function() Application.OpenForms.Cast(Of Form).ToList()), Function(o) TypeOf o Is MonsterInfoForm)
+            Next
+        Finally
+            Ui.Close(Function() Forms.MobDatabaseForm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DeleteKeepsTheLineAsACommentThatSaveWrites()
+        Keep("mob_db-1.txt", Sub()
+            Ui.Settings.deletem = 0
+            Dim f = Open(0)
+            Ui.Pick(f.ListView1, "1002")
+            Ui.Run(Sub() f.DeleteToolStripMenuItem.PerformClick())
+            Assert.Equal({"1001", "1003"}, Ui.Run(Function() f.ListView1.Items.Cast(Of ListViewItem).Select(Function(r) r.Text).ToArray()))
+            Ui.Run(Sub() f.ToolStripButton1.PerformClick())
+            Assert.Single(IO.File.ReadAllLines(dbs & "mob_db-1.txt"), Function(l) l.StartsWith("//1002,"))
+            Ui.Close(Function() Forms.MobDatabaseForm)
+            f = Open(0)
+            Assert.Equal(2, Ui.Run(Function() f.ListView1.Items.Count))
         End Sub)
     End Sub
 
