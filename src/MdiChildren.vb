@@ -34,6 +34,7 @@ Partial Class itemdb
     Public Sub New()
         InitializeComponent()
         Me.MdiParent = MainForm
+        KeepWidth(Textbox15, ToolStripTextBox1)
     End Sub
 End Class
 
@@ -113,3 +114,13 @@ Partial Class MonsterInfoForm
         Me.MdiParent = MainForm
     End Sub
 End Class
+
+Module ToolStripBoxes
+    ' Mono sizes a ToolStripTextBox to its text, so the empty ID and name boxes of the create
+    ' buttons (itemdb, MobDatabaseForm) got no width when shown; this keeps the designer's width.
+    Sub KeepWidth(ByVal ParamArray boxes() As ToolStripTextBox)
+        For Each box As ToolStripTextBox In boxes
+            box.TextBox.MinimumSize = New Size(box.Width, 0) : box.TextBox.MaximumSize = box.TextBox.MinimumSize
+        Next
+    End Sub
+End Module

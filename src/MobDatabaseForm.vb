@@ -217,6 +217,7 @@ Partial Public Class MobDatabaseForm
         InitializeComponent()
         ' Before the window exists, as in MdiChildren.vb.
         Me.MdiParent = MainForm
+        KeepWidth(Textbox15, ToolStripTextBox1)
     End Sub
 
     'Form overrides dispose to clean up the component list.

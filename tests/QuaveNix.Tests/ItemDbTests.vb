@@ -107,16 +107,15 @@ Public Class ItemDbTests
         Try
             Dim f = OpenEditor(1)
             Ui.Run(Sub() f.ToolStripButton2.PerformClick())
-            Ui.Run(Sub()
-                       f.Textbox15.Text = "502"
-                       f.ToolStripTextBox1.Text = "Other Potion"
-                   End Sub)
-            Ui.Raise(f.ToolStripTextBox1, "OnLeave")
+            Ui.TypeRightOf(f.ToolStripLabel1, "502")
+            Ui.TypeRightOf(f.ToolStripLabel2, "Other Potion")
+            Ui.Run(Sub() f.ListView1.Focus())
             Assert.Equal({"An Item exists with this ID"}, Ui.Messages)
             Assert.Equal(4, Rows(f.ListView1).Length)
-            Ui.Run(Sub() f.Textbox15.Text = "503")
-            Ui.Raise(f.Textbox15, "OnLeave")
+            Ui.TypeRightOf(f.ToolStripLabel1, "503")
+            Ui.Run(Sub() f.ListView1.Focus())
             Assert.Contains("503|Other Potion", Rows(f.ListView1))
+            Assert.False(Ui.Run(Function() f.Textbox15.TextBox.Visible Or f.ToolStripTextBox1.TextBox.Visible))
         Finally
             Ui.Close(Function() Forms.itemdb)
         End Try

@@ -123,6 +123,16 @@ Friend Module Ui
             End Sub)
     End Sub
 
+    ''' <summary>Clicks just right of a toolbar item and types, as the user fills the box that stands
+    ''' there; moving the focus on later raises the box's Leave.</summary>
+    Public Sub TypeRightOf(ByVal item As ToolStripItem, ByVal text As String)
+        Run(Sub()
+                Dim box = item.Owner.GetChildAtPoint(New Point(item.Bounds.Right + 8, item.Bounds.Top + item.Height \ 2), GetChildAtPointSkip.Invisible)
+                Assert.True(box IsNot Nothing AndAlso box.Focus(), "no box to type in right of " & item.Text)
+                box.Text = text
+            End Sub)
+    End Sub
+
     ''' <summary>Forgets the recorded messages and queued answers.</summary>
     Public Sub Reset()
         SyncLock Messages
