@@ -2,6 +2,7 @@
 ' It colours a RichTextBox whenever its text changes: whole-word keywords, double-quoted strings
 ' and line comments, with the schema read at that time.
 Imports System.Drawing
+Imports System.Reflection
 Imports System.Runtime.CompilerServices
 Imports System.Windows.Forms
 
@@ -77,7 +78,21 @@ Namespace ColorRichTextBox
                 End If
                 i = j
             End While
+            Streamline()
             box.Select(selStart, selLength)
+        End Sub
+
+        ' Mono leaves an empty style run at each end of every restyled range; one left past a line
+        ' end takes a click's caret there, and text typed there breaks the lines for SaveFile and
+        ' Undo. Mono's own Line.Streamline drops the empty runs and joins equal ones.
+        Private Sub Streamline()
+            Const Hidden = BindingFlags.NonPublic Or BindingFlags.Instance
+            Dim doc = GetType(TextBoxBase).GetField("document", Hidden).GetValue(box)
+            Dim lines = doc.GetType().GetProperty("Lines", Hidden).GetValue(doc)
+            For n = 1 To lines
+                Dim line = doc.GetType().GetMethod("GetLine", Hidden).Invoke(doc, {n})
+                line.GetType().GetMethod("Streamline", Hidden).Invoke(line, {lines})
+            Next
         End Sub
 
         Private Sub Paint(ByVal start As Integer, ByVal length As Integer, ByVal c As Color, ByVal f As Font)
