@@ -35,6 +35,14 @@ Public Class EventTests
                       End Function)
     End Function
 
+    ''' <summary>Clicks to the right of the end of the line that ends with the given text.</summary>
+    Private Shared Sub ClickPastEnd(ByVal box As RichTextBox, ByVal lineEnd As String)
+        Dim p = Ui.Run(Function() box.GetPositionFromCharIndex(box.Text.LastIndexOf(lineEnd) + lineEnd.Length))
+        Dim args As New MouseEventArgs(MouseButtons.Left, 1, p.X + 200, p.Y + 2, 0)
+        Ui.Raise(box, "OnMouseDown", args)
+        Ui.Raise(box, "OnMouseUp", args)
+    End Sub
+
     <Fact>
     Public Sub NewEventNpcHasHeaderAndColours()
         Dim ev = OpenEditor()
@@ -144,6 +152,69 @@ Public Class EventTests
             Assert.Equal("query_sql ""SELECT `name` FROM `char` WHERE char_id = 1"",.@name$;", text)
         Finally
             CloseEditor(ev)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EnterPastALineEndThenSaveWritesTheWholeScript()
+        Dim log = Ui.Run(Function() Application.StartupPath & "/bfiles/work-log.txt")
+        Dim before = File.ReadAllBytes(log)
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "event-enter-" & Guid.NewGuid().ToString("N") & ".txt")
+        Dim ev = OpenEditor()
+        Dim box = ev.TextBox1
+        Try
+            Ui.Run(Sub() box.Select(box.Text.LastIndexOf("}"), 0))
+            For Each typed In {"mes ""Hi"";", "next;", "close;"}
+                Ui.Run(Sub() box.SelectedText = typed & vbLf)
+            Next
+            ' Enter after a click to the right of "next;", then File -> Save.
+            ClickPastEnd(box, "next;")
+            Ui.Run(Sub() box.SelectedText = vbLf)
+            Dim text = Ui.Run(Function() box.Text)
+            Assert.Contains("next;" & vbLf & vbLf & "close;", text)
+            Ui.Run(Sub()
+                       ev.caminho = path
+                       ev.ToolStripMenuItem2.PerformClick()
+                   End Sub)
+            Assert.Equal(text.Replace(vbCr, ""), File.ReadAllText(path).Replace(vbCr, ""))
+        Finally
+            CloseEditor(ev)
+            File.WriteAllBytes(log, before)
+            File.Delete(path)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UndoAfterAQueryInsertDoesNotThrow()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "event-undo-" & Guid.NewGuid().ToString("N") & ".txt")
+        File.WriteAllText(path, NpcLine & vbCrLf & "mes ""Hi"";" & vbCrLf & "close;" & vbCrLf & "}" & vbCrLf)
+        Ui.Reset()
+        Dim ev = Ui.Run(Function()
+                            Ui.Forms.MainForm.Show()
+                            Ui.Settings.Idioma = 1
+                            Ui.Settings.bkaeble = 0
+                            Ui.Forms.MainForm.OpenWorkItem(path & " & 0")
+                            Return Forms.eventn
+                        End Function)
+        Dim box = ev.TextBox1
+        Try
+            ' Typed after "}", then a query from the query builder after "close;", then Undo.
+            ClickPastEnd(box, "}")
+            Ui.Run(Sub() box.SelectedText = "end;")
+            ClickPastEnd(box, "close;")
+            Ui.Run(Sub()
+                       ev.ToolStripButton3.PerformClick()
+                       Dim q = Forms.QueryBuilderForm
+                       q.ComboBox1.SelectedIndex = 0
+                       q.TextBox1.Text = "char"
+                       Ui.Raise(q.Button1, "OnClick")
+                   End Sub)
+            Assert.Contains("query_sql", Ui.Run(Function() box.Text))
+            Ui.Run(Sub() ev.VoltarToolStripMenuItem.PerformClick())
+            Assert.DoesNotContain("query_sql", Ui.Run(Function() box.Text))
+        Finally
+            CloseEditor(ev)
+            File.Delete(path)
         End Try
     End Sub
 End Class
