@@ -87,7 +87,10 @@ Namespace ColorRichTextBox
         ' Undo. Mono's own Line.Streamline drops the empty runs and joins equal ones.
         Private Sub Streamline()
             Const Hidden = BindingFlags.NonPublic Or BindingFlags.Instance
-            Dim doc = GetType(TextBoxBase).GetField("document", Hidden).GetValue(box)
+            ' .NET keeps no such document and needs no mend.
+            Dim field = GetType(TextBoxBase).GetField("document", Hidden)
+            If field Is Nothing Then Exit Sub
+            Dim doc = field.GetValue(box)
             Dim lines = doc.GetType().GetProperty("Lines", Hidden).GetValue(doc)
             For n = 1 To lines
                 Dim line = doc.GetType().GetMethod("GetLine", Hidden).Invoke(doc, {n})
