@@ -92,9 +92,10 @@ Namespace ColorRichTextBox
             If field Is Nothing Then Exit Sub
             Dim doc = field.GetValue(box)
             Dim lines = doc.GetType().GetProperty("Lines", Hidden).GetValue(doc)
+            Dim getLine = doc.GetType().GetMethod("GetLine", Hidden)
+            Dim lineStreamline = getLine.ReturnType.GetMethod("Streamline", Hidden)
             For n = 1 To lines
-                Dim line = doc.GetType().GetMethod("GetLine", Hidden).Invoke(doc, {n})
-                line.GetType().GetMethod("Streamline", Hidden).Invoke(line, {lines})
+                lineStreamline.Invoke(getLine.Invoke(doc, {n}), {lines})
             Next
         End Sub
 
