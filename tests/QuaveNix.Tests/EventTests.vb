@@ -25,6 +25,7 @@ Public Class EventTests
     Private Shared Sub CloseEditor(ByVal ev As eventn)
         Ui.Answers.Enqueue(DialogResult.No)
         Ui.Run(Sub() If Not ev.IsDisposed Then ev.Close())
+        Ui.Close(Function() Forms.mmenu)
         Ui.Reset()
     End Sub
 

@@ -60,11 +60,15 @@ Public Class ItemDbTests
             Assert.Equal(before.Where(Function(l) l <> "").Select(Function(l) l.Split(","c)(0)), after.Skip(1).Select(Function(l) l.Split(","c)(0)))
             Assert.StartsWith("502,Big_Orange_Potion,Big Orange Potion,", after(3))
             Ui.Pick(f.ListView1, "1201")
-            Ui.Raise(f.ListView1, "OnDoubleClick")
-            Assert.Equal({"1201", "Knife"}, Ui.Run(Function() {Forms.shopeditor.itemid, Forms.shopeditor.itemname}))
-            Dim info = Ui.Run(Function() Application.OpenForms.OfType(Of iteminfo).SingleOrDefault())
-            Assert.NotNull(info)
-            Ui.Close(Function() info)
+            Try
+                Ui.Raise(f.ListView1, "OnDoubleClick")
+                Assert.Equal({"1201", "Knife"}, Ui.Run(Function() {Forms.shopeditor.itemid, Forms.shopeditor.itemname}))
+                Dim info = Ui.Run(Function() Application.OpenForms.OfType(Of iteminfo).SingleOrDefault())
+                Assert.NotNull(info)
+                Ui.Close(Function() info)
+            Finally
+                Ui.Close(Function() Forms.shopeditor)
+            End Try
         End Sub)
     End Sub
 
@@ -144,6 +148,7 @@ Public Class ItemDbTests
             Assert.Equal({added, added}, Ui.Messages)
         Finally
             Ui.Close(Function() f)
+            Ui.Close(Function() Forms.shopeditor)
         End Try
     End Sub
 End Class

@@ -5,7 +5,13 @@ Imports QuaveNix
 ''' image windows, opened as the main window opens them.
 ''' </summary>
 Public Class MenuTests
+    Implements IDisposable
     Private Shared ReadOnly StartDir As String = Ui.Run(Function() Application.StartupPath)
+
+    ''' <summary>Closes the main menu each test filled, so the next test gets a new one.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Close(Function() Forms.mmenu)
+    End Sub
 
     ''' <summary>Shows the main window, then the main menu from Tools, and selects the given tab.</summary>
     Private Shared Function OpenMenu(ByVal tab As Integer) As mmenu

@@ -2,7 +2,13 @@ Imports System.Reflection
 Imports QuaveNix
 
 Public Class ShopTests
+    Implements IDisposable
     Private Shared ReadOnly WorkLog As String = Ui.Run(Function() Application.StartupPath) & "/bfiles/work-log.txt"
+
+    ''' <summary>Closes the main menu whose fields each test filled, so the next test gets a new one.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Close(Function() Forms.mmenu)
+    End Sub
 
     ''' <summary>Settings and main-menu fields of a new shop in the given language.</summary>
     Private Shared Sub NewShop(ByVal idioma As String)
