@@ -4,8 +4,8 @@ Imports QuaveNix
 Public Class ConverterTests
     Private Shared Function Open() As converter
         Ui.Reset()
+        Ui.ShowMain()
         Return Ui.Run(Function()
-                          Forms.MainForm.Show()
                           Settings.Idioma = 1
                           Dim f = Forms.converter
                           f.Show()

@@ -8,8 +8,8 @@ Public Class EventTests
     ''' <summary>Opens a new event NPC as the main menu's Create does, in English.</summary>
     Private Shared Function OpenEditor() As eventn
         Ui.Reset()
+        Ui.ShowMain()
         Return Ui.Run(Function()
-                          Ui.Forms.MainForm.Show()
                           Ui.Settings.Idioma = 1
                           Ui.Settings.bkaeble = 0
                           Ui.Settings.Emulador = "Cronus"
@@ -190,8 +190,8 @@ Public Class EventTests
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "event-undo-" & Guid.NewGuid().ToString("N") & ".txt")
         File.WriteAllText(path, NpcLine & vbCrLf & "mes ""Hi"";" & vbCrLf & "close;" & vbCrLf & "}" & vbCrLf)
         Ui.Reset()
+        Ui.ShowMain()
         Dim ev = Ui.Run(Function()
-                            Ui.Forms.MainForm.Show()
                             Ui.Settings.Idioma = 1
                             Ui.Settings.bkaeble = 0
                             Ui.Forms.MainForm.OpenWorkItem(path & " & 0")

@@ -7,8 +7,8 @@ Public Class ItemDbTests
 
     Private Shared Sub Setup(ByVal idioma As Integer)
         Ui.Reset()
+        Ui.ShowMain()
         Ui.Run(Sub()
-                   Forms.MainForm.Show()
                    Settings.Idioma = idioma
                    Settings.db1 = dbs & "item_db1-1.txt" : Settings.db2 = dbs & "item_db1-2.txt"
                    Settings.db21 = dbs & "item_db2-1.txt" : Settings.db22 = dbs & "item_db2-2.txt"

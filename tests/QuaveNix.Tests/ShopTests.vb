@@ -13,12 +13,12 @@ Public Class ShopTests
     ''' <summary>Settings and main-menu fields of a new shop in the given language.</summary>
     Private Shared Sub NewShop(ByVal idioma As String)
         Ui.Reset()
+        Ui.ShowMain()
         Ui.Run(Sub()
                    Dim bin = Application.StartupPath
                    Ui.Settings.Idioma = idioma : Ui.Settings.Emulador = "rAthena" : Ui.Settings.bksable = "0"
                    Ui.Settings.db1 = bin & "\bfiles\dbs\item_db1-1.txt" : Ui.Settings.db2 = bin & "\bfiles\dbs\item_db1-2.txt"
                    Ui.Settings.desc1 = bin & "\bfiles\desc1.txt" : Ui.Settings.desc2 = bin & "\bfiles\desc2.txt"
-                   Forms.MainForm.Show()
                    With Forms.mmenu
                        .nome = "Name" : .mapa = "prontera" : .x = "150" : .y = "160" : .pos = "4" : .sprite = "46"
                        .autor = "Author" : .desc = "Sells potions" : .versao = "1.0" : .coments = "None" : .edits = 0

@@ -25,18 +25,6 @@ Public Class SqlTests
     End Sub
 
     ''' <summary>
-    ''' Shows the main window and waits for its update check: a main window made anew (after an
-    ''' earlier test ended the program) checks at load, and the check's message box disables the
-    ''' other windows while it is open.
-    ''' </summary>
-    Private Shared Sub ShowMain()
-        Ui.Run(Sub() Forms.MainForm.Show())
-        Do While Ui.Run(Function() Forms.MainForm.BackgroundWorker1.IsBusy)
-            Ui.Pump(100)
-        Loop
-    End Sub
-
-    ''' <summary>
     ''' Opens the window inside the main window, as the main menu's MySQL tab does, fills the
     ''' connection boxes and runs the statement.
     ''' </summary>
@@ -74,7 +62,7 @@ Public Class SqlTests
     <Fact>
     Public Sub SelectFillsTheGridAndUpdateReportsRowsChanged()
         Ui.Reset()
-        ShowMain()
+        Ui.ShowMain()
         MakeTable()
         Dim idioma = Ui.Settings.Idioma
         Ui.Settings.Idioma = 0
@@ -98,7 +86,7 @@ Public Class SqlTests
     <Fact>
     Public Sub FailuresEndInTheMessageInTheChosenLanguage()
         Ui.Reset()
-        ShowMain()
+        Ui.ShowMain()
         Dim idioma = Ui.Settings.Idioma
         Ui.Settings.Idioma = 1
         Try

@@ -39,6 +39,7 @@ Public Class StartTests
         Assert.Equal("Medium", Settings.Nivel)
         Assert.EndsWith("bfiles\dbs\item_db1-1.txt", Settings.db1)
         Assert.True(Ui.Run(Function() Forms.MainForm.Visible))
+        Ui.ShowMain()
         Ui.Run(Sub() Forms.MainForm.Hide())
     End Sub
 
@@ -56,6 +57,7 @@ Public Class StartTests
         Ui.Pump()
         Assert.Equal(idioma, Settings.Idioma)
         Assert.True(Ui.Run(Function() Forms.MainForm.Visible And Forms.InvComeço.NotifyIcon1.Visible))
+        Ui.ShowMain()
         Ui.Run(Sub() Forms.MainForm.Hide())
     End Sub
 
@@ -82,9 +84,8 @@ Public Class StartTests
                    Settings.Idioma = "1"
                    Settings.bgi = "stars-By Jordan.jpg"
                    Forms.MainForm = Nothing
-                   Forms.MainForm.Show()
                End Sub)
-        Ui.Pump()
+        Ui.ShowMain()
         Dim main = Ui.Run(Function() Forms.MainForm)
         Assert.NotNull(Ui.Run(Function() main.BackgroundImage))
         Assert.Equal("File", Ui.Run(Function() main.ArquivoToolStripMenuItem.Text))
@@ -96,8 +97,8 @@ Public Class StartTests
     <Fact>
     Public Sub FileCloseOnlyHidesMainWhileTrayCloseEndsTheProgram()
         Ui.Reset()
+        Ui.ShowMain()
         Dim main = Ui.Run(Function()
-                              Forms.MainForm.Show()
                               Forms.MainForm.FecharToolStripMenuItem.PerformClick()
                               Return Forms.MainForm
                           End Function)
@@ -110,10 +111,8 @@ Public Class StartTests
 
     <Fact>
     Public Sub ChangelogShowsChangelogFile()
-        Ui.Run(Sub()
-                   Forms.MainForm.Show()
-                   Forms.MainForm.ChangelogToolStripMenuItem.PerformClick()
-               End Sub)
+        Ui.ShowMain()
+        Ui.Run(Sub() Forms.MainForm.ChangelogToolStripMenuItem.PerformClick())
         Ui.Pump()
         Assert.StartsWith("QuaveNix - ChangeLog", Ui.Run(Function() Forms.Changelog.ch.Text))
         Ui.Run(Sub() Forms.Changelog.Close())

@@ -59,7 +59,8 @@ Friend Module Ui
 
     Private Sub AnswerDialogs()
         For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not open.Modal OrElse answered.Contains(open) Then Continue For
+            ' A dialog without its window yet takes no BeginInvoke: it is answered on a later tick.
+            If Not open.Modal OrElse Not open.IsHandleCreated OrElse answered.Contains(open) Then Continue For
             answered.Add(open)
             Dim answer = DialogAnswer
             If textField.DeclaringType.IsInstanceOfType(open) Then
@@ -98,6 +99,18 @@ Friend Module Ui
             Run(Sub() Application.DoEvents())
             Thread.Sleep(20)
         Loop While Date.Now < until
+    End Sub
+
+    ''' <summary>Shows the main window and waits for the update check that a new one starts at
+    ''' load: the check's message box disables every window while it is open, and a click made
+    ''' meanwhile does nothing.</summary>
+    Public Sub ShowMain()
+        Run(Sub() Forms.MainForm.Show())
+        Dim until = Date.Now.AddSeconds(20)
+        Do While Run(Function() Forms.MainForm.BackgroundWorker1.IsBusy)
+            Assert.True(Date.Now < until, "the update check did not end")
+            Pump(100)
+        Loop
     End Sub
 
     ''' <summary>Closes the form after queued work has run, and lets its closing run.</summary>
