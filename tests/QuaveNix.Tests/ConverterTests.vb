@@ -3,8 +3,8 @@ Imports QuaveNix
 ''' <summary>Script converter: open, convert between dialects, lock text, save.</summary>
 Public Class ConverterTests
     Private Shared Function Open() As converter
-        Ui.Reset()
         Ui.ShowMain()
+        Ui.Reset()
         Return Ui.Run(Function()
                           Settings.Idioma = 1
                           Dim f = Forms.converter

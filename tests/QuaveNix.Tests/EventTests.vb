@@ -7,8 +7,8 @@ Public Class EventTests
 
     ''' <summary>Opens a new event NPC as the main menu's Create does, in English.</summary>
     Private Shared Function OpenEditor() As eventn
-        Ui.Reset()
         Ui.ShowMain()
+        Ui.Reset()
         Return Ui.Run(Function()
                           Ui.Settings.Idioma = 1
                           Ui.Settings.bkaeble = 0
@@ -189,8 +189,8 @@ Public Class EventTests
     Public Sub UndoAfterAQueryInsertDoesNotThrow()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "event-undo-" & Guid.NewGuid().ToString("N") & ".txt")
         File.WriteAllText(path, NpcLine & vbCrLf & "mes ""Hi"";" & vbCrLf & "close;" & vbCrLf & "}" & vbCrLf)
-        Ui.Reset()
         Ui.ShowMain()
+        Ui.Reset()
         Dim ev = Ui.Run(Function()
                             Ui.Settings.Idioma = 1
                             Ui.Settings.bkaeble = 0

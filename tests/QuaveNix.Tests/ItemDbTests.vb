@@ -6,8 +6,8 @@ Public Class ItemDbTests
     Private Const Header As String = "//QuaveNix - Bizarre Telvelin Official Script Editor"
 
     Private Shared Sub Setup(ByVal idioma As Integer)
-        Ui.Reset()
         Ui.ShowMain()
+        Ui.Reset()
         Ui.Run(Sub()
                    Settings.Idioma = idioma
                    Settings.db1 = dbs & "item_db1-1.txt" : Settings.db2 = dbs & "item_db1-2.txt"

@@ -15,8 +15,8 @@ Public Class MenuTests
 
     ''' <summary>Shows the main window, then the main menu from Tools, and selects the given tab.</summary>
     Private Shared Function OpenMenu(ByVal tab As Integer) As mmenu
-        Ui.Reset()
         Ui.ShowMain()
+        Ui.Reset()
         Ui.Run(Sub() Forms.MainForm.MostrarMenuToolStripMenuItem.PerformClick())
         Ui.Pump(300)
         Return Ui.Run(Function()

@@ -6,8 +6,8 @@ Public Class MobTests
 
     ''' <summary>Sets the language and the four mob files, opens the editor and loads Mob DB 1 or 2.</summary>
     Private Shared Function Open(ByVal idioma As Integer, Optional ByVal db2 As Boolean = False) As MobDatabaseForm
-        Ui.Reset()
         Ui.ShowMain()
+        Ui.Reset()
         Return Ui.Run(Function()
                           Settings.Idioma = idioma
                           Settings.mob1 = dbs & "mob_db-1.txt" : Settings.mob2 = dbs & "mob_db-2.txt"

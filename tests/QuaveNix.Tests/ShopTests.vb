@@ -12,8 +12,8 @@ Public Class ShopTests
 
     ''' <summary>Settings and main-menu fields of a new shop in the given language.</summary>
     Private Shared Sub NewShop(ByVal idioma As String)
-        Ui.Reset()
         Ui.ShowMain()
+        Ui.Reset()
         Ui.Run(Sub()
                    Dim bin = Application.StartupPath
                    Ui.Settings.Idioma = idioma : Ui.Settings.Emulador = "rAthena" : Ui.Settings.bksable = "0"

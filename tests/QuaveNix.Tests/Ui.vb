@@ -103,7 +103,7 @@ Friend Module Ui
 
     ''' <summary>Shows the main window and waits for the update check that a new one starts at
     ''' load: the check's message box disables every window while it is open, and a click made
-    ''' meanwhile does nothing.</summary>
+    ''' meanwhile does nothing. Called before Reset, the check's own message is forgotten.</summary>
     Public Sub ShowMain()
         Run(Sub() Forms.MainForm.Show())
         Dim until = Date.Now.AddSeconds(20)
