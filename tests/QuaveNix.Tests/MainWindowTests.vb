@@ -39,13 +39,9 @@ Public Class MainWindowTests
 
     ''' <summary>Shows the main window with its update check sent to the listener, and waits for the check.</summary>
     Private Shared Function ShowMain() As MainForm
-        Dim main = Ui.Run(Function()
-                              Forms.MainForm.WebClient1.Proxy = New WebProxy("http://127.0.0.1:" & port)
-                              Forms.MainForm.Show()
-                              Return Forms.MainForm
-                          End Function)
-        WaitFor(Function() Not Ui.Run(Function() main.BackgroundWorker1.IsBusy))
-        Return main
+        Ui.Run(Sub() Forms.MainForm.WebClient1.Proxy = New WebProxy("http://127.0.0.1:" & port))
+        Ui.ShowMain()
+        Return Ui.Run(Function() Forms.MainForm)
     End Function
 
     Private Shared Sub WaitFor(ByVal done As Func(Of Boolean))

@@ -61,8 +61,8 @@ Public Class SqlTests
 
     <Fact>
     Public Sub SelectFillsTheGridAndUpdateReportsRowsChanged()
-        Ui.Reset()
         Ui.ShowMain()
+        Ui.Reset()
         MakeTable()
         Dim idioma = Ui.Settings.Idioma
         Ui.Settings.Idioma = 0
@@ -85,8 +85,8 @@ Public Class SqlTests
 
     <Fact>
     Public Sub FailuresEndInTheMessageInTheChosenLanguage()
-        Ui.Reset()
         Ui.ShowMain()
+        Ui.Reset()
         Dim idioma = Ui.Settings.Idioma
         Ui.Settings.Idioma = 1
         Try
