@@ -45,10 +45,8 @@ Public Class converter
             OpenFileDialog1.Filter = "Text Files (*.txt)|*.txt|C Files (*.c)|*.c|H Files (*.h)|*.h"
         End If
 
-        OpenFileDialog1.ShowDialog()
-
-        ' The dialog result is not checked. Cancel gives an empty name only if no file was picked
-        ' before; after an earlier open, the previous name stays and that file is read again.
+        ' A cancelled dialog counts as no file, so the text in the box is kept.
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then OpenFileDialog1.FileName = ""
         If OpenFileDialog1.FileName = "" Then
             If idioma = 0 Then
                 MsgBox("Arquivo inválido")
@@ -195,8 +193,8 @@ Public Class converter
         ' Starts from the last opened path; if nothing was opened, loc is Nothing and the name
         ' field starts empty.
         SaveFileDialog1.FileName = loc
-        SaveFileDialog1.ShowDialog()
-        ' As with opening, a cancel after an earlier save keeps the old name and writes to it.
+        ' As with opening, a cancelled dialog counts as no path, so nothing is written.
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then SaveFileDialog1.FileName = ""
         If SaveFileDialog1.FileName = "" Then
             If idioma = 0 Then
                 MsgBox("Caminho Inválido")

@@ -59,9 +59,10 @@ Public Class MainForm
         Catch ex As Exception
             MsgBox("Can't Find: " & ex.Message)
             ' Me.Close is cancelled by the Closing handler, so the form is only hidden before
-            ' Application.Exit is called.
+            ' Application.Exit is called; the rest of the load is not run.
             Me.Close()
             Application.Exit()
+            Exit Sub
         End Try
 
         Me.Enabled = True

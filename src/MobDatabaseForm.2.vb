@@ -235,7 +235,8 @@ Skip2:
                 End If
                 Me.TextBox5.Text = Linha(conta)
                 ' The picture is looked up by the id in column 0. If no gif exists, the
-                ' placeholder image is used.
+                ' placeholder image is used. The one shown before is released first.
+                If MonsterInfoForm.BackgroundImage IsNot Nothing Then MonsterInfoForm.BackgroundImage.Dispose()
                 If Dir(Application.StartupPath + "\mobs\" + q(0) + ".gif") = "" Then
                     MonsterInfoForm.BackgroundImage = Bitmap.FromFile(Application.StartupPath + "/npc/No-IMG.gif")
                 Else
@@ -269,6 +270,7 @@ skip3:
         ' focused item's old text in column 0, so renaming the item first would leave no matching
         ' line and the typed value would be lost.
         ListView1.FocusedItem.SubItems(0).Text = Me.TextBox1.Text
+        If MonsterInfoForm.BackgroundImage IsNot Nothing Then MonsterInfoForm.BackgroundImage.Dispose()
         If Dir(Application.StartupPath + "\mobs\" + TextBox1.Text + ".gif") = "" Then
             MonsterInfoForm.BackgroundImage = Bitmap.FromFile(Application.StartupPath + "/npc/No-IMG.gif")
         Else
@@ -407,7 +409,6 @@ skip7:
         Else
             Me.Label17.Visible = False
             Me.TextBox18.Visible = False
-            Me.TextBox18.Text = "0"
             Me.TextBox71.Text = "0"
             Me.TextBox73.Text = "0"
             Me.TextBox72.Text = "0"
@@ -415,6 +416,8 @@ skip7:
             Me.TextBox74.Text = "0"
             Me.TextBox77.Text = "0"
             Me.TextBox76.Text = "0"
+            ' Set last, so the line it rewrites holds the zeroed fields.
+            Me.TextBox18.Text = "0"
             Me.SplitContainer1.Panel2.Enabled = False
         End If
     End Sub

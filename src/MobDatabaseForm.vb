@@ -201,7 +201,7 @@ Partial Public Class MobDatabaseForm
     ''' per line. elem0 below holds the same codes in Portuguese, so both lists must keep the same
     ''' numbers in the same order.
     ''' </summary>
-    Dim elem1 As Object = "Just add the desired values" & vbTab & "0" & vbCrLf & "Ele_Neutral" & vbTab & "0" & vbCrLf & "Ele_Water" & vbTab & "1" & vbCrLf & "Ele_Earth  2" & vbCrLf & "Ele_Fire   3" & vbCrLf & "Ele_Wind" & vbTab & "4" & vbCrLf & "Ele_Poison" & vbTab & "5" & vbCrLf & "Ele_Holy" & vbTab & "6" & vbCrLf & "Ele_Dark" & vbTab & "7" & vbCrLf & "Ele_Ghost" & vbTab & "8" & vbCrLf & "Ele_Undead" & vbTab & "9"
+    Dim elem1 As Object = "Just add the desired values" & vbCrLf & "Ele_Neutral" & vbTab & "0" & vbCrLf & "Ele_Water" & vbTab & "1" & vbCrLf & "Ele_Earth  2" & vbCrLf & "Ele_Fire   3" & vbCrLf & "Ele_Wind" & vbTab & "4" & vbCrLf & "Ele_Poison" & vbTab & "5" & vbCrLf & "Ele_Holy" & vbTab & "6" & vbCrLf & "Ele_Dark" & vbTab & "7" & vbCrLf & "Ele_Ghost" & vbTab & "8" & vbCrLf & "Ele_Undead" & vbTab & "9"
     Dim elem0 As Object = "Apenas some os valores desejados" & vbCrLf & "Ele_Neutro" & vbTab & "0" & vbCrLf & "Ele_Agua" & vbTab & "1" & vbCrLf & "Ele_Terra" & vbTab & "2" & vbCrLf & "Ele_Fogo" & vbTab & "3" & vbCrLf & "Ele_Vento" & vbTab & "4" & vbCrLf & "Ele_Veneno" & vbTab & "5" & vbCrLf & "Ele_Sagrado" & vbTab & "6" & vbCrLf & "Ele_Trevas" & vbTab & "7" & vbCrLf & "Ele_Fantasma" & vbTab & "8" & vbCrLf & "Ele_Morto-Vivo" & vbTab & "9"
     ''' <summary>
     ''' Linha is Nothing until it is assigned, so the same rule applies as for nome.

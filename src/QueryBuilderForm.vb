@@ -173,8 +173,11 @@ Public Class QueryBuilderForm
             Label8.Visible = False
 
 
-            ' Delete shows this text whatever the language setting.
+            ' Delete shows this text whatever the language setting. Its query takes no columns,
+            ' so any listed under another statement type are dropped.
             Label2.Text = "Disabled"
+            ListView1.Items.Clear()
+            Label6.Text = If(idioma = 0, "Condições", "Conditions")
         End If
 
     End Sub
@@ -267,7 +270,7 @@ Public Class QueryBuilderForm
                         End If
                         vars = vars & ListView3.Items(i).Text & ","
                     Next
-                    query = query + "" + """," + vars + ";"
+                    query = query + "" + """" + If(vars = "", "", ",") + vars + ";"
                 Else
 
                     For i = 0 To ListView1.Items.Count - 1
@@ -292,7 +295,7 @@ Public Class QueryBuilderForm
                         End If
                         vars = vars & ListView3.Items(i).Text & ","
                     Next
-                    query = query & "WHERE " + condicoes + """," + vars + ";"
+                    query = query & "WHERE " + condicoes + """" + If(vars = "", "", ",") + vars + ";"
                 End If
             Else
                 ' Each column is wrapped in backticks, so a, b becomes `a`,`b`.
@@ -314,7 +317,7 @@ Public Class QueryBuilderForm
                         End If
                         vars = vars & ListView3.Items(i).Text & ","
                     Next
-                    query = query + "" + """," + vars + ";"
+                    query = query + "" + """" + If(vars = "", "", ",") + vars + ";"
                 Else
 
                     For i = 0 To ListView2.Items.Count - 1
@@ -332,7 +335,7 @@ Public Class QueryBuilderForm
                         End If
                         vars = vars & ListView3.Items(i).Text & ","
                     Next
-                    query = query & "WHERE " + condicoes + """," + vars + ";"
+                    query = query & "WHERE " + condicoes + """" + If(vars = "", "", ",") + vars + ";"
                 End If
             End If
 

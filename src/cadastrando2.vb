@@ -68,11 +68,12 @@ Public Class cadastrando2
         End If
         InvComeço.Lines = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\lang.txt", System.Text.Encoding.Default), Chr(13) & Chr(10))
         ' Fewer than two lines means no emulator names after the language line; the file is then
-        ' rewritten with the default list.
+        ' rewritten with the default list and read again.
         If InvComeço.Lines.Length < 2 Then
             Dim arquivo As New IO.StreamWriter(Application.StartupPath & "\lang.txt")
             arquivo.Write((My.Settings.Idioma & Chr(13) & Chr(10) & "Aegis" & Chr(13) & Chr(10) & "Amazon" & Chr(13) & Chr(10) & "Chaos" & Chr(13) & Chr(10) & "Cronus" & Chr(13) & Chr(10) & "eAthena" & Chr(13) & Chr(10) & "Prometheus" & Chr(13) & Chr(10) & "Venus"))
             arquivo.Close()
+            InvComeço.Lines = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\lang.txt", System.Text.Encoding.Default), Chr(13) & Chr(10))
         End If
         For i = 1 To InvComeço.Lines.Length - 1
             ComboBox1.Items.Add(InvComeço.Lines(i))

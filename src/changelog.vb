@@ -30,7 +30,7 @@ Public Class Changelog
             Dim texto As String = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "/changelog.txt", System.Text.Encoding.Default)
             ch.Text = texto
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class

@@ -36,9 +36,11 @@ Public Class eventn
 
     ''' <summary>
     ''' Asks only when save = 1. On Yes, a known path is written directly, which adds no work-log
-    ''' entry, unlike save1. A Cancel answer returns before QueryBuilderForm.Close.
+    ''' entry, unlike save1. A Cancel answer keeps the editor open, and QueryBuilderForm too.
     ''' </summary>
-    Private Sub Form1_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
+    Private Sub Form1_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
+        ' Closing the main window only hides it, so the editor stays open and is not asked about.
+        If CType(e, FormClosingEventArgs).CloseReason = CloseReason.MdiFormClosing Then Exit Sub
         If save = 1 Then
             Dim resposta As MsgBoxResult
             Select Case idioma
@@ -55,7 +57,7 @@ Public Class eventn
                     save1()
                 End If
             End If
-            If resposta = MsgBoxResult.Cancel Then Exit Sub
+            If resposta = MsgBoxResult.Cancel Then CType(e, FormClosingEventArgs).Cancel = True : Exit Sub
         End If
         QueryBuilderForm.Close()
     End Sub
@@ -120,8 +122,8 @@ Public Class eventn
         If editando = 1 Then OpenNpcFile()
         If editando <> 1 Then TextBox1.Text = cab & vbCrLf & vbCrLf & "}"
         ' Selecting the placeholder raises SelectedIndexChanged, which applies no colour for item
-        ' 0.
-        ToolStripComboBox1.SelectedItem = ToolStripComboBox1.Items.Item(0)
+        ' 0. An untranslated editor has no colour items, so there is nothing to select.
+        If ToolStripComboBox1.Items.Count > 0 Then ToolStripComboBox1.SelectedItem = ToolStripComboBox1.Items.Item(0)
         '//////////////////////////////////////////////////////////////////////////////////////////////////////////////////
         Dim comamdos As String() = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "/bfiles/event/commands.dll", System.Text.Encoding.Default), vbCrLf)
         For i = 0 To comamdos.Length - 1

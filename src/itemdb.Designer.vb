@@ -141,6 +141,7 @@ Partial Class itemdb
         'Textbox15
         '
         Me.Textbox15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Textbox15.CharacterCasing = System.Windows.Forms.CharacterCasing.Lower
         Me.Textbox15.Name = "Textbox15"
         Me.Textbox15.Size = New System.Drawing.Size(100, 25)
         Me.Textbox15.Visible = False

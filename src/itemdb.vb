@@ -192,8 +192,8 @@ Public Class itemdb
                 Else : NumericUpDown3.Value = CInt(campos(16))
 
                 End If
-                ' Any non-empty text in field 17 checks the box, not only "1".
-                If campos(17) = "" Then
+                ' An empty field or 0 leaves the box unchecked; any other text checks it.
+                If campos(17) = "" Or campos(17) = "0" Then
                     CheckBox1.Checked = False
                 Else : CheckBox1.Checked = True
                 End If
@@ -261,11 +261,11 @@ Public Class itemdb
         For i As Integer = 0 To Linha.Length - 1
             If Linha(i) = "" Or Linha(i).StartsWith("//") Then Continue For
             Dim campos() As String = Split(Linha(i), ",")
-            ' The line is found by the ID still shown in the list, and that list ID is updated
-            ' right after. This handler runs on every key release, so the next keystroke still
-            ' finds the same line.
-            If campos(0) = ListView1.FocusedItem.SubItems(0).Text Then
-                campos(0) = TextBox1.Text
+            ' The line is found by its text shown in TextBox13, not by the ID, which another item
+            ' may share while the new ID is typed. TextBox13 is updated right after, so the next
+            ' key release still finds the same line.
+            If Linha(i) = TextBox13.Text Then
+                campos(0) = TextBox1.Text.Replace(",", "")
                 Linha(i) = ""
                 ' This is the same as joining all fields with ",", with no trailing comma. For
                 ' example, "501", "Red_Potion" and "Red Potion" give "501,Red_Potion,Red Potion".
@@ -275,9 +275,7 @@ Public Class itemdb
                     End If
                     Linha(i) += campos(x) & ","
                 Next
-                ' This must stay in step with campos(0), or the next key release would find no
-                ' line and stop updating it.
-                ListView1.FocusedItem.SubItems(0).Text = TextBox1.Text
+                ListView1.FocusedItem.SubItems(0).Text = campos(0)
                 TextBox13.Text = Linha(i)
                 Exit For
             End If
@@ -290,10 +288,10 @@ Public Class itemdb
             If Linha(i) = "" Or Linha(i).StartsWith("//") Then Continue For
             Dim campos() As String = Split(Linha(i), ",")
             If campos(0) = ListView1.FocusedItem.SubItems(0).Text Then
-                campos(2) = TextBox2.Text
+                campos(2) = TextBox2.Text.Replace(",", "")
                 ' Field 2 is the name shown in the list. Field 1 is the same text with spaces
                 ' turned into underscores. Unlike item creation, the text is not upper-cased here.
-                campos(1) = TextBox2.Text.Replace(" ", "_")
+                campos(1) = campos(2).Replace(" ", "_")
                 Linha(i) = ""
                 For x As Integer = 0 To campos.Length - 1
                     If x = campos.Length - 1 Then
@@ -301,7 +299,7 @@ Public Class itemdb
                     End If
                     Linha(i) += campos(x) & ","
                 Next
-                ListView1.FocusedItem.SubItems(1).Text = TextBox2.Text
+                ListView1.FocusedItem.SubItems(1).Text = campos(2)
                 TextBox13.Text = Linha(i)
                 Exit For
             End If
@@ -338,7 +336,7 @@ Public Class itemdb
             If Linha(i) = "" Or Linha(i).StartsWith("//") Then Continue For
             Dim campos() As String = Split(Linha(i), ",")
             If campos(0) = ListView1.FocusedItem.SubItems(0).Text Then
-                campos(4) = TextBox3.Text
+                campos(4) = TextBox3.Text.Replace(",", "")
                 Linha(i) = ""
                 For x As Integer = 0 To campos.Length - 1
                     If x = campos.Length - 1 Then
@@ -357,7 +355,7 @@ Public Class itemdb
             If Linha(i) = "" Or Linha(i).StartsWith("//") Then Continue For
             Dim campos() As String = Split(Linha(i), ",")
             If campos(0) = ListView1.FocusedItem.SubItems(0).Text Then
-                campos(5) = TextBox4.Text
+                campos(5) = TextBox4.Text.Replace(",", "")
                 Linha(i) = ""
                 For x As Integer = 0 To campos.Length - 1
                     If x = campos.Length - 1 Then
@@ -376,7 +374,7 @@ Public Class itemdb
             If Linha(i) = "" Or Linha(i).StartsWith("//") Then Continue For
             Dim campos() As String = Split(Linha(i), ",")
             If campos(0) = ListView1.FocusedItem.SubItems(0).Text Then
-                campos(6) = TextBox5.Text
+                campos(6) = TextBox5.Text.Replace(",", "")
                 Linha(i) = ""
                 For x As Integer = 0 To campos.Length - 1
                     If x = campos.Length - 1 Then
@@ -395,7 +393,7 @@ Public Class itemdb
             If Linha(i) = "" Or Linha(i).StartsWith("//") Then Continue For
             Dim campos() As String = Split(Linha(i), ",")
             If campos(0) = ListView1.FocusedItem.SubItems(0).Text Then
-                campos(7) = TextBox6.Text
+                campos(7) = TextBox6.Text.Replace(",", "")
                 Linha(i) = ""
                 For x As Integer = 0 To campos.Length - 1
                     If x = campos.Length - 1 Then
@@ -414,7 +412,7 @@ Public Class itemdb
             If Linha(i) = "" Or Linha(i).StartsWith("//") Then Continue For
             Dim campos() As String = Split(Linha(i), ",")
             If campos(0) = ListView1.FocusedItem.SubItems(0).Text Then
-                campos(8) = TextBox7.Text
+                campos(8) = TextBox7.Text.Replace(",", "")
                 Linha(i) = ""
                 For x As Integer = 0 To campos.Length - 1
                     If x = campos.Length - 1 Then
@@ -433,7 +431,7 @@ Public Class itemdb
             If Linha(i) = "" Or Linha(i).StartsWith("//") Then Continue For
             Dim campos() As String = Split(Linha(i), ",")
             If campos(0) = ListView1.FocusedItem.SubItems(0).Text Then
-                campos(9) = TextBox8.Text
+                campos(9) = TextBox8.Text.Replace(",", "")
                 Linha(i) = ""
                 For x As Integer = 0 To campos.Length - 1
                     If x = campos.Length - 1 Then
@@ -474,7 +472,7 @@ Public Class itemdb
             If Linha(i) = "" Or Linha(i).StartsWith("//") Then Continue For
             Dim campos() As String = Split(Linha(i), ",")
             If campos(0) = ListView1.FocusedItem.SubItems(0).Text Then
-                campos(11) = TextBox12.Text
+                campos(11) = TextBox12.Text.Replace(",", "")
                 Linha(i) = ""
                 For x As Integer = 0 To campos.Length - 1
                     If x = campos.Length - 1 Then
@@ -608,8 +606,8 @@ Public Class itemdb
             If Linha(i) = "" Or Linha(i).StartsWith("//") Then Continue For
             Dim campos() As String = Split(Linha(i), ",")
             If campos(0) = ListView1.FocusedItem.SubItems(0).Text Then
-                ' Refinable is stored as "1" or empty. On reading, any non-empty value counts as
-                ' checked.
+                ' Refinable is stored as "1" or empty. On reading, any value but empty or 0 counts
+                ' as checked.
                 If Not CheckBox1.Checked Then campos(17) = "" Else campos(17) = "1"
                 Linha(i) = ""
                 For x As Integer = 0 To campos.Length - 1
@@ -718,9 +716,9 @@ Public Class itemdb
         ' saving a saved file does not add it again.
         If Linha(0) <> "//QuaveNix - Bizarre Telvelin Official Script Editor" Then sw.WriteLine("//QuaveNix - Bizarre Telvelin Official Script Editor")
         ' Lines are written in their original order. Deleted lines are written as comment lines or
-        ' as blank lines.
+        ' as blank lines. The last entry gets no line end, as it had none when the file was read.
         For i As Integer = 0 To Linha.Length - 1
-            sw.WriteLine(Linha(i))
+            If i < Linha.Length - 1 Then sw.WriteLine(Linha(i)) Else sw.Write(Linha(i))
         Next
         sw.Dispose()
         sw.Close()
@@ -773,7 +771,7 @@ Public Class itemdb
             ' A new line has ID, upper-cased underscored name and display name, then all numeric
             ' fields empty and three empty scripts. This gives the field count the edit handlers
             ' index into.
-            Linha(UBound(Linha)) = Textbox15.Text & "," & ToolStripTextBox1.Text.ToUpper.Replace(" ", "_") & "," & ToolStripTextBox1.Text & ",,,,,,,,,,,,,,,,,{},{},{}"
+            Linha(UBound(Linha)) = Textbox15.Text & "," & ToolStripTextBox1.Text.Replace(",", "").ToUpper.Replace(" ", "_") & "," & ToolStripTextBox1.Text.Replace(",", "") & ",,,,,,,,,,,,,,,,,{},{},{}"
 
             Textbox15.Visible = False
             ToolStripTextBox1.Visible = False
@@ -817,7 +815,7 @@ Public Class itemdb
             ListView1.Items.Add(items)
             ReDim Preserve Linha(UBound(Linha) + 1)
 
-            Linha(UBound(Linha)) = Textbox15.Text & "," & ToolStripTextBox1.Text.ToUpper.Replace(" ", "_") & "," & ToolStripTextBox1.Text & ",,,,,,,,,,,,,,,,,{},{},{}"
+            Linha(UBound(Linha)) = Textbox15.Text & "," & ToolStripTextBox1.Text.Replace(",", "").ToUpper.Replace(" ", "_") & "," & ToolStripTextBox1.Text.Replace(",", "") & ",,,,,,,,,,,,,,,,,{},{},{}"
 
             Textbox15.Visible = False
             ToolStripTextBox1.Visible = False
@@ -893,8 +891,7 @@ Public Class itemdb
         Linha = Split(My.Computer.FileSystem.ReadAllText(db, System.Text.Encoding.Default), ControlChars.NewLine)
 
         For i As Integer = 0 To Linha.Length - 1
-            ' Here a line is skipped if it contains "//" anywhere, not only at the start.
-            If Linha(i) = "" Or Linha(i).Contains("//") Then Continue For
+            If Linha(i) = "" Or Linha(i).StartsWith("//") Then Continue For
             Dim column() As String = Split(Linha(i), ",")
             Dim items As New ListViewItem(column(0), 0)
             items.SubItems.Add(column(2))
@@ -917,7 +914,7 @@ Public Class itemdb
     End Sub
 
     Private Sub ListView1_KeyUp1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyUp
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete And ListView1.FocusedItem IsNot Nothing Then
             For i As Integer = 0 To Linha.Length - 1
                 If Linha(i) = "" Or Linha(i).StartsWith("//") Then Continue For
                 Dim campos() As String = Split(Linha(i), ",")
@@ -948,8 +945,9 @@ Public Class itemdb
     End Sub
 
     Private Sub Textbox15_change(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Textbox15.TextChanged
-        ' After the message, the listed letters and symbols are removed one by one. Each change
-        ' raises this event again until the text is numeric or empty.
+        ' After the message, the listed letters and symbols are removed one by one (the box
+        ' turns typed letters to lower case). Each change raises this event again until the text
+        ' is numeric or empty.
         If Not IsNumeric(Textbox15.Text) And Textbox15.Text <> "" Then
             If idioma = 0 Then
                 MsgBox("Apenas Numeros.")
@@ -1017,6 +1015,7 @@ Public Class itemdb
     End Sub
 
     Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem.Click
+        If ListView1.FocusedItem Is Nothing Then Exit Sub
         For i As Integer = 0 To Linha.Length - 1
             If Linha(i) = "" Or Linha(i).StartsWith("//") Then Continue For
             Dim campos() As String = Split(Linha(i), ",")

@@ -79,7 +79,7 @@ Public Class listadb
         Dim i As Integer
         For i = 0 To linhas.Length - 1
             spl = Split(linhas(i), ",", -1)
-            ReDim Preserve nome(i), Damage3(i), Damage2(i), [type](i), s_num(i), Damage6(i), defense2(i), Damage7(i), Damage5(i)
+            ReDim Preserve nome(i + 1), Damage3(i + 1), Damage2(i + 1), [type](i + 1), s_num(i + 1), Damage6(i + 1), defense2(i + 1), Damage7(i + 1), Damage5(i + 1)
 
 
             ' The row is matched on the ID text. Fields up to index 18 are read, so a matching

@@ -157,6 +157,11 @@ Partial Public Class mmenu
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' The backup intervals must be numbers, or nothing is saved.
+        If Not IsNumeric(TextBox76.Text) Or Not IsNumeric(TextBox77.Text) Then
+            If idioma = 0 Then MsgBox("Apenas números") Else MsgBox("Only Numbers")
+            Exit Sub
+        End If
         If idioma = 0 Then
             If MsgBox("Salvar novas informações ?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
                 Exit Sub
@@ -165,8 +170,7 @@ Partial Public Class mmenu
                 My.Settings.Nick = TextBox2.Text
                 My.Settings.Emulador = ComboBox1.Text
                 My.Settings.Nivel = ComboBox2.Text
-                ' Seconds typed by the user are stored as milliseconds, so 30 becomes 30000. CInt
-                ' throws on text that is not a number, and the lines after it do not run.
+                ' Seconds typed by the user are stored as milliseconds, so 30 becomes 30000.
                 My.Settings.bkevent = CInt(TextBox76.Text) * 1000
                 My.Settings.bkshop = CInt(TextBox77.Text) * 1000
                 If CheckBox3.Checked = True Then
@@ -365,9 +369,11 @@ Partial Public Class mmenu
             TrackBar1.Value = 910
             TextBox7.Text = 910
             PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/" & TrackBar1.Value & ".gif")
+        ElseIf TextBox7.Text < 0 Then
+            ' A negative number is raised to 0, the slider's minimum; the Text assignment runs
+            ' this handler again with it.
+            TextBox7.Text = 0
         Else
-            ' TrackBar rejects a value outside 0 to 910 with ArgumentOutOfRangeException, so a
-            ' negative number typed here raises that exception.
             TrackBar1.Value = TextBox7.Text
             If TrackBar1.Value = 104 Or TrackBar1.Value = 111 Then
                 PictureBox2.Image = Image.FromFile(Application.StartupPath & "/npc/No-IMG.gif")

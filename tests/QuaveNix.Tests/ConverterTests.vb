@@ -27,6 +27,14 @@ Public Class ConverterTests
             Assert.Equal({"Script Converted !"}, Ui.Messages)
             Ui.Run(Sub() f.SalvarToolStripMenuItem.PerformClick())
             Assert.Equal("mes ""Hello"";" & vbLf & "getitem 501,1;", IO.File.ReadAllText(file).TrimEnd())
+            ' A cancelled save writes nothing, and a cancelled open keeps the text.
+            Ui.Reset()
+            Ui.Run(Sub() f.RichTextBox1.Text = "edited")
+            Ui.Run(Sub() f.SalvarToolStripMenuItem.PerformClick())
+            Ui.Run(Sub() f.AbrirToolStripMenuItem.PerformClick())
+            Assert.Equal("edited", Ui.Run(Function() f.RichTextBox1.Text))
+            Assert.Equal("mes ""Hello"";" & vbLf & "getitem 501,1;", IO.File.ReadAllText(file).TrimEnd())
+            Assert.Equal({"Invalid Path", "Invalid File"}, Ui.Messages)
         Finally
             Ui.Close(Function() Forms.converter)
             IO.File.Delete(file)

@@ -5,12 +5,12 @@ Imports QuaveNix
 Public Class EventTests
     Private Const NpcLine = "prontera,150,150,4" & vbTab & "script" & vbTab & "Guide" & vbTab & "100,{"
 
-    ''' <summary>Opens a new event NPC as the main menu's Create does, in English.</summary>
-    Private Shared Function OpenEditor() As eventn
+    ''' <summary>Opens a new event NPC as the main menu's Create does, in English unless told.</summary>
+    Private Shared Function OpenEditor(Optional ByVal idioma As String = "1") As eventn
         Ui.ShowMain()
         Ui.Reset()
         Return Ui.Run(Function()
-                          Ui.Settings.Idioma = 1
+                          Ui.Settings.Idioma = idioma
                           Ui.Settings.bkaeble = 0
                           Ui.Settings.Emulador = "Cronus"
                           Dim m = Forms.mmenu
@@ -75,6 +75,18 @@ Public Class EventTests
     End Sub
 
     <Fact>
+    Public Sub AnotherLanguageValueOpensTheEditorUntranslated()
+        Dim ev = OpenEditor("2")
+        Try
+            Assert.Equal(0, Ui.Run(Function() ev.ToolStripComboBox1.Items.Count))
+            Assert.True(Ui.Run(Function() ev.ListBox1.Items.Count > 0 And ev.Visible))
+        Finally
+            CloseEditor(ev)
+            Ui.Run(Sub() Ui.Settings.Idioma = "1")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ColourCodeAndListInsertAtTheCaret()
         Dim ev = OpenEditor()
         Try
@@ -119,10 +131,13 @@ Public Class EventTests
                    End Sub)
             Assert.Contains(NpcLine, File.ReadAllText(path))
             Assert.Equal({"1%" & other & "%0", "0%" & path & "%0"}, File.ReadAllLines(log).Where(Function(l) l <> ""))
-            ' Closing with changed text asks; Yes writes it to the known path.
+            ' Closing with changed text asks; Cancel keeps the editor open, Yes writes it to the known path.
             Ui.Run(Sub() ev.TextBox1.SelectedText = "end;")
+            Ui.Answers.Enqueue(DialogResult.Cancel)
             Ui.Run(Sub() ev.Close())
-            Assert.Equal({"Do you want to save the current project ?"}, Ui.Messages)
+            Assert.False(Ui.Run(Function() ev.IsDisposed))
+            Ui.Run(Sub() ev.Close())
+            Assert.Equal({"Do you want to save the current project ?", "Do you want to save the current project ?"}, Ui.Messages)
             Assert.Contains("end;", File.ReadAllText(other))
         Finally
             CloseEditor(ev)
@@ -151,6 +166,21 @@ Public Class EventTests
                                   Return ev.TextBox1.Text
                               End Function)
             Assert.Equal("query_sql ""SELECT `name` FROM `char` WHERE char_id = 1"",.@name$;", text)
+            ' Columns listed under Insert are dropped on the switch to Delete, which takes none.
+            text = Ui.Run(Function()
+                              ev.TextBox1.Text = ""
+                              ev.ToolStripButton3.PerformClick()
+                              Dim q = Forms.QueryBuilderForm
+                              q.ComboBox1.SelectedIndex = 2
+                              q.TextBox1.Text = "char"
+                              Ui.Raise(q.AddColumnLabel, "OnClick")
+                              q.ComboBox1.SelectedIndex = 3
+                              Ui.Raise(q.AddConditionLabel, "OnClick")
+                              q.ListView2.Items(0).Text = "char_id = 1"
+                              Ui.Raise(q.Button1, "OnClick")
+                              Return ev.TextBox1.Text
+                          End Function)
+            Assert.Equal("query_sql ""DELETE FROM `char` WHERE char_id = 1 "";", text)
         Finally
             CloseEditor(ev)
         End Try

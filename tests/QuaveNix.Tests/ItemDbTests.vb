@@ -72,6 +72,50 @@ Public Class ItemDbTests
         End Sub)
     End Sub
 
+    <Fact>
+    Public Sub EditsStayInTheFocusedItemsFields()
+        Keep("item_db1-2.txt", Sub()
+            Dim file = dbs & "item_db1-2.txt"
+            IO.File.WriteAllText(file, IO.File.ReadAllText(file).Replace("16,,1,1,0,{}", "16,,1,0,0,{}"))
+            Dim f = OpenEditor(1)
+            ' A refinable field of 0 leaves the box unchecked.
+            Ui.Pick(f.ListView1, "2301")
+            Assert.False(Ui.Run(Function() f.CheckBox1.Checked))
+            ' Retyping 2301 as 5010 passes through 501, another item's ID.
+            For Each typed In {"501", "5010"}
+                Ui.Run(Sub() f.TextBox1.Text = typed)
+                Ui.Raise(f.TextBox1, "OnKeyUp", New KeyEventArgs(Keys.D0))
+            Next
+            ' A comma typed in the name or a number adds no field.
+            Ui.Run(Sub()
+                       f.TextBox2.Text = "Shirt, Cotton"
+                       f.TextBox3.Text = "1,000"
+                       f.ToolStripButton1.PerformClick()
+                   End Sub)
+            Dim lines = IO.File.ReadAllLines(file)
+            Assert.Contains(lines, Function(l) l.StartsWith("501,Red_Potion,Red Potion,0,,25,70,"))
+            Assert.Contains(lines, Function(l) l.StartsWith("5010,Shirt_Cotton,Shirt Cotton,5,1000,5,100,,1,"))
+        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ItemsListShowsAnItemOnTheFirstLine()
+        Setup(1)
+        Dim file = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(file, "502,Orange_Potion,Orange Potion,0,10,5,100,,,,,0xFFFFFFFF,7,2,,,,,,{ itemheal rand(105,145),0; },{},{}")
+        Ui.Run(Sub() Settings.db2 = file)
+        Dim f = Ui.Run(Function() Forms.listadb)
+        Try
+            Ui.Run(Sub() f.Show())
+            Ui.Pick(f.ListView1, "502")
+            Ui.Raise(f.ListView1, "OnClick")
+            Assert.Equal("Name: Orange Potion", Ui.Run(Function() f.Label2.Text))
+        Finally
+            Ui.Close(Function() f)
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
     <Theory>
     <InlineData(0, False, "501|Poção Vermelha", 4)>
     <InlineData(1, False, "501|Red Potion", 4)>
@@ -94,6 +138,10 @@ Public Class ItemDbTests
         Keep("item_db1-2.txt", Sub()
             Dim f = OpenEditor(1)
             Ui.Run(Sub() Settings.deletei = deletei)
+            ' With no item picked yet, Delete from the menu or the key does nothing.
+            Ui.Run(Sub() f.DeleteToolStripMenuItem.PerformClick())
+            Ui.Raise(f.ListView1, "OnKeyUp", New KeyEventArgs(Keys.Delete))
+            Assert.Equal(4, Rows(f.ListView1).Length)
             Ui.Pick(f.ListView1, "501")
             Ui.Run(Sub() f.DeleteToolStripMenuItem.PerformClick())
             Assert.DoesNotContain(Rows(f.ListView1), Function(r) r.StartsWith("501|"))

@@ -68,9 +68,12 @@ Public Class MenuTests
         Dim m = OpenMenu(0)
         Dim got = Ui.Run(Function()
                              m.TextBox7.Text = "200"
-                             Return m.TextBox7.Text & "/" & m.TrackBar1.Value
+                             Dim jumped = m.TextBox7.Text & "/" & m.TrackBar1.Value
+                             ' A negative number is raised to the slider's minimum.
+                             m.TextBox7.Text = "-5"
+                             Return jumped & " " & m.TextBox7.Text & "/" & m.TrackBar1.Value
                          End Function)
-        Assert.Equal("700/700", got)
+        Assert.Equal("700/700 0/0", got)
     End Sub
 
     <Fact>
@@ -82,8 +85,14 @@ Public Class MenuTests
         File.WriteAllText(langFile, oldIdioma & vbCrLf & "Aegis" & vbCrLf & "Cronus")
         Dim m = OpenMenu(3)
         Dim portuguese = Ui.Run(Function() m.Text = "Menu principal")
+        ' A backup interval that is no number saves nothing.
         Ui.Run(Sub()
-                   m.TextBox1.Text = "Tester" : m.TextBox76.Text = "30"
+                   m.TextBox1.Text = "Tester" : m.TextBox76.Text = ""
+                   m.Button1.PerformClick()
+               End Sub)
+        Dim refused = Ui.Run(Function() Settings.Nome)
+        Ui.Run(Sub()
+                   m.TextBox76.Text = "30"
                    m.ComboBox3.Text = If(portuguese, "Inglês", "Portuguese")
                    m.Button1.PerformClick()
                End Sub)
@@ -95,6 +104,8 @@ Public Class MenuTests
                End Sub)
         If oldLang Is Nothing Then File.Delete(langFile) Else File.WriteAllText(langFile, oldLang)
         Dim idioma = If(portuguese, "1", "0")
+        Assert.Equal(old(0), refused)
+        Assert.Equal(If(portuguese, "Apenas números", "Only Numbers"), Ui.Messages(0))
         Assert.Equal("Tester/30000/" & idioma, saved)
         Assert.Equal(idioma, firstLine)
     End Sub

@@ -116,5 +116,19 @@ Public Class StartTests
         Ui.Pump()
         Assert.StartsWith("QuaveNix - ChangeLog", Ui.Run(Function() Forms.Changelog.ch.Text))
         Ui.Run(Sub() Forms.Changelog.Close())
+
+        ' A changelog that cannot be read is named in a message, and the window opens empty.
+        Dim changelog = Ui.Run(Function() Application.StartupPath) & "/changelog.txt"
+        File.Move(changelog, changelog & ".away")
+        Try
+            Ui.Reset()
+            Ui.Run(Sub() Forms.MainForm.ChangelogToolStripMenuItem.PerformClick())
+            Ui.Pump()
+            Assert.Equal("", Ui.Run(Function() Forms.Changelog.ch.Text))
+            Assert.Contains("changelog.txt", Ui.Messages.Single())
+        Finally
+            File.Move(changelog & ".away", changelog)
+            Ui.Run(Sub() Forms.Changelog.Close())
+        End Try
     End Sub
 End Class

@@ -24,7 +24,7 @@ Friend Module Ui
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>Answers for the next message boxes; an empty queue answers Yes (OK for an OK box).</summary>
     Public ReadOnly Answers As New Queue(Of DialogResult)
-    ''' <summary>The answer given to any other modal dialog, such as a file dialog.</summary>
+    ''' <summary>The answer given to any other modal dialog, such as a file dialog (OK picks the name it holds).</summary>
     Public DialogAnswer As DialogResult = DialogResult.Cancel
 
     Private ReadOnly host As Control = StartHost()
@@ -60,8 +60,9 @@ Friend Module Ui
     Private Sub AnswerDialogs()
         For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
             ' A dialog without its window yet takes no BeginInvoke: it is answered on a later tick.
-            If Not open.Modal OrElse Not open.IsHandleCreated OrElse answered.Contains(open) Then Continue For
-            answered.Add(open)
+            SyncLock answered
+                If Not open.Modal OrElse Not open.IsHandleCreated OrElse Not answered.Add(open) Then Continue For
+            End SyncLock
             Dim answer = DialogAnswer
             If textField.DeclaringType.IsInstanceOfType(open) Then
                 SyncLock Messages
@@ -69,7 +70,15 @@ Friend Module Ui
                     answer = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Yes)
                 End SyncLock
             End If
-            open.BeginInvoke(Sub() open.DialogResult = answer)
+            ' Mono's file dialog returns OK only from its own Open or Save button, and shows the
+            ' same window each time it opens, so the window is forgotten once answered.
+            Dim accept = If(answer = DialogResult.OK, open.AcceptButton, Nothing)
+            open.BeginInvoke(Sub()
+                                 If accept IsNot Nothing Then accept.PerformClick() Else open.DialogResult = answer
+                                 SyncLock answered
+                                     answered.Remove(open)
+                                 End SyncLock
+                             End Sub)
         Next
     End Sub
 
