@@ -4,7 +4,7 @@ Public NotInheritable Class AboutBox
     ''' instance. Only 0 (Portuguese) and 1 (English) are handled.
     ''' </summary>
     Dim idioma As Integer = My.Settings.Idioma
-    Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AboutBox_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Set the title of the form.
         Dim applicationTitle As String
         ' An empty assembly title falls back to the assembly name without its extension.

@@ -16,7 +16,7 @@ Public Class MainForm
     Public full As Integer = 0
     Dim opa As Integer
 
-    Private Declare Function SetWindowPos Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal hWndIntertAfter As IntPtr, ByVal X As Int32, ByVal Y As Int32, ByVal cx As Int32, ByVal cy As Int32, ByVal uFlags As Int32) As Boolean
+    Private Declare Function SetWindowPos Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal hWndInsertAfter As IntPtr, ByVal X As Int32, ByVal Y As Int32, ByVal cx As Int32, ByVal cy As Int32, ByVal uFlags As Int32) As Boolean
 
     Private Declare Function GetSystemMetrics Lib "user32.dll" (ByVal Which As Integer) As Integer
     Const SM_CXSCREEN As Integer = 0, SM_CYSCREEN As Integer = 1
@@ -31,9 +31,8 @@ Public Class MainForm
     ''' state survive. Every Me.Close in this class ends up here. Only idioma 0 and 1 get a balloon.
     ''' Application.Exit (the tray's Close) is let through.
     ''' </summary>
-    Public Sub FormClosing2(ByVal sender As Object, ByVal e As  _
-                          System.ComponentModel.CancelEventArgs) Handles Me.FormClosing
-        If CType(e, FormClosingEventArgs).CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
+    Public Sub MainForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
         e.Cancel = True
         Me.Hide()
 
@@ -48,7 +47,7 @@ Public Class MainForm
     ''' The update check is started before anything else, so it runs even if the background image
     ''' below fails to load.
     ''' </summary>
-    Private Sub main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         InvComeço.NotifyIcon1.Visible = False
 
         BackgroundWorker1.RunWorkerAsync()
@@ -171,7 +170,7 @@ Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Closes tips2 and mobi, then calls Me.Close, which the Closing handler turns into a hide.
+    ''' Closes tips2 and MobDatabaseForm, then calls Me.Close, which the Closing handler turns into a hide.
     ''' </summary>
     Private Sub FecharToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FecharToolStripMenuItem.Click
         Select Case idioma
@@ -384,7 +383,7 @@ Public Class MainForm
     ''' This is wired to MouseEnter, not Click, so the work log is re-read every time the pointer
     ''' enters the File menu. The list is cleared first so entries are not duplicated.
     ''' </summary>
-    Private Sub ArquivoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ArquivoToolStripMenuItem.MouseEnter
+    Private Sub ArquivoToolStripMenuItem_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ArquivoToolStripMenuItem.MouseEnter
         ToolStripComboBox1.Items.Clear()
         Dim preventHuge = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath + "/bfiles/work-log.txt", System.Text.Encoding.Default), vbNewLine)
         For i = 0 To preventHuge.Length - 1
@@ -392,7 +391,7 @@ Public Class MainForm
 
             Else
 
-                ' A line needs at least three "%" fields. Fields 1 and 2 are joined, so
+                ' A line needs at least three "%" huge2. Fields 1 and 2 are joined, so
                 ' "x%C:\npc.txt%0" becomes "C:\npc.txt & 0". Shorter lines and empty lines are
                 ' skipped.
                 Dim huge2 = Split(preventHuge(i), "%")
@@ -439,7 +438,7 @@ Public Class MainForm
     ''' <summary>
     ''' Uses SelectedIndexChanged, so choosing the same entry again does not reopen it.
     ''' </summary>
-    Private Sub ToolStripComboBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged
+    Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged
         OpenWorkItem(ToolStripComboBox1.SelectedItem)
     End Sub
 

@@ -1,7 +1,7 @@
 Partial Public Class MobDatabaseForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub mobdb_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MobDatabaseForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If idioma = 0 Then
             first = "Basta somar os valores desejados para o monstro, tanto do jeito 0x ou numero comum"
         Else
@@ -143,7 +143,7 @@ Skip2:
 
     Private Sub ListView1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView1.SelectedIndexChanged
         ' The preview window is shown on every selection and closed together with this form in
-        ' mobi_unload.
+        ' MobDatabaseForm_FormClosing.
         MonsterInfoForm.Show()
         Me.GroupBox1.Enabled = True
         Dim conta As Integer
@@ -439,7 +439,7 @@ skip7:
         Me.UpdateMonsterLine(Me.TextBox8)
     End Sub
 
-    Private Sub mobi_unload(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.FormClosing
+    Private Sub MobDatabaseForm_FormClosing(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.FormClosing
         MonsterInfoForm.Close()
     End Sub
 

@@ -1998,7 +1998,7 @@ Partial Class MobDatabaseForm
         Me.ToolTip3.ToolTipIcon = System.Windows.Forms.ToolTipIcon.Info
         Me.ToolTip3.ToolTipTitle = "Infos"
         '
-        'mobdb
+        'MobDatabaseForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -2009,7 +2009,7 @@ Partial Class MobDatabaseForm
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
-        Me.Name = "mobdb"
+        Me.Name = "MobDatabaseForm"
         Me.ShowInTaskbar = False
         Me.ToolStrip1.ResumeLayout(False)
         Me.ToolStrip1.PerformLayout()

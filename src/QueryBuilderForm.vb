@@ -23,22 +23,22 @@ Public Class QueryBuilderForm
     ''' at x 10, mouse now at x 14, so Left grows by 4.
     ''' </summary>
     Dim mCX, mCY As Integer
-    Private Sub sql_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Makes the dialog a child window of main.
+    Private Sub QueryBuilderForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Makes the dialog a child window of MainForm.
         Me.MdiParent = MainForm
     End Sub
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub QueryBuilderForm_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         mWin = True
         mCX = e.X
         mCY = e.Y
     End Sub
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub QueryBuilderForm_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         If mWin Then
             Me.Top = Me.Top + e.Y - mCY
             Me.Left = Me.Left + e.X - mCX
         End If
     End Sub
-    Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub QueryBuilderForm_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         mWin = False
     End Sub
     ''' <summary>
@@ -183,7 +183,7 @@ Public Class QueryBuilderForm
     End Sub
 
 
-    Private Sub addc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddColumnLabel.Click
+    Private Sub AddColumnLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddColumnLabel.Click
         ' LabelEdit lets the user overwrite this placeholder in place. Only the item text is read
         ' when the query is built.
         Dim item As New ListViewItem("Click here And Edit", 0)
@@ -191,7 +191,7 @@ Public Class QueryBuilderForm
         ListView1.Items.Add(item)
     End Sub
 
-    Private Sub remc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveColumnLabel.Click
+    Private Sub RemoveColumnLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveColumnLabel.Click
         If ListView1.FocusedItem Is Nothing Then
             Exit Sub
         End If
@@ -208,7 +208,7 @@ Public Class QueryBuilderForm
         table = TextBox1.Text
     End Sub
 
-    Private Sub addt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddConditionLabel.Click
+    Private Sub AddConditionLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddConditionLabel.Click
         ' The AND/OR choice only matters between two or more conditions, so the radio buttons are
         ' enabled only then. Insert is skipped because its values are joined by commas.
         Dim item As New ListViewItem("var > 0", 0)
@@ -224,7 +224,7 @@ Public Class QueryBuilderForm
         End If
     End Sub
 
-    Private Sub remt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveConditionLabel.Click
+    Private Sub RemoveConditionLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveConditionLabel.Click
         If ListView2.FocusedItem Is Nothing Then
             Exit Sub
         End If
@@ -473,12 +473,12 @@ Public Class QueryBuilderForm
         End If
     End Sub
 
-    Private Sub Label4_over(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label4.MouseEnter
+    Private Sub Label4_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label4.MouseEnter
         ' Setar Vermelho
         Label4.ForeColor = Color.OrangeRed
     End Sub
 
-    Private Sub Label4_leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label4.MouseLeave
+    Private Sub Label4_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label4.MouseLeave
         Label4.ForeColor = Color.Black
     End Sub
 
@@ -487,7 +487,7 @@ Public Class QueryBuilderForm
         Me.Close()
     End Sub
 
-    Private Sub addv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddVarLabel.Click
+    Private Sub AddVarLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddVarLabel.Click
         ' Placeholder that the user overwrites in place. Each var item's text goes into the list
         ' after the query string, separated by commas.
         Dim item As New ListViewItem(".@$NewVar$ Edit", 0)
@@ -495,7 +495,7 @@ Public Class QueryBuilderForm
         ListView3.Items.Add(item)
     End Sub
 
-    Private Sub remv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveVarLabel.Click
+    Private Sub RemoveVarLabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveVarLabel.Click
         If ListView3.FocusedItem Is Nothing Then
             Exit Sub
         End If

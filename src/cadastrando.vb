@@ -3,10 +3,10 @@
 ''' </summary>
 Public Class cadastrando
 
-    Private Sub cadastrando_unLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.FormClosing
+    Private Sub cadastrando_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' Closing while the program itself exits must not start another exit (Mono's Exit closes
         ' every open form and has no guard against that).
-        If CType(e, FormClosingEventArgs).CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub cadastrando_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

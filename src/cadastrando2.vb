@@ -10,10 +10,10 @@ Public Class cadastrando2
     ''' </summary>
     Dim idioma = My.Settings.Idioma
 
-    Private Sub cadastrando_unLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.FormClosing
+    Private Sub cadastrando2_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' Closing while the program itself exits must not start another exit (Mono's Exit closes
         ' every open form and has no guard against that); a finished profile goes on to the main window.
-        If My.Settings.Cadastrado = 0 And CType(e, FormClosingEventArgs).CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
+        If My.Settings.Cadastrado = 0 And e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub cadastrando2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

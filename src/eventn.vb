@@ -38,9 +38,9 @@ Public Class eventn
     ''' Asks only when save = 1. On Yes, a known path is written directly, which adds no work-log
     ''' entry, unlike save1. A Cancel answer keeps the editor open, and QueryBuilderForm too.
     ''' </summary>
-    Private Sub Form1_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
+    Private Sub eventn_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         ' Closing the main window only hides it, so the editor stays open and is not asked about.
-        If CType(e, FormClosingEventArgs).CloseReason = CloseReason.MdiFormClosing Then Exit Sub
+        If e.CloseReason = CloseReason.MdiFormClosing Then Exit Sub
         If save = 1 Then
             Dim resposta As MsgBoxResult
             Select Case idioma
@@ -57,12 +57,12 @@ Public Class eventn
                     save1()
                 End If
             End If
-            If resposta = MsgBoxResult.Cancel Then CType(e, FormClosingEventArgs).Cancel = True : Exit Sub
+            If resposta = MsgBoxResult.Cancel Then e.Cancel = True : Exit Sub
         End If
         QueryBuilderForm.Close()
     End Sub
     '//////////////////////////////////////////////////////////////////////////////////////////////////////////////////
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+    Private Sub eventn_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         MdiParent = MainForm
         ApplyColorSchema()
         ' bkaeble = 1 turns on timed backups. bkevent replaces the designer's 60000 and is in
@@ -232,7 +232,7 @@ Public Class eventn
     End Function
 
     '//////////////////////////////////////////////////////////////////////////////////////////////////////////////////
-    Private Sub Form1_SizeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.SizeChanged
+    Private Sub eventn_SizeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.SizeChanged
         ' com, com2 and com3 choose the side list; the button handlers keep at most one of them
         ' true. Width - 213 leaves a 209-pixel column, since Width - (Width - 209) is always 209.
         ' For example, a 1168-wide form gives an editor 955 wide and a list at x 955. Each Exit
@@ -409,31 +409,31 @@ Public Class eventn
     ''' <summary>
     ''' Inserting replaces the current selection, or inserts at the caret when nothing is selected.
     ''' </summary>
-    Private Sub ListView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick
+    Private Sub ListBox1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick
         ApplyColorSchema()
         TextBox1.SelectedText = ListBox1.SelectedItem
     End Sub
-    Private Sub ListView1_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListBox1.KeyUp
+    Private Sub ListBox1_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListBox1.KeyUp
         ApplyColorSchema()
         If e.KeyCode = Keys.Enter Then
             TextBox1.SelectedText = ListBox1.SelectedItem
         End If
     End Sub
-    Private Sub ListView2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox2.DoubleClick
+    Private Sub ListBox2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox2.DoubleClick
         ApplyColorSchema()
         TextBox1.SelectedText = ListBox2.SelectedItem
     End Sub
-    Private Sub ListView3_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListBox3.KeyUp
+    Private Sub ListBox3_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListBox3.KeyUp
         ApplyColorSchema()
         If e.KeyCode = Keys.Enter Then
             TextBox1.SelectedText = ListBox3.SelectedItem
         End If
     End Sub
-    Private Sub ListView3_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox3.DoubleClick
+    Private Sub ListBox3_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox3.DoubleClick
         ApplyColorSchema()
         TextBox1.SelectedText = ListBox3.SelectedItem
     End Sub
-    Private Sub ListView2_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListBox2.KeyUp
+    Private Sub ListBox2_keyup(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListBox2.KeyUp
         ApplyColorSchema()
         If e.KeyCode = Keys.Enter Then
             TextBox1.SelectedText = ListBox2.SelectedItem

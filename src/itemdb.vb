@@ -255,7 +255,7 @@ Public Class itemdb
         Next
     End Sub
 
-    Private Sub TextBox1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.KeyUp
+    Private Sub TextBox1_KeyUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.KeyUp
 
 
         For i As Integer = 0 To Linha.Length - 1
@@ -742,7 +742,7 @@ Public Class itemdb
         End If
     End Sub
 
-    Private Sub Textbox15_textchanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Textbox15.Leave
+    Private Sub Textbox15_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Textbox15.Leave
         ' Creation runs only once both the ID and the name are filled. Whichever box is left
         ' second adds the item.
         If Textbox15.Text <> "" And ToolStripTextBox1.Text <> "" Then
@@ -795,7 +795,7 @@ Public Class itemdb
     End Sub
 
 
-    Private Sub ToolStripTextBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripTextBox1.Leave
+    Private Sub ToolStripTextBox1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripTextBox1.Leave
         If Textbox15.Text <> "" And ToolStripTextBox1.Text <> "" Then
             For i As Integer = 0 To Linha.Length - 1
                 Dim column() As String = Linha(i).Split(",")
@@ -913,7 +913,7 @@ Public Class itemdb
         End If
     End Sub
 
-    Private Sub ListView1_KeyUp1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyUp
+    Private Sub ListView1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyUp
         If e.KeyCode = Keys.Delete And ListView1.FocusedItem IsNot Nothing Then
             For i As Integer = 0 To Linha.Length - 1
                 If Linha(i) = "" Or Linha(i).StartsWith("//") Then Continue For
@@ -944,7 +944,7 @@ Public Class itemdb
 
     End Sub
 
-    Private Sub Textbox15_change(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Textbox15.TextChanged
+    Private Sub Textbox15_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Textbox15.TextChanged
         ' After the message, the listed letters and symbols are removed one by one (the box
         ' turns typed letters to lower case). Each change raises this event again until the text
         ' is numeric or empty.
