@@ -385,18 +385,18 @@ Public Class MainForm
     ''' </summary>
     Private Sub ArquivoToolStripMenuItem_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ArquivoToolStripMenuItem.MouseEnter
         ToolStripComboBox1.Items.Clear()
-        Dim preventHuge = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath + "/bfiles/work-log.txt", System.Text.Encoding.Default), vbNewLine)
-        For i = 0 To preventHuge.Length - 1
-            If preventHuge(i) = Nothing Or preventHuge(i) = "" Then
+        Dim logLines = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath + "/bfiles/work-log.txt", System.Text.Encoding.Default), vbNewLine)
+        For i = 0 To logLines.Length - 1
+            If logLines(i) = Nothing Or logLines(i) = "" Then
 
             Else
 
-                ' A line needs at least three "%" huge2. Fields 1 and 2 are joined, so
+                ' A line needs at least three "%" fields. Fields 1 and 2 are joined, so
                 ' "x%C:\npc.txt%0" becomes "C:\npc.txt & 0". Shorter lines and empty lines are
                 ' skipped.
-                Dim huge2 = Split(preventHuge(i), "%")
-                If huge2.Length - 1 >= 2 Then
-                    ToolStripComboBox1.Items.Add(huge2(1) + " & " + huge2(2))
+                Dim fields = Split(logLines(i), "%")
+                If fields.Length - 1 >= 2 Then
+                    ToolStripComboBox1.Items.Add(fields(1) + " & " + fields(2))
                 End If
             End If
         Next
@@ -407,23 +407,23 @@ Public Class MainForm
     ''' opens the shop editor; any other value does nothing. The function always returns Nothing.
     ''' </summary>
     Public Function OpenWorkItem(ByVal texto)
-        Dim huge = Split(texto, " & ")
-        Select Case CInt(huge(1))
+        Dim parts = Split(texto, " & ")
+        Select Case CInt(parts(1))
             Case 0
                 Try
                     ' The file name and path are set before the editor is shown, and the text is
                     ' loaded only after Show and ApplyColorSchema.
-                    eventn.SaveFileDialog1.FileName = huge(0)
-                    eventn.caminho = huge(0)
+                    eventn.SaveFileDialog1.FileName = parts(0)
+                    eventn.caminho = parts(0)
                     eventn.Show()
                     eventn.ApplyColorSchema()
-                    eventn.TextBox1.Text = My.Computer.FileSystem.ReadAllText(huge(0), System.Text.Encoding.Default)
+                    eventn.TextBox1.Text = My.Computer.FileSystem.ReadAllText(parts(0), System.Text.Encoding.Default)
                 Catch ex As Exception
                     MsgBox(ex.Message)
                 End Try
             Case 1
                 Try
-                    mmenu.file2 = huge(0)
+                    mmenu.file2 = parts(0)
                     mmenu.edits = 1
                     ' The reader is assigned before shopeditor is shown.
                     mmenu.shop = New StreamReader(mmenu.file2, System.Text.Encoding.Default)

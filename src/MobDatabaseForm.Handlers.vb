@@ -293,9 +293,6 @@ skip3:
             End If
             w = Split(Linha(conta), ",")
             If w(0) = ListView1.FocusedItem.SubItems(0).Text Then
-                ' Only the leading number of the size entry is stored, for example "1 Medium"
-                ' gives "1". This works the same in both languages.
-                Dim kk() As String = Me.ComboBox1.Text.Split(" ")
                 w(0) = Me.TextBox1.Text
                 ' For example, "poring king" is stored as "PORING_KING". The box itself keeps the
                 ' typed text.
@@ -320,7 +317,9 @@ skip3:
                 w(19) = Me.TextBox42.Text
                 w(20) = Me.TextBox50.Text
                 w(21) = Me.TextBox48.Text
-                w(22) = kk(0)
+                ' Only the leading number of the size entry is stored, for example "1 Medium"
+                ' gives "1". This works the same in both languages.
+                w(22) = Me.ComboBox1.Text.Split(" ")(0)
                 w(23) = Me.TextBox47.Text
                 w(24) = Me.TextBox78.Text
                 w(25) = Me.TextBox46.Text

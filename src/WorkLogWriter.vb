@@ -9,17 +9,17 @@ Public Class WorkLogWriter
     Public Function myworks(ByVal type2 As Integer, ByVal local As String) As Object
         Dim lastnum As Integer
         Try
-            Dim str1() As String = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "/bfiles/work-log.txt", System.Text.Encoding.Default), vbNewLine)
-            Dim str2() As String = Split(str1(0), "%")
+            Dim lines() As String = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "/bfiles/work-log.txt", System.Text.Encoding.Default), vbNewLine)
+            Dim topFields() As String = Split(lines(0), "%")
             ' A first line with fewer than three fields, such as an empty file, starts numbering
             ' at 0.
-            If str2.Length - 1 < 2 Then
-                str1(0) = "0" & "%" & local & "%" & type2 & vbNewLine & str1(0)
+            If topFields.Length - 1 < 2 Then
+                lines(0) = "0" & "%" & local & "%" & type2 & vbNewLine & lines(0)
                 fluxoTexto = New StreamWriter(Application.StartupPath & "/bfiles/work-log.txt", False, System.Text.Encoding.Default)
                 ' The log is split on vbNewLine when read; Mono's default line end is LF.
                 fluxoTexto.NewLine = vbNewLine
-                For i As Integer = 0 To str1.Length - 1
-                    fluxoTexto.WriteLine(Trim(str1(i)))
+                For i As Integer = 0 To lines.Length - 1
+                    fluxoTexto.WriteLine(Trim(lines(i)))
                 Next
                 fluxoTexto.Dispose()
                 fluxoTexto.Close()
@@ -27,24 +27,24 @@ Public Class WorkLogWriter
             End If
             ' The scan stops at the first empty line; a path already logged leaves the file
             ' unchanged.
-            For i As Integer = 0 To str1.Length - 1
-                If str1(i) = "" Or str1(i) = Nothing Then
+            For i As Integer = 0 To lines.Length - 1
+                If lines(i) = "" Or lines(i) = Nothing Then
                     Exit For
                 End If
-                Dim str0() As String = Split(str1(i), "%")
-                If str0(1) = local Then
+                Dim fields() As String = Split(lines(i), "%")
+                If fields(1) = local Then
                     Return Nothing
                 End If
             Next
             ' The next number follows the top line: "4%a.txt%1" gives 5.
-            lastnum = CType(str2(0), Integer) + 1
-            str1(0) = lastnum & "%" & local & "%" & type2 & vbNewLine & str1(0)
+            lastnum = CType(topFields(0), Integer) + 1
+            lines(0) = lastnum & "%" & local & "%" & type2 & vbNewLine & lines(0)
             fluxoTexto = New StreamWriter(Application.StartupPath & "/bfiles/work-log.txt", False, System.Text.Encoding.Default)
             fluxoTexto.NewLine = vbNewLine
-            For i As Integer = 0 To str1.Length - 1
+            For i As Integer = 0 To lines.Length - 1
                 ' Blank lines are dropped when rewriting.
-                If str1(i) = "" Or str1(i) = Nothing Then Continue For
-                fluxoTexto.WriteLine(str1(i))
+                If lines(i) = "" Or lines(i) = Nothing Then Continue For
+                fluxoTexto.WriteLine(lines(i))
             Next
             fluxoTexto.Dispose()
             fluxoTexto.Close()

@@ -314,8 +314,7 @@ Public Class itemdb
             If campos(0) = ListView1.FocusedItem.SubItems(0).Text Then
                 ' The type code is the text before the first space. For example, "10 - Ammo ..."
                 ' is stored as "10".
-                Dim gg() As String = ComboBox1.Text.Split(" ")
-                campos(3) = gg(0)
+                campos(3) = ComboBox1.Text.Split(" ")(0)
                 Linha(i) = ""
                 For x As Integer = 0 To campos.Length - 1
                     If x = campos.Length - 1 Then
@@ -495,8 +494,7 @@ Public Class itemdb
             If campos(0) = ListView1.FocusedItem.SubItems(0).Text Then
                 ' The stored value is the text before the colon. For example, "5: Normal and Baby"
                 ' is stored as "5".
-                Dim gg() As String = ComboBox3.Text.Split(":")
-                campos(12) = gg(0)
+                campos(12) = ComboBox3.Text.Split(":")(0)
                 Linha(i) = ""
                 For x As Integer = 0 To campos.Length - 1
                     If x = campos.Length - 1 Then
@@ -515,8 +513,7 @@ Public Class itemdb
             If Linha(i) = "" Or Linha(i).StartsWith("//") Then Continue For
             Dim campos() As String = Split(Linha(i), ",")
             If campos(0) = ListView1.FocusedItem.SubItems(0).Text Then
-                Dim gg() As String = ComboBox4.Text.Split(":")
-                campos(13) = gg(0)
+                campos(13) = ComboBox4.Text.Split(":")(0)
                 Linha(i) = ""
                 For x As Integer = 0 To campos.Length - 1
                     If x = campos.Length - 1 Then
@@ -544,8 +541,7 @@ Public Class itemdb
                 If ComboBox5.SelectedItem = ComboBox5.Items(15) Then
                     campos(14) = ""
                 Else
-                    Dim gg() As String = ComboBox5.Text.Split(" ")
-                    campos(14) = gg(0)
+                    campos(14) = ComboBox5.Text.Split(" ")(0)
                 End If
                 Linha(i) = ""
                 For x As Integer = 0 To campos.Length - 1

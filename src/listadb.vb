@@ -71,57 +71,57 @@ Public Class listadb
         End If
     End Sub
 
-    Function nomes() As Integer
+    Function ShowItemDetails() As Integer
         Dim linhas() As String = Split(My.Computer.FileSystem.ReadAllText(names, System.Text.Encoding.Default), vbNewLine)
-        Dim s_num2() As String
-        Dim nome, s_num, s_num3, [type], spl, Damage2, Damage3, defense2, Damage5, Damage6, Damage7 As String()
+        Dim braceParts() As String
+        Dim itemId, weight, scriptParts, [type], fields, price, itemName, defense, viewId, attack, range As String()
 
         Dim i As Integer
         For i = 0 To linhas.Length - 1
-            spl = Split(linhas(i), ",", -1)
-            ReDim Preserve nome(i + 1), Damage3(i + 1), Damage2(i + 1), [type](i + 1), s_num(i + 1), Damage6(i + 1), defense2(i + 1), Damage7(i + 1), Damage5(i + 1)
+            fields = Split(linhas(i), ",", -1)
+            ReDim Preserve itemId(i + 1), itemName(i + 1), price(i + 1), [type](i + 1), weight(i + 1), attack(i + 1), defense(i + 1), range(i + 1), viewId(i + 1)
 
 
             ' The row is matched on the ID text. Fields up to index 18 are read, so a matching
             ' line needs at least 19 comma-separated fields.
-            If Not ListView1.FocusedItem Is Nothing AndAlso spl(0) = ListView1.FocusedItem.SubItems(0).Text Then
-                nome(1) = spl(0)
-                Damage3(1) = spl(2)
-                Damage2(1) = spl(4)
-                [type](1) = spl(3)
-                s_num(1) = spl(6)
-                Damage6(1) = spl(7)
-                defense2(1) = spl(8)
-                Damage7(1) = spl(9)
-                Damage5(1) = spl(18)
+            If Not ListView1.FocusedItem Is Nothing AndAlso fields(0) = ListView1.FocusedItem.SubItems(0).Text Then
+                itemId(1) = fields(0)
+                itemName(1) = fields(2)
+                price(1) = fields(4)
+                [type](1) = fields(3)
+                weight(1) = fields(6)
+                attack(1) = fields(7)
+                defense(1) = fields(8)
+                range(1) = fields(9)
+                viewId(1) = fields(18)
                 ' The script is the text between the first "{" and the next "}" on the line.
-                s_num2 = Split(linhas(i), "{")
-                s_num3 = Split(s_num2(1), "}")
-                script = s_num3(0)
+                braceParts = Split(linhas(i), "{")
+                scriptParts = Split(braceParts(1), "}")
+                script = scriptParts(0)
 
 
             End If
         Next
         If idioma = 0 Then
-            Label1.Text = "ID: " & nome(1)
-            Label2.Text = "Nome: " & Damage3(1)
+            Label1.Text = "ID: " & itemId(1)
+            Label2.Text = "Nome: " & itemName(1)
             Label3.Text = "Tipo: " & [type](1)
-            Label4.Text = "Preço: " & Damage2(1)
-            Label5.Text = "Peso: " & s_num(1)
-            Label6.Text = "Ataque: " & Damage6(1)
-            Label7.Text = "Defesa: " & defense2(1)
-            Label8.Text = "Distância: " & Damage7(1)
-            Label9.Text = "View ID: " & Damage5(1)
+            Label4.Text = "Preço: " & price(1)
+            Label5.Text = "Peso: " & weight(1)
+            Label6.Text = "Ataque: " & attack(1)
+            Label7.Text = "Defesa: " & defense(1)
+            Label8.Text = "Distância: " & range(1)
+            Label9.Text = "View ID: " & viewId(1)
         Else
-            Label1.Text = "ID: " & nome(1)
-            Label2.Text = "Name: " & Damage3(1)
+            Label1.Text = "ID: " & itemId(1)
+            Label2.Text = "Name: " & itemName(1)
             Label3.Text = "Type: " & [type](1)
-            Label4.Text = "Price: " & Damage2(1)
-            Label5.Text = "Weight: " & s_num(1)
-            Label6.Text = "Atack: " & Damage6(1)
-            Label7.Text = "Defense: " & defense2(1)
-            Label8.Text = "Range: " & Damage7(1)
-            Label9.Text = "View ID: " & Damage5(1)
+            Label4.Text = "Price: " & price(1)
+            Label5.Text = "Weight: " & weight(1)
+            Label6.Text = "Atack: " & attack(1)
+            Label7.Text = "Defense: " & defense(1)
+            Label8.Text = "Range: " & range(1)
+            Label9.Text = "View ID: " & viewId(1)
         End If
         TextBox1.Text = script
 
@@ -129,11 +129,11 @@ Public Class listadb
     End Function
 
     Private Sub ListView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.Click
-        nomes()
+        ShowItemDetails()
     End Sub
 
     Private Sub ListView1_KeyUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.KeyUp
-        nomes()
+        ShowItemDetails()
     End Sub
 
     ''' <summary>
@@ -141,6 +141,6 @@ Public Class listadb
     ''' focused row.
     ''' </summary>
     Private Sub ListView1_KeyDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.KeyDown
-        nomes()
+        ShowItemDetails()
     End Sub
 End Class
