@@ -29,7 +29,7 @@ Partial Class MainForm
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
         Me.FecharToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LayoutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VerticalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CascadeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LadoALadoHorizontalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
         Me.LadoALadoVerticalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -55,7 +55,7 @@ Partial Class MainForm
         Me.ScriptCommandsENToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VenusScriptCommandsPTToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WhisperSystemENToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ÎtemBonusENToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ItemBonusENToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CashShopPTToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EffectListENToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WelvavoUploadsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -126,16 +126,16 @@ Partial Class MainForm
         '
         'LayoutToolStripMenuItem
         '
-        Me.LayoutToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VerticalToolStripMenuItem, Me.LadoALadoHorizontalToolStripMenuItem, Me.ToolStripSeparator3, Me.LadoALadoVerticalToolStripMenuItem, Me.FullScreenToolStripMenuItem, Me.ToolStripSeparator4, Me.BackToolStripMenuItem})
+        Me.LayoutToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CascadeToolStripMenuItem, Me.LadoALadoHorizontalToolStripMenuItem, Me.ToolStripSeparator3, Me.LadoALadoVerticalToolStripMenuItem, Me.FullScreenToolStripMenuItem, Me.ToolStripSeparator4, Me.BackToolStripMenuItem})
         Me.LayoutToolStripMenuItem.Name = "LayoutToolStripMenuItem"
         Me.LayoutToolStripMenuItem.Size = New System.Drawing.Size(52, 20)
         Me.LayoutToolStripMenuItem.Text = "Layout"
         '
-        'VerticalToolStripMenuItem
+        'CascadeToolStripMenuItem
         '
-        Me.VerticalToolStripMenuItem.Name = "VerticalToolStripMenuItem"
-        Me.VerticalToolStripMenuItem.Size = New System.Drawing.Size(190, 22)
-        Me.VerticalToolStripMenuItem.Text = "Em cascata"
+        Me.CascadeToolStripMenuItem.Name = "CascadeToolStripMenuItem"
+        Me.CascadeToolStripMenuItem.Size = New System.Drawing.Size(190, 22)
+        Me.CascadeToolStripMenuItem.Text = "Em cascata"
         '
         'LadoALadoHorizontalToolStripMenuItem
         '
@@ -273,7 +273,7 @@ Partial Class MainForm
         '
         'DocumentaçãoToolStripMenuItem
         '
-        Me.DocumentaçãoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ScriptCommandsENToolStripMenuItem, Me.VenusScriptCommandsPTToolStripMenuItem, Me.WhisperSystemENToolStripMenuItem, Me.ÎtemBonusENToolStripMenuItem, Me.CashShopPTToolStripMenuItem, Me.EffectListENToolStripMenuItem})
+        Me.DocumentaçãoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ScriptCommandsENToolStripMenuItem, Me.VenusScriptCommandsPTToolStripMenuItem, Me.WhisperSystemENToolStripMenuItem, Me.ItemBonusENToolStripMenuItem, Me.CashShopPTToolStripMenuItem, Me.EffectListENToolStripMenuItem})
         Me.DocumentaçãoToolStripMenuItem.Name = "DocumentaçãoToolStripMenuItem"
         Me.DocumentaçãoToolStripMenuItem.Size = New System.Drawing.Size(90, 20)
         Me.DocumentaçãoToolStripMenuItem.Text = "Documentação"
@@ -296,11 +296,11 @@ Partial Class MainForm
         Me.WhisperSystemENToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
         Me.WhisperSystemENToolStripMenuItem.Text = "Whisper System (EN)"
         '
-        'ÎtemBonusENToolStripMenuItem
+        'ItemBonusENToolStripMenuItem
         '
-        Me.ÎtemBonusENToolStripMenuItem.Name = "ÎtemBonusENToolStripMenuItem"
-        Me.ÎtemBonusENToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
-        Me.ÎtemBonusENToolStripMenuItem.Text = "Item Bonus (EN)"
+        Me.ItemBonusENToolStripMenuItem.Name = "ItemBonusENToolStripMenuItem"
+        Me.ItemBonusENToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.ItemBonusENToolStripMenuItem.Text = "Item Bonus (EN)"
         '
         'CashShopPTToolStripMenuItem
         '
@@ -542,7 +542,7 @@ Partial Class MainForm
     End Sub
     Friend WithEvents ArquivoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LayoutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VerticalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CascadeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LadoALadoHorizontalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LadoALadoVerticalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FerramentasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -559,7 +559,7 @@ Partial Class MainForm
     Friend WithEvents ScriptCommandsENToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VenusScriptCommandsPTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WhisperSystemENToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ÎtemBonusENToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItemBonusENToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CashShopPTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EffectListENToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WelvavoUploadsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

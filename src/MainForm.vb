@@ -79,7 +79,7 @@ Public Class MainForm
         If idioma = 0 Then
             ArquivoToolStripMenuItem.Text = "Arquivo"
             FerramentasToolStripMenuItem.Text = "Ferramentas"
-            VerticalToolStripMenuItem.Text = "Em cascata"
+            CascadeToolStripMenuItem.Text = "Em cascata"
             LadoALadoVerticalToolStripMenuItem.Text = "Lado a Lado - Vertical"
             LadoALadoHorizontalToolStripMenuItem.Text = "Lado a Lado - Horizontal"
             MostrarMenuToolStripMenuItem.Text = "Mostrar menu principal"
@@ -95,7 +95,7 @@ Public Class MainForm
 
             EditorDePorcentagemToolStripMenuItem.Text = "Percent Editor"
             FerramentasToolStripMenuItem.Text = "Tools"
-            VerticalToolStripMenuItem.Text = "Cascade"
+            CascadeToolStripMenuItem.Text = "Cascade"
             LadoALadoVerticalToolStripMenuItem.Text = "Vertical"
             LadoALadoHorizontalToolStripMenuItem.Text = "Horizontal"
             MostrarMenuToolStripMenuItem.Text = "Show main Menu"
@@ -108,7 +108,7 @@ Public Class MainForm
         End If
     End Sub
 
-    Private Sub VerticalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerticalToolStripMenuItem.Click
+    Private Sub CascadeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CascadeToolStripMenuItem.Click
         LayoutMdi(MdiLayout.Cascade)
     End Sub
 
@@ -196,7 +196,7 @@ Public Class MainForm
         OpenDocument(Application.StartupPath + "/doc/whisper_sys.txt")
     End Sub
 
-    Private Sub ÎtemBonusENToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÎtemBonusENToolStripMenuItem.Click
+    Private Sub ItemBonusENToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemBonusENToolStripMenuItem.Click
         OpenDocument(Application.StartupPath + "/doc/item_bonus.txt")
     End Sub
 

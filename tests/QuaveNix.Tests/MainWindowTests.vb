@@ -109,7 +109,7 @@ Public Class MainWindowTests
         Environment.SetEnvironmentVariable("PATH", fake & ":" & searchPath)
         Try
             Dim items = {main.ScriptCommandsENToolStripMenuItem, main.VenusScriptCommandsPTToolStripMenuItem, main.WhisperSystemENToolStripMenuItem,
-                         main.ÎtemBonusENToolStripMenuItem, main.CashShopPTToolStripMenuItem, main.EffectListENToolStripMenuItem, main.ToolStripMenuItem1}
+                         main.ItemBonusENToolStripMenuItem, main.CashShopPTToolStripMenuItem, main.EffectListENToolStripMenuItem, main.ToolStripMenuItem1}
             For Each item In items
                 Ui.Run(Sub() item.PerformClick())
             Next
