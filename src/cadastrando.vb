@@ -1,5 +1,5 @@
 ''' <summary>
-''' Startup language picker that writes lang.txt, then opens cadastrando2 or main.
+''' Startup language picker that writes lang.txt, then opens cadastrando2 or MainForm.
 ''' </summary>
 Public Class cadastrando
 
@@ -49,7 +49,7 @@ Public Class cadastrando
         arquivo.Write((My.Settings.Idioma & Chr(13) & Chr(10) & "Aegis" & Chr(13) & Chr(10) & "Amazon" & Chr(13) & Chr(10) & "Chaos" & Chr(13) & Chr(10) & "Cronus" & Chr(13) & Chr(10) & "eAthena" & Chr(13) & Chr(10) & "Prometheus" & Chr(13) & Chr(10) & "Venus"))
         arquivo.Close()
         ' Cadastrado is 0 until cadastrando2 saves the profile; afterwards this goes straight to
-        ' main.
+        ' MainForm.
         If My.Settings.Cadastrado = 0 Then
             cadastrando2.Show()
             InvComeço.Lines = Split(My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\lang.txt", System.Text.Encoding.Default), Chr(13) & Chr(10))

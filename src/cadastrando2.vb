@@ -91,7 +91,7 @@ Public Class cadastrando2
         My.Settings.Nivel = ComboBox2.Text
         My.Settings.Nick = TextBox2.Text
         MainForm.Show()
-        ' Setting Cadastrado to 1 and saving makes cadastrando open main directly on the next run.
+        ' Setting Cadastrado to 1 and saving makes cadastrando open MainForm directly on the next run.
         My.Settings.Cadastrado = 1
         My.Settings.Save()
         Me.Close()

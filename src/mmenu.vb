@@ -183,7 +183,7 @@ Partial Public Class mmenu
                 Else
                     My.Settings.bkaeble = 0
                 End If
-                ' Only picking the other language rewrites lang.txt and closes main, then shows it
+                ' Only picking the other language rewrites lang.txt and closes MainForm, then shows it
                 ' again. Picking the current language just saves.
                 If ComboBox3.Text = "Inglês" Then
                     My.Settings.Idioma = 1

@@ -1,7 +1,7 @@
 Public Class radio
 
     Private Sub radio_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' main must have IsMdiContainer set, or this assignment throws.
+        ' MainForm must have IsMdiContainer set, or this assignment throws.
         MdiParent = MainForm
     End Sub
 End Class
