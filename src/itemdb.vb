@@ -943,7 +943,10 @@ Public Class itemdb
     Private Sub Textbox15_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Textbox15.TextChanged
         ' After the message, the listed letters and symbols are removed one by one (the box
         ' turns typed letters to lower case). Each change raises this event again until the text
-        ' is numeric or empty.
+        ' is numeric or empty. The removals go to the text box that the toolbar item holds:
+        ' under Mono, setting the item's own Text raises this event before the box holds the
+        ' new text, so the message would come back without end.
+        Dim Textbox15 As TextBox = Me.Textbox15.TextBox
         If Not IsNumeric(Textbox15.Text) And Textbox15.Text <> "" Then
             If idioma = 0 Then
                 MsgBox("Apenas Numeros.")

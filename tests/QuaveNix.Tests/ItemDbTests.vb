@@ -173,6 +173,33 @@ Public Class ItemDbTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub CreateTakesOnlyNumbersAsTheId()
+        Try
+            Dim f = OpenEditor(1)
+            Ui.Run(Sub() f.ToolStripButton2.PerformClick())
+            Ui.TypeKeys(Ui.Run(Function() f.Textbox15.TextBox), "60B")
+            ' A message that came back after its answer would come back without end: after three,
+            ' the box is let go (WithEvents drops its handlers and the handler running fails), so
+            ' that the test ends.
+            Dim until = Date.Now.AddSeconds(10)
+            Do While Ui.Run(Function() f.Textbox15.Text) <> "60" And Ui.Messages.Count < 3 And Date.Now < until
+                Threading.Thread.Sleep(100)
+            Loop
+            Dim box = Ui.Run(Function() f.Textbox15)
+            If Ui.Messages.Count >= 3 Then Ui.Run(Sub() f.Textbox15 = Nothing)
+            Ui.Pump(500)
+            Ui.Run(Sub() f.Textbox15 = box)
+            Assert.Equal({"Only Numbers"}, Ui.Messages)
+            Assert.Equal("60", Ui.Run(Function() f.Textbox15.Text))
+            Ui.TypeRightOf(f.ToolStripLabel2, "Sixty")
+            Ui.Run(Sub() f.ListView1.Focus())
+            Assert.Contains("60|Sixty", Rows(f.ListView1))
+        Finally
+            Ui.Close(Function() Forms.itemdb)
+        End Try
+    End Sub
+
     <Theory>
     <InlineData(0, "Item adicionado ao shop!", "Nome: ", "Poção Laranja")>
     <InlineData(1, "Item added to the shop !", "Name: ", "Orange Potion")>

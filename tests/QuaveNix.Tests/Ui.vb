@@ -155,6 +155,18 @@ Friend Module Ui
             End Sub)
     End Sub
 
+    ''' <summary>Types into the box key by key as Mono hands typed keys to it (WM_CHAR), without
+    ''' waiting for what the keys start.</summary>
+    Public Sub TypeKeys(ByVal box As Control, ByVal text As String)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        box.BeginInvoke(Sub()
+                            box.Focus()
+                            For Each key As Char In text
+                                wndProc.Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(key)), IntPtr.Zero)})
+                            Next
+                        End Sub)
+    End Sub
+
     ''' <summary>Forgets the recorded messages and queued answers.</summary>
     Public Sub Reset()
         SyncLock Messages
